@@ -1,0 +1,75 @@
+Namespace BELNODEX
+Partial Class FrmR_Gnk
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C000 As TabControl
+    Friend WithEvents Tab_P000 As TabPage
+    Friend WithEvents Lbl_gm01 As Label
+    Friend WithEvents Lbl_TKhs01 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label264 As Label
+    Friend WithEvents Lbl_gm00 As Label
+    Friend WithEvents Lbl_TKhs00 As Label
+    Friend WithEvents Label267 As Label
+    Friend WithEvents Label268 As Label
+    Friend WithEvents Txt_Edg010 As TextBox
+    Friend WithEvents Cmb_Edg011 As ComboBox
+    Friend WithEvents Gpb_gm001 As GroupBox
+    Friend WithEvents GridofGenk1002 As GARDENIA_GRID
+    Friend WithEvents Panel68 As Panel
+    Friend WithEvents Label322 As Label
+    Friend WithEvents Label323 As Label
+    Friend WithEvents Panel69 As Panel
+    Friend WithEvents Label324 As Label
+    Friend WithEvents Label325 As Label
+    Friend WithEvents Panel66 As Panel
+    Friend WithEvents Label318 As Label
+    Friend WithEvents Label319 As Label
+    Friend WithEvents Label320 As Label
+    Friend WithEvents Panel67 As Panel
+    Friend WithEvents Label321 As Label
+    Friend WithEvents GridofGenk1004 As GARDENIA_GRID
+    Friend WithEvents Panel61 As Panel
+    Friend WithEvents Label308 As Label
+    Friend WithEvents Label309 As Label
+    Friend WithEvents Panel62 As Panel
+    Friend WithEvents Label310 As Label
+    Friend WithEvents Label311 As Label
+    Friend WithEvents Panel63 As Panel
+    Friend WithEvents Label312 As Label
+    Friend WithEvents Label313 As Label
+    Friend WithEvents Panel64 As Panel
+    Friend WithEvents Label314 As Label
+    Friend WithEvents Label315 As Label
+    Friend WithEvents Label316 As Label
+    Friend WithEvents Panel65 As Panel
+    Friend WithEvents Label317 As Label
+    Friend WithEvents GridofGenk1003 As GARDENIA_GRID
+    Friend WithEvents Panel56 As Panel
+    Friend WithEvents Label301 As Label
+    Friend WithEvents Panel57 As Panel
+    Friend WithEvents Label302 As Label
+    Friend WithEvents Panel58 As Panel
+    Friend WithEvents Label303 As Label
+    Friend WithEvents Panel59 As Panel
+    Friend WithEvents Label304 As Label
+    Friend WithEvents Label305 As Label
+    Friend WithEvents Label306 As Label
+    Friend WithEvents Panel60 As Panel
+    Friend WithEvents Label307 As Label
+    Friend WithEvents Cmb_Edg010 As ComboBox
+    Friend WithEvents Txt_Edg000 As TextBox
+    Friend WithEvents Cmb_Edg001 As ComboBox
+    Friend WithEvents Cmb_Edg000 As ComboBox
+    Friend WithEvents Gpb_gm002 As GroupBox
+    Friend WithEvents GridofGenk1006 As GARDENIA_GRID
+    Friend WithEvents Panel83 As Panel
+    Friend WithEvents Label351 As Label
+    Friend WithEvents Label352 As Label
+    Friend WithEvents Label353 As Label
+    Friend WithEvents Label354 As Label
+    Friend WithEvents Label355 As Label
+    Friend WithEvents Panel82 As Panel
+End Class
+End Namespace

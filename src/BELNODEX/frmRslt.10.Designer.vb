@@ -1,0 +1,86 @@
+Namespace BELNODEX
+Partial Class frmRslt
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Panel35 As System.Windows.Forms.Panel
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Panel34 As System.Windows.Forms.Panel
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Panel33 As System.Windows.Forms.Panel
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Panel68 As System.Windows.Forms.Panel
+    Friend WithEvents Label322 As System.Windows.Forms.Label
+    Friend WithEvents Label323 As System.Windows.Forms.Label
+    Friend WithEvents Panel69 As System.Windows.Forms.Panel
+    Friend WithEvents Label324 As System.Windows.Forms.Label
+    Friend WithEvents Label325 As System.Windows.Forms.Label
+    Friend WithEvents Panel66 As System.Windows.Forms.Panel
+    Friend WithEvents Label318 As System.Windows.Forms.Label
+    Friend WithEvents Label319 As System.Windows.Forms.Label
+    Friend WithEvents Label320 As System.Windows.Forms.Label
+    Friend WithEvents Panel67 As System.Windows.Forms.Panel
+    Friend WithEvents Label321 As System.Windows.Forms.Label
+    Friend WithEvents Panel61 As System.Windows.Forms.Panel
+    Friend WithEvents Label308 As System.Windows.Forms.Label
+    Friend WithEvents Label309 As System.Windows.Forms.Label
+    Friend WithEvents Panel62 As System.Windows.Forms.Panel
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+    Friend WithEvents Label311 As System.Windows.Forms.Label
+    Friend WithEvents Panel63 As System.Windows.Forms.Panel
+    Friend WithEvents Label312 As System.Windows.Forms.Label
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents Panel64 As System.Windows.Forms.Panel
+    Friend WithEvents Label314 As System.Windows.Forms.Label
+    Friend WithEvents Label315 As System.Windows.Forms.Label
+    Friend WithEvents Label316 As System.Windows.Forms.Label
+    Friend WithEvents Panel65 As System.Windows.Forms.Panel
+    Friend WithEvents Label317 As System.Windows.Forms.Label
+    Friend WithEvents Panel56 As System.Windows.Forms.Panel
+    Friend WithEvents Label301 As System.Windows.Forms.Label
+    Friend WithEvents Panel57 As System.Windows.Forms.Panel
+    Friend WithEvents Label302 As System.Windows.Forms.Label
+    Friend WithEvents Panel58 As System.Windows.Forms.Panel
+    Friend WithEvents Label303 As System.Windows.Forms.Label
+    Friend WithEvents Panel59 As System.Windows.Forms.Panel
+    Friend WithEvents Label304 As System.Windows.Forms.Label
+    Friend WithEvents Label305 As System.Windows.Forms.Label
+    Friend WithEvents Label306 As System.Windows.Forms.Label
+    Friend WithEvents Panel60 As System.Windows.Forms.Panel
+    Friend WithEvents Label307 As System.Windows.Forms.Label
+    Friend WithEvents Panel83 As System.Windows.Forms.Panel
+    Friend WithEvents Label351 As System.Windows.Forms.Label
+    Friend WithEvents Label352 As System.Windows.Forms.Label
+    Friend WithEvents Label353 As System.Windows.Forms.Label
+    Friend WithEvents Label354 As System.Windows.Forms.Label
+    Friend WithEvents Label355 As System.Windows.Forms.Label
+    Friend WithEvents Panel82 As System.Windows.Forms.Panel
+    Friend WithEvents Label356 As System.Windows.Forms.Label
+    Friend WithEvents Label357 As System.Windows.Forms.Label
+    Friend WithEvents Panel81 As System.Windows.Forms.Panel
+    Friend WithEvents Label358 As System.Windows.Forms.Label
+    Friend WithEvents Label359 As System.Windows.Forms.Label
+    Friend WithEvents Label360 As System.Windows.Forms.Label
+    Friend WithEvents Label361 As System.Windows.Forms.Label
+    Friend WithEvents Label362 As System.Windows.Forms.Label
+    Friend WithEvents Panel80 As System.Windows.Forms.Panel
+    Friend WithEvents Label363 As System.Windows.Forms.Label
+    Friend WithEvents Label364 As System.Windows.Forms.Label
+    Friend WithEvents Panel72 As System.Windows.Forms.Panel
+    Friend WithEvents Label342 As System.Windows.Forms.Label
+
+End Class
+End Namespace

@@ -1,0 +1,86 @@
+Namespace BELNODEX
+Partial Class frmRslt
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel364 As System.Windows.Forms.Panel
+    Friend WithEvents Label800 As System.Windows.Forms.Label
+    Friend WithEvents Label801 As System.Windows.Forms.Label
+    Friend WithEvents Panel370 As System.Windows.Forms.Panel
+    Friend WithEvents Label802 As System.Windows.Forms.Label
+    Friend WithEvents Label803 As System.Windows.Forms.Label
+    Friend WithEvents Panel371 As System.Windows.Forms.Panel
+    Friend WithEvents Label804 As System.Windows.Forms.Label
+    Friend WithEvents Panel374 As System.Windows.Forms.Panel
+    Friend WithEvents Label805 As System.Windows.Forms.Label
+    Friend WithEvents Panel251 As System.Windows.Forms.Panel
+    Friend WithEvents Panel253 As System.Windows.Forms.Panel
+    Friend WithEvents Label564 As System.Windows.Forms.Label
+    Friend WithEvents Label565 As System.Windows.Forms.Label
+    Friend WithEvents Label566 As System.Windows.Forms.Label
+    Friend WithEvents Panel252 As System.Windows.Forms.Panel
+    Friend WithEvents Label563 As System.Windows.Forms.Label
+    Friend WithEvents Label561 As System.Windows.Forms.Label
+    Friend WithEvents Label562 As System.Windows.Forms.Label
+    Friend WithEvents Panel394 As System.Windows.Forms.Panel
+    Friend WithEvents Label557 As System.Windows.Forms.Label
+    Friend WithEvents Label558 As System.Windows.Forms.Label
+    Friend WithEvents Panel395 As System.Windows.Forms.Panel
+    Friend WithEvents Label559 As System.Windows.Forms.Label
+    Friend WithEvents Label560 As System.Windows.Forms.Label
+    Friend WithEvents Panel388 As System.Windows.Forms.Panel
+    Friend WithEvents Label812 As System.Windows.Forms.Label
+    Friend WithEvents Label813 As System.Windows.Forms.Label
+    Friend WithEvents Panel389 As System.Windows.Forms.Panel
+    Friend WithEvents Label814 As System.Windows.Forms.Label
+    Friend WithEvents Label815 As System.Windows.Forms.Label
+    Friend WithEvents Panel390 As System.Windows.Forms.Panel
+    Friend WithEvents Label816 As System.Windows.Forms.Label
+    Friend WithEvents Label817 As System.Windows.Forms.Label
+    Friend WithEvents Panel391 As System.Windows.Forms.Panel
+    Friend WithEvents Label818 As System.Windows.Forms.Label
+    Friend WithEvents Label819 As System.Windows.Forms.Label
+    Friend WithEvents Panel392 As System.Windows.Forms.Panel
+    Friend WithEvents Label820 As System.Windows.Forms.Label
+    Friend WithEvents Label821 As System.Windows.Forms.Label
+    Friend WithEvents Panel393 As System.Windows.Forms.Panel
+    Friend WithEvents Label822 As System.Windows.Forms.Label
+    Friend WithEvents Panel257 As System.Windows.Forms.Panel
+    Friend WithEvents Panel258 As System.Windows.Forms.Panel
+    Friend WithEvents Label573 As System.Windows.Forms.Label
+    Friend WithEvents Label575 As System.Windows.Forms.Label
+    Friend WithEvents Panel259 As System.Windows.Forms.Panel
+    Friend WithEvents Label576 As System.Windows.Forms.Label
+    Friend WithEvents Label577 As System.Windows.Forms.Label
+    Friend WithEvents Label578 As System.Windows.Forms.Label
+    Friend WithEvents Panel260 As System.Windows.Forms.Panel
+    Friend WithEvents Label579 As System.Windows.Forms.Label
+    Friend WithEvents Label580 As System.Windows.Forms.Label
+    Friend WithEvents Panel261 As System.Windows.Forms.Panel
+    Friend WithEvents Label581 As System.Windows.Forms.Label
+    Friend WithEvents Label582 As System.Windows.Forms.Label
+    Friend WithEvents Panel262 As System.Windows.Forms.Panel
+    Friend WithEvents Label583 As System.Windows.Forms.Label
+    Friend WithEvents Label584 As System.Windows.Forms.Label
+    Friend WithEvents Panel263 As System.Windows.Forms.Panel
+    Friend WithEvents Label585 As System.Windows.Forms.Label
+    Friend WithEvents Label586 As System.Windows.Forms.Label
+    Friend WithEvents Panel264 As System.Windows.Forms.Panel
+    Friend WithEvents Label587 As System.Windows.Forms.Label
+    Friend WithEvents Panel265 As System.Windows.Forms.Panel
+    Friend WithEvents Label588 As System.Windows.Forms.Label
+    Friend WithEvents Panel266 As System.Windows.Forms.Panel
+    Friend WithEvents Panel267 As System.Windows.Forms.Panel
+    Friend WithEvents Label589 As System.Windows.Forms.Label
+    Friend WithEvents Label590 As System.Windows.Forms.Label
+    Friend WithEvents Label591 As System.Windows.Forms.Label
+    Friend WithEvents Panel268 As System.Windows.Forms.Panel
+    Friend WithEvents Label592 As System.Windows.Forms.Label
+    Friend WithEvents Label593 As System.Windows.Forms.Label
+    Friend WithEvents Label594 As System.Windows.Forms.Label
+    Friend WithEvents Panel269 As System.Windows.Forms.Panel
+    Friend WithEvents Label595 As System.Windows.Forms.Label
+    Friend WithEvents Label596 As System.Windows.Forms.Label
+    Friend WithEvents Panel270 As System.Windows.Forms.Panel
+
+End Class
+End Namespace

@@ -1,0 +1,85 @@
+Namespace BELNODEX
+Partial Class frmRslt
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel168 As System.Windows.Forms.Panel
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents Panel169 As System.Windows.Forms.Panel
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents Panel170 As System.Windows.Forms.Panel
+    Friend WithEvents Label190 As System.Windows.Forms.Label
+    Friend WithEvents Panel171 As System.Windows.Forms.Panel
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents AeC_GRID8 As AEC_GRID
+    Friend WithEvents Panel172 As System.Windows.Forms.Panel
+    Friend WithEvents Label192 As System.Windows.Forms.Label
+    Friend WithEvents Panel173 As System.Windows.Forms.Panel
+    Friend WithEvents Label193 As System.Windows.Forms.Label
+    Friend WithEvents Panel174 As System.Windows.Forms.Panel
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents Panel175 As System.Windows.Forms.Panel
+    Friend WithEvents Label195 As System.Windows.Forms.Label
+    Friend WithEvents Panel176 As System.Windows.Forms.Panel
+    Friend WithEvents Label196 As System.Windows.Forms.Label
+    Friend WithEvents Panel177 As System.Windows.Forms.Panel
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents Panel178 As System.Windows.Forms.Panel
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+    Friend WithEvents Panel179 As System.Windows.Forms.Panel
+    Friend WithEvents Label199 As System.Windows.Forms.Label
+    Friend WithEvents Panel180 As System.Windows.Forms.Panel
+    Friend WithEvents Label200 As System.Windows.Forms.Label
+    Friend WithEvents Panel181 As System.Windows.Forms.Panel
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents Panel182 As System.Windows.Forms.Panel
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents Panel183 As System.Windows.Forms.Panel
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents Panel184 As System.Windows.Forms.Panel
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents Panel185 As System.Windows.Forms.Panel
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Panel186 As System.Windows.Forms.Panel
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Panel187 As System.Windows.Forms.Panel
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents Panel188 As System.Windows.Forms.Panel
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents Panel189 As System.Windows.Forms.Panel
+    Friend WithEvents Label209 As System.Windows.Forms.Label
+    Friend WithEvents Panel190 As System.Windows.Forms.Panel
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents Panel191 As System.Windows.Forms.Panel
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents Panel192 As System.Windows.Forms.Panel
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Panel193 As System.Windows.Forms.Panel
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents Panel194 As System.Windows.Forms.Panel
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents AeC_GRID9 As AEC_GRID
+    Friend WithEvents AeC_GRID10 As AEC_GRID
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents AeC_GRID11 As AEC_GRID
+    Friend WithEvents AeC_GRID12 As AEC_GRID
+    Friend WithEvents AeC_GRID13 As AEC_GRID
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents AeC_GRID14 As AEC_GRID
+    Friend WithEvents AeC_GRID15 As AEC_GRID
+    Friend WithEvents Panel195 As System.Windows.Forms.Panel
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Panel196 As System.Windows.Forms.Panel
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents Panel197 As System.Windows.Forms.Panel
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+
+End Class
+End Namespace
