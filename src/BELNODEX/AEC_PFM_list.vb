@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Module AEC_PFM_list
     ''' <summary>
     ''' Writes every table definition, one after another, to file number fp. fp must already be open

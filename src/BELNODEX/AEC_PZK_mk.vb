@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Module AEC_PZK_mk
     '<<<ファイル処理>>>------------------------------------------------------------------------
 

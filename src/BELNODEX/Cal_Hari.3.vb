@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Module Cal_Hari
     Partial Structure JBP_Data
         Dim m_iMeg() As Integer

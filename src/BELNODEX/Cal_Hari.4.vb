@@ -1,5 +1,5 @@
 Option Strict Off
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Module Cal_Hari
     '             ﾊﾘｶﾗｽﾞ    =  F ｸﾗｽ ﾃﾞｰﾀ ｾﾂﾒｲ ﾌﾞﾌﾞﾝ
     '■データ情報クラス  ( JBP - Data ) 

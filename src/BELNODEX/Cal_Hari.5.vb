@@ -5,7 +5,7 @@ Imports System.Math
 
 Imports AS_MSGBOX.MsgBox_Module
 
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Module Cal_Hari
 
     Partial Structure JBP_Data

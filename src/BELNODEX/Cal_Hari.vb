@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Module Cal_Hari
 
     Partial Structure JBP_Data

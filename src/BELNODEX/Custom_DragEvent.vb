@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 ''' <summary>
 ''' Lets a single project file be opened or imported by dropping it on the window's controls.
 ''' </summary>

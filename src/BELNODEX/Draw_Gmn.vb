@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 
 Module Draw_Gmn
 

@@ -1,6 +1,6 @@
 Imports AS_MSGBOX
 
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Public Class FrmM_GnkJkn
     Inherits System.Windows.Forms.Form
 

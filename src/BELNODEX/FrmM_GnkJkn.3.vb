@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Public Class FrmM_GnkJkn : Inherits System.Windows.Forms.Form
 
 #Region "基本設定"

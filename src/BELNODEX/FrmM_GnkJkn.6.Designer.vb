@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Class FrmM_GnkJkn
     Inherits System.Windows.Forms.Form
 
@@ -16,27 +16,18 @@ Partial Class FrmM_GnkJkn
     Friend WithEvents Tab_P051 As System.Windows.Forms.TabPage
     Friend WithEvents Btn_Hlp501 As System.Windows.Forms.Button
     Friend WithEvents Gpb_gm0507 As System.Windows.Forms.GroupBox
-    Friend WithEvents Chk_gm0500 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox46 As GroupBox
     Friend WithEvents Opt_gm0501 As RadioButton
-    Friend WithEvents Opt_gm0500 As RadioButton
-    Friend WithEvents Txt_gm0753 As TextBox
     Friend WithEvents Label319 As Label
-    Friend WithEvents Txt_gm0752 As TextBox
     Friend WithEvents Label318 As Label
     Friend WithEvents GroupBox47 As GroupBox
     Friend WithEvents Label24 As Label
-    Friend WithEvents Txt_gm0755 As TextBox
     Friend WithEvents Label27 As Label
-    Friend WithEvents Txt_gm0756 As TextBox
     Friend WithEvents Label311 As Label
-    Friend WithEvents Txt_gm0750 As TextBox
     Friend WithEvents Label312 As Label
-    Friend WithEvents Txt_gm0751 As TextBox
     Friend WithEvents Label314 As Label
     Friend WithEvents Label315 As Label
     Friend WithEvents Label317 As Label
-    Friend WithEvents Txt_gm0754 As TextBox
     Friend WithEvents Label316 As Label
     Friend WithEvents Label313 As Label
     Friend WithEvents Gpb_gm0504 As GroupBox

@@ -1,6 +1,6 @@
 Option Explicit On
 Imports AS_MSGBOX.MessageBox
-Namespace BELNODEX
+Namespace GALDEREN_SI
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class FrmM_GnkJkn
     Inherits System.Windows.Forms.Form
@@ -32,13 +32,10 @@ Partial Public Class FrmM_GnkJkn
     ''' </summary>
     Friend WithEvents GridofHrGPow002 As AEC_GRID
     Friend WithEvents GridofHrGPow001 As AEC_GRID
-    Friend WithEvents GridofHrGPow000 As AEC_GRID
     Friend WithEvents Tab_P053 As System.Windows.Forms.TabPage
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Btn_Hlp503 As System.Windows.Forms.Button
-    Friend WithEvents Pnl_gm0500 As System.Windows.Forms.Panel
     Friend WithEvents Btn_gm0500 As System.Windows.Forms.Button
-    Friend WithEvents Cmb_gm0500 As System.Windows.Forms.ComboBox
     Friend WithEvents Btn_gm0501 As System.Windows.Forms.Button
     Friend WithEvents Btn_gm0503 As System.Windows.Forms.Button
     Friend WithEvents Btn_gm0502 As System.Windows.Forms.Button
@@ -61,7 +58,6 @@ Partial Public Class FrmM_GnkJkn
     Friend WithEvents Tab_P054 As System.Windows.Forms.TabPage
     Friend WithEvents Pnl_gm0801 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_gm0610 As System.Windows.Forms.Label
-    Friend WithEvents Cmb_gm0510 As System.Windows.Forms.ComboBox
     Friend WithEvents Btn_Hlp504 As System.Windows.Forms.Button
     ''' <summary>
     ''' These grids are separate from GridofHrVPw. Replacing a field does not change what an array
@@ -79,61 +75,50 @@ Partial Public Class FrmM_GnkJkn
     ''' allocated. Because it is Public, outside code can replace the whole array, not just read its
     ''' elements.
     ''' </summary>
-    Public Lbl_gm5g() As Label      '5G用ラベル
     ''' <summary>
     ''' The same rules as Lbl_gm5g apply, except that being Private, only this class can replace the
     ''' array reference.
     ''' </summary>
-    Private Txt_gm5g() As TextBox   '5G用テキストボックス
     ''' <summary>
     ''' This array is sized apart from Txt_gm5g, so an index that is valid in one is not proven
     ''' valid in the other.
     ''' </summary>
-    Private Txt_gm7g() As TextBox   '7G用テキストボックス
 
     ''' <summary>
     ''' The elements are references, so an element set to one of the designer grid fields points at
     ''' that same control. If the field is later assigned a new grid, the array element still points
     ''' at the old instance, and events wired through Handles follow only the field.
     ''' </summary>
-    Private GridofHrPow() As AEC_GRID 'パワーコンディショナ入力用グリッド
 
     ''' <summary>
     ''' Two-dimensional, so loops must take GetUpperBound(0) and GetUpperBound(1) separately. The
     ''' bounds come from whatever ReDim or assignment creates it, and it is Nothing until then.
     ''' Lbl_gm80 has the same two-dimensional form.
     ''' </summary>
-    Private GridofHrGKT(,) As AEC_GRID '中部外部接続締付関連グリッド
     ''' <summary>
     ''' Indexing this array before it is allocated throws NullReferenceException, just as with
     ''' GridofHrGKT.
     ''' </summary>
-    Private Lbl_gm80(,) As Label      '中部外部接続締付関連ラベル
 
     ''' <summary>
     ''' Without WithEvents, no Handles clause can reach these boxes. Like the other arrays, it is
     ''' Nothing until allocated.
     ''' </summary>
-    Private Pic_gm70() As PictureBox    '盤中写真用
     ''' <summary>
     ''' Graphics implements IDisposable and wraps a GDI+ handle. Keeping instances in a field holds
     ''' them past the method that made them, so whatever fills this array must Dispose each element
     ''' before replacing it or when the form goes away. The array is declared without bounds and
     ''' stays Nothing until it is allocated.
     ''' </summary>
-    Private Pic_bm70() As Graphics      '盤中写真作画用
 
-    Private GridofHrVPw() As AEC_GRID '換気ｼｽﾃﾑ用グリッド
 
     ''' <summary>
     ''' This is a plain field, so it is Nothing until assigned, and a Handles clause cannot name it.
     ''' </summary>
-    Private Pic_gm60 As PictureBox  '監視装置写真用
     ''' <summary>
     ''' Same ownership rule as Pic_bm70: this one Graphics stays alive as long as the field refers
     ''' to it, so dispose the old one before assigning a new one.
     ''' </summary>
-    Private Pic_bm60 As Graphics    '監視装置写真作画用
 
     ''' <summary>
     ''' This is a plain Public field, not WithEvents, so it is Nothing until assigned, no Handles

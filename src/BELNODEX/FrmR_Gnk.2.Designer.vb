@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Class FrmR_Gnk
     Inherits System.Windows.Forms.Form
 
@@ -27,7 +27,7 @@ Partial Class FrmR_Gnk
     Friend WithEvents Label350 As System.Windows.Forms.Label
     Friend WithEvents Panel71 As System.Windows.Forms.Panel
     Friend WithEvents Label341 As System.Windows.Forms.Label
-    Friend WithEvents GridofGenk1005 As BELNODEX.AEC_GRID
+    Friend WithEvents GridofGenk1005 As GALDEREN_SI.AEC_GRID
     Friend WithEvents Panel75 As System.Windows.Forms.Panel
     Friend WithEvents Label326 As System.Windows.Forms.Label
     Friend WithEvents Label327 As System.Windows.Forms.Label
@@ -49,7 +49,7 @@ Partial Class FrmR_Gnk
     Friend WithEvents Panel70 As System.Windows.Forms.Panel
     Friend WithEvents Label340 As System.Windows.Forms.Label
     Friend WithEvents Gpb_gm000 As System.Windows.Forms.GroupBox
-    Friend WithEvents GridofGenk1001 As BELNODEX.AEC_GRID
+    Friend WithEvents GridofGenk1001 As GALDEREN_SI.AEC_GRID
     Friend WithEvents Panel50 As System.Windows.Forms.Panel
     Friend WithEvents Label284 As System.Windows.Forms.Label
     Friend WithEvents Label285 As System.Windows.Forms.Label
@@ -73,7 +73,7 @@ Partial Class FrmR_Gnk
     Friend WithEvents Label299 As System.Windows.Forms.Label
     Friend WithEvents Panel55 As System.Windows.Forms.Panel
     Friend WithEvents Label300 As System.Windows.Forms.Label
-    Friend WithEvents GridofGenk1000 As BELNODEX.AEC_GRID
+    Friend WithEvents GridofGenk1000 As GALDEREN_SI.AEC_GRID
     Friend WithEvents Panel36 As System.Windows.Forms.Panel
     Friend WithEvents Label68 As System.Windows.Forms.Label
     Friend WithEvents Label69 As System.Windows.Forms.Label

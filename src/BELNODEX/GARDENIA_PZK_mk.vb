@@ -5,7 +5,7 @@ Imports JWS.MsgBox
 Imports JBLib.MsgBox
 Imports System.Math
 
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Module GARDENIA_PZK_mk
 
 

@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Module Marume
 
     '  Value は 四捨五入する数

@@ -1,7 +1,7 @@
 Imports System.Runtime.InteropServices
 Imports System.Text
 
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Module Msg_Lst
 
     Public HlpPathM As String

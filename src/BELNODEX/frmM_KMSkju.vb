@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Public Class frmM_KMSkju
     Dim frmKH() As frmM_KMSkju_H
     Dim frmKV() As frmM_KMSkju_V

@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-Namespace BELNODEX
+Namespace GALDEREN_SI
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
@@ -23,7 +23,7 @@ Partial Class frmMain
     Friend WithEvents Gpb_gm0007 As System.Windows.Forms.GroupBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm0017 As System.Windows.Forms.TextBox
-    Friend WithEvents GridofPile01 As BELNODEX.AEC_GRID
+    Friend WithEvents GridofPile01 As GALDEREN_SI.AEC_GRID
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Gpb_gm0013 As System.Windows.Forms.GroupBox
     Friend WithEvents Gpb_gm0014 As System.Windows.Forms.GroupBox

@@ -1,7 +1,7 @@
 Imports AEC2
 Imports System.Math
 
-Namespace BELNODEX
+Namespace GALDEREN_SI
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmRslt
     Inherits System.Windows.Forms.Form
@@ -122,83 +122,25 @@ Partial Public Class frmRslt
     Friend WithEvents Panel93 As System.Windows.Forms.Panel
     Friend WithEvents Label382 As System.Windows.Forms.Label
     Friend WithEvents Label383 As System.Windows.Forms.Label
-    Friend WithEvents Panel299 As System.Windows.Forms.Panel
-    Friend WithEvents Label648 As System.Windows.Forms.Label
-    Friend WithEvents Label649 As System.Windows.Forms.Label
-    Friend WithEvents Label650 As System.Windows.Forms.Label
-    Friend WithEvents Panel300 As System.Windows.Forms.Panel
-    Friend WithEvents Label651 As System.Windows.Forms.Label
-    Friend WithEvents Label652 As System.Windows.Forms.Label
-    Friend WithEvents Panel301 As System.Windows.Forms.Panel
-    Friend WithEvents Label653 As System.Windows.Forms.Label
-    Friend WithEvents Label654 As System.Windows.Forms.Label
-    Friend WithEvents Panel302 As System.Windows.Forms.Panel
-    Friend WithEvents Label655 As System.Windows.Forms.Label
-    Friend WithEvents Label656 As System.Windows.Forms.Label
-    Friend WithEvents Panel303 As System.Windows.Forms.Panel
-    Friend WithEvents Label657 As System.Windows.Forms.Label
-    Friend WithEvents Label658 As System.Windows.Forms.Label
-    Friend WithEvents Panel304 As System.Windows.Forms.Panel
-    Friend WithEvents Label659 As System.Windows.Forms.Label
-    Friend WithEvents Panel305 As System.Windows.Forms.Panel
-    Friend WithEvents Label660 As System.Windows.Forms.Label
-    Friend WithEvents Panel306 As System.Windows.Forms.Panel
-    Friend WithEvents Panel307 As System.Windows.Forms.Panel
-    Friend WithEvents Label661 As System.Windows.Forms.Label
-    Friend WithEvents Label662 As System.Windows.Forms.Label
-    Friend WithEvents Label663 As System.Windows.Forms.Label
-    Friend WithEvents Panel308 As System.Windows.Forms.Panel
-    Friend WithEvents Label664 As System.Windows.Forms.Label
-    Friend WithEvents Label665 As System.Windows.Forms.Label
-    Friend WithEvents Label666 As System.Windows.Forms.Label
-    Friend WithEvents Panel309 As System.Windows.Forms.Panel
-    Friend WithEvents Label667 As System.Windows.Forms.Label
-    Friend WithEvents Label668 As System.Windows.Forms.Label
-    Friend WithEvents Panel310 As System.Windows.Forms.Panel
-    Friend WithEvents Label669 As System.Windows.Forms.Label
-    Friend WithEvents Label670 As System.Windows.Forms.Label
-    Friend WithEvents Panel311 As System.Windows.Forms.Panel
-    Friend WithEvents Label671 As System.Windows.Forms.Label
-    Friend WithEvents Label672 As System.Windows.Forms.Label
-    Friend WithEvents Panel312 As System.Windows.Forms.Panel
-    Friend WithEvents Label673 As System.Windows.Forms.Label
-    Friend WithEvents Label674 As System.Windows.Forms.Label
-    Friend WithEvents Panel313 As System.Windows.Forms.Panel
-    Friend WithEvents Label675 As System.Windows.Forms.Label
-    Friend WithEvents Label676 As System.Windows.Forms.Label
-    Friend WithEvents Panel314 As System.Windows.Forms.Panel
-    Friend WithEvents Label677 As System.Windows.Forms.Label
-    Friend WithEvents Label678 As System.Windows.Forms.Label
-    Friend WithEvents Panel315 As System.Windows.Forms.Panel
-    Friend WithEvents Label679 As System.Windows.Forms.Label
-    Friend WithEvents Label680 As System.Windows.Forms.Label
-    Friend WithEvents Panel316 As System.Windows.Forms.Panel
-    Friend WithEvents Label681 As System.Windows.Forms.Label
-    Friend WithEvents Panel2 As System.Windows.Forms.Panel
     ''' <summary>
     ''' Panel1 and Panel2 are declared after all the numbered panels. Declaration order here has no
     ''' effect on layout or stacking; that is set where the controls are added to their parents.
     ''' </summary>
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents SpC_gm0000 As System.Windows.Forms.Panel
 
 #Region "変数定義 群"
 
     '------------------------------------------------------------------------------------------------------------------------
     '   タブ制御
     '------------------------------------------------------------------------------------------------------------------------
-    Dim ToolBL() As Boolean                             'タブ入り切りスイッチONFFリスト
     ''' <summary>
     ''' A Dim at class level is Private, so unlike the Friend control fields above, these arrays can
     ''' be reached only from inside frmRslt. Eight TabControl fields are declared, Tab_C000 through
     ''' Tab_C007.
     ''' </summary>
-    Dim Tab_gm() As TabControl
     ''' <summary>
     ''' Eight ToolStripButton fields are declared, Tool_Bt1 through Tool_Bt8, which matches the
     ''' number of TabControl fields.
     ''' </summary>
-    Dim ToolBt() As ToolStripButton
     ''' <summary>
     ''' A two-rank array declared without bounds is Nothing until ReDim or an assignment gives it
     ''' storage, so indexing it earlier throws. ReDim Preserve can change only the last bound;
@@ -206,22 +148,18 @@ Partial Public Class frmRslt
     ''' The GridofGenk fields declared above are numbered 1000-1006, 2000-2006, 3000-3006 and
     ''' 4000-4006, which is four sets of seven.
     ''' </summary>
-    Dim GridofGenk(,) As AEC_GRID                            '現場実測原紙表示グリット 
     ''' <summary>
     ''' This array has the same rank (two) as GridofGenk. The GridofGenkTK fields declared above
     ''' come in four pairs: TK10 and TK11, TK20 and TK21, TK30 and TK31, and TK40 and TK41.
     ''' </summary>
-    Dim GridofGnkTK(,) As AEC_GRID                           '現場実測原紙表示グリット 
     ''' <summary>
     ''' This array has two ranks. The GridofKyoy fields declared above come in four pairs: 1000 and
     ''' 1001, 2000 and 2001, 3000 and 3001, and 4000 and 4001.
     ''' </summary>
-    Dim GridofKyoy(,) As AEC_GRID                            '強度計算原紙表示グリット 
     ''' <summary>
     ''' This array has two ranks. The GridofKyoyTK fields declared above come in four pairs: TK10
     ''' and TK11 through TK40 and TK41.
     ''' </summary>
-    Dim GridofKyyTK(,) As AEC_GRID                           '強度計算原紙表示グリット 
 
     ''' <summary>
     ''' This array has three ranks, one more than Txt_Edtg. ReDim Preserve can still only change its
@@ -229,22 +167,18 @@ Partial Public Class frmRslt
     ''' 110, 200, 210, 300, 310) has two combos sharing its first two digits, one ending in 0 and
     ''' one ending in 1.
     ''' </summary>
-    Dim Cmb_Edtg(,,) As ComboBox                        'ﾃｰﾌﾞﾙ区分コンボボックス
     ''' <summary>
     ''' Like Cmb_Edtg, this array has three ranks. The declared Cmb_Edk combos follow the same
     ''' layout: sixteen in all, two for each of the eight Txt_Edk text boxes.
     ''' </summary>
-    Dim Cmb_Edtk(,,) As ComboBox                        '点検項目区分コンボボックス
     ''' <summary>
     ''' This array has two ranks. The eight declared Txt_Edg text boxes carry the digits 00, 01, 10,
     ''' 11, 20, 21, 30 and 31 before the final 0.
     ''' </summary>
-    Dim Txt_Edtg(,) As TextBox                          'ﾃｰﾌﾞﾙ区分入力テキスト
     ''' <summary>
     ''' This array has two ranks. The eight declared Txt_Edk text boxes use the same digit layout as
     ''' the Txt_Edg ones.
     ''' </summary>
-    Dim Txt_Edtk(,) As TextBox                          '点検項目区分入力テキスト
     ''' <summary>
     ''' This array has two ranks. Twelve Gpb_gm group boxes are declared, in four sets of three:
     ''' gm000 to gm002, gm100 to gm102, gm200 to gm202, and gm300 to gm302.
@@ -256,38 +190,29 @@ Partial Public Class frmRslt
     ''' zero, so 0 cannot be read as "nothing recorded" unless the code never stores it. The same
     ''' holds for TRet and BUSj and for the drag copies DGyo, DRet and DUSj.
     ''' </summary>
-    Dim TGyo(,) As Integer                              '行№
-    Dim TRet(,) As Integer                              'リスト№
-    Dim BUSj(,) As Integer                              'ブック№
     ''' <summary>
     ''' This is a Boolean array, so after a ReDim without Preserve every element is False, meaning
     ''' nothing is ticked. It has two ranks, while SELGrid and SGrdCR have only one.
     ''' </summary>
-    Dim SLGd(,) As Boolean                              '選択グリッド(☑)　No
     ''' <summary>
     ''' This is a one-rank Integer array whose elements start at 0 after ReDim. That is also the
     ''' lowest valid index, so a 0 here does not by itself mean no grid is selected.
     ''' </summary>
-    Dim SELGrid() As Integer                            '選択グリッド№
     ''' <summary>
     ''' This array is one-rank like SELGrid. Its elements also start at 0 after ReDim.
     ''' </summary>
-    Dim SGrdCR() As Integer                             '選択グリッドカレント番号
     ''' <summary>
     ''' This array has the same rank (two) as TGyo. Any copy from one array into the other depends
     ''' on both being sized alike.
     ''' </summary>
-    Dim DGyo(,) As Integer                              '行№ SAVE　ドラック
     ''' <summary>
     ''' This array has the same rank (two) as TRet. A copy between the two depends on matching
     ''' bounds.
     ''' </summary>
-    Dim DRet(,) As Integer                              'リスト№ SAVE　ドラック
     ''' <summary>
     ''' This array has the same rank (two) as BUSj. A copy between the two depends on matching
     ''' bounds.
     ''' </summary>
-    Dim DUSj(,) As Integer                              'ブック№　 SAVE　ドラック
 
     ''' <summary>
     ''' Color is a structure, so this field is never Nothing; until it is assigned it holds
@@ -295,19 +220,15 @@ Partial Public Class frmRslt
     ''' colour. So if this is left unset, failed entries show in the ordinary text colour and
     ''' nothing throws. The same holds for OK_Color, Mj_Color and Rs_Color.
     ''' </summary>
-    Dim NG_Color As Color                               ' フォント色 NG色 No.01
-    Dim OK_Color As Color                               ' フォント色 OK色 No.02
     ''' <summary>
     ''' Because this is a Color structure, an unassigned value is Color.Empty. Controls given that
     ''' colour fall back to the parent colour, so entries with missing input would look like any
     ''' other entry.
     ''' </summary>
-    Dim Mj_Color As Color                               ' フォント色 未入力あり 
     ''' <summary>
     ''' This field is also Color.Empty until assigned. Restoring a cell with it before it is set
     ''' gives the parent's text colour.
     ''' </summary>
-    Dim Rs_Color As Color                               ' フォント色 未入力解除(復元)
 
     ''' <summary>
     ''' Size is a structure, so until it is assigned this field holds zero width and zero height

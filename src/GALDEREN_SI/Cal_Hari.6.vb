@@ -65,97 +65,23 @@ Partial Module Cal_Hari
 
     '接合部の終局性能の算定で使用するデータ構造(YKJから参照されているのでPublic)
     Partial Structure JBP_Data
-        Dim m_dX As Double
-        Dim m_ip As Integer
-        Dim Pich() As Double
-        Dim JBkb() As Double
-        Dim TKHn() As Double
         Dim TKKN() As Integer
         Dim TKFN() As Integer
         Dim TgKm() As Double
-        Dim TK_sw As Integer
-        Dim m_dh As Double
-        Dim m_db As Double
 
         '芯鉄筋関連 
-        Dim HTK As Include.HokyoData
 
         '山側(1:正側 2:負側)
         '谷側(1:正側 2:負側
         Dim dTK() As jbp_TKK_Data
-        Dim m_ddy() As Double
-        Dim m_dd2() As Double
-        Dim m_dAs() As Double
-        Dim m_dpw() As Double
-        Dim m_dke(,) As Double
-        Dim m_dkmx() As Double
-        Dim m_dkmn() As Double
 
-        Dim m_dBd() As Double
-        Dim m_dBp() As Double
-        Dim m_dBn() As Double
-        Dim m_dMp(,) As Double
-        Dim m_dSp(,) As Double
 
-        Dim m_iMeg() As Integer
-        Dim m_iSeg() As Integer
-        Dim m_dMdeg() As Double
-        Dim m_dSdeg() As Double
-        Dim m_dmaxMddeg(,) As Double
-        Dim m_dmaxSddeg(,) As Double
-        Dim m_dMegex(,,) As Double
-        Dim m_dSegex(,,) As Double
-        Dim m_dGfmeg(,,) As Double
-        Dim m_dGfseg(,,) As Double
-        Dim m_dAsn() As Double
-        Dim m_dMueg() As Double
-        Dim egMdMu() As Double
-        Dim m_dVcdeg() As Double
-        Dim m_dVsdeg() As Double
-        Dim m_dVydeg() As Double
-        Dim egVdVyd() As Double
 
-        Dim m_dVwdeg() As Double
-        Dim egVdVwd() As Double
 
-        Dim m_iMsg() As Integer
-        Dim m_iSsg() As Integer
-        Dim m_dMdsg() As Double
-        Dim m_dSdsg() As Double
-        Dim m_dmaxMddsg(,) As Double
-        Dim m_dmaxSddsg(,) As Double
-        Dim m_dMsgex(,,) As Double
-        Dim m_dSsgex(,,) As Double
-        Dim m_dGfmsg(,,) As Double
-        Dim m_dGfssg(,,) As Double
 
-        Dim m_dkk() As Double
-        Dim m_djj() As Double
-        Dim m_dCj() As Double
-        Dim m_dcf() As Double
-        Dim m_dwlim() As Double
-        Dim k1() As Double
-        Dim k2() As Double
-        Dim k3() As Double
 
-        Dim m_dSgse() As Double
-        Dim m_dwdsg() As Double
-        Dim m_dVcdsg() As Double
-        Dim m_dSgwds() As Double
-        Dim m_dVedsg() As Double
-        Dim m_dGfesg() As Double
 
-        Dim HRG As jbp_Hr_Data
 
-        Dim m_dSgc() As Double
-        Dim m_dSgs() As Double
-        Dim m_dSgca() As Double
-        Dim m_dSgsa() As Double
-        Dim m_dTul() As Double
-        Dim m_dAws() As Double
-        Dim m_dSdck() As Double
-        Dim m_dSdsk() As Double
-        Dim m_dSGsh() As Double
 
         ''' <summary>
         ''' Sizes every result array. ReDim without Preserve discards old contents and starts from
