@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Namespace GALDEREN_SI
-Partial Module AEC_PZK_mk
+Partial Module GARDENIA_PZK_mk
     '<<<ファイル処理>>>------------------------------------------------------------------------
 
     '/*  ボックスカルバート            */

@@ -1,5 +1,5 @@
 Namespace GALDEREN_SI
-Module AEC_CheckList
+Module GARDENIA_CheckList
     ''' <summary>
     ''' The number of load entries to list, indexed by direction (0 法線直角方向, 1 法線平行方向) and component
     ''' (0 horizontal, 1 vertical). make_jk_list_Data loops from 0 to this count minus 1, so a zero

@@ -1,5 +1,5 @@
 Namespace GALDEREN_SI
-Partial Module AEC_PZK_mk
+Partial Module GARDENIA_PZK_mk
 
     Private Sub mk_GALDEREN_xy_HT(khn As KihonData) 'Ｔ梁
 

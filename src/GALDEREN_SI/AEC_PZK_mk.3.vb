@@ -1,5 +1,5 @@
 Namespace GALDEREN_SI
-Partial Module AEC_PZK_mk
+Partial Module GARDENIA_PZK_mk
     Private Sub mkp_zmn_sunpo_HT(ByVal fp As Integer, khn As KihonData)
         Dim i, j, wk_x1, wk_y1, wk_x2, wk_y2, wk_X, wk_Y, wk_y3, wk_y4, k As Integer
         Dim wk_Xa(8), wk_Ya(8) As Integer

@@ -1,5 +1,5 @@
 Namespace GALDEREN_SI
-Partial Module AEC_PZK_mk
+Partial Module GARDENIA_PZK_mk
 	''' <summary>
 	''' ReDim x(n) makes indexes 0 to n, so n+1 points fit; np counts the points in use and Init
 	''' resets it to 0.

@@ -1,5 +1,5 @@
 Namespace GALDEREN_SI
-Partial Module AEC_PZK_mk
+Partial Module GARDENIA_PZK_mk
     Dim y_mmx As Double '節点間距離の最大値
     Dim y_scl As Double  'Y方向比例尺
     Dim z_gx As Single  'プロッタ出力用原点座標と位置

@@ -1,7 +1,7 @@
 Imports AS_MSGBOX
-Imports GALDEREN_SI.AEC_CheckList
+Imports GALDEREN_SI.GARDENIA_CheckList
 Imports GALDEREN_SI.AEC_PFM_list
-Imports GALDEREN_SI.AEC_PZK_mk
+Imports GALDEREN_SI.GARDENIA_PZK_mk
 Imports GALDEREN_SI.Cal_Frame
 Imports GALDEREN_SI.Cal_parameter
 Imports GALDEREN_SI.HRG_SS

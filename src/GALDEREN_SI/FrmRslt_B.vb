@@ -126,7 +126,7 @@ Public Class FrmRslt_B
             For PG = 0 To 3
                 ' A page is enabled only if sw_N + sw_M is nonzero, and the first such page is
                 ' shown. If none has data, page 4 is shown even though its button stays disabled.
-                If (GARDENIA_Print.Pkd(PG).sw_N + GARDENIA_Print.Pkd(PG).sw_M) = 0 Then
+                If (AEC_Print.Pkd(PG).sw_N + AEC_Print.Pkd(PG).sw_M) = 0 Then
                     ToolBt(PG + 4).Enabled = False
                 Else
                     ToolBt(PG + 4).Enabled = True
@@ -163,7 +163,7 @@ Public Class FrmRslt_B
             'ボタンのセット
             sIx = -1
             For PG = 0 To 3
-                If (GARDENIA_Print.Pkd(PG).sw_N + GARDENIA_Print.Pkd(PG).sw_M) = 0 Then
+                If (AEC_Print.Pkd(PG).sw_N + AEC_Print.Pkd(PG).sw_M) = 0 Then
                     ToolBt(PG).Enabled = False
                 Else
                     ToolBt(PG).Enabled = True

@@ -2,14 +2,11 @@ Option Strict Off
 Option Explicit On
 
 Namespace GALDEREN_SI
-Module GARDENIA_PZK_mk
+Partial Module GARDENIA_PZK_mk
 
-    Private z_gx As Single, z_gy As Single
     ''' <summary>
     ''' The largest shear value to plot. The caller sets it, and it fixes the vertical scale.
     ''' </summary>
-    Public dpy_max As Double
-    Private d_mz() As Integer
 
     ''' <summary>
     ''' Writes one shear-force diagram to the file open as fp. Members must index nodes in cj by

@@ -1,7 +1,5 @@
 Namespace GALDEREN_SI
 Partial Module GARDENIA_PZK_mk
-    Private dx_max As Double, dx_min As Double, dy_max As Double, dy_min As Double
-    Private dz_scl As Double
 
     Public Sub mkp_zmn_k(fd As Integer, ByVal GALDEREN As Include.GALDEREN_data)
         Dim n As Integer, ft As Integer, fn As String, s As String

@@ -3,9 +3,6 @@ Option Explicit On
 Imports System.Math
 Namespace GALDEREN_SI
 Partial Module GARDENIA_PZK_mk
-    Dim y_scl As Double
-    Dim d_min() As Double
-    Dim d_scl() As Double
 
     Private Sub mkp_zmn_line_jdmn_C(ByVal fp As Integer, ByVal ms As Integer)
         Dim xx(4), yy(4), x2, y2 As Double

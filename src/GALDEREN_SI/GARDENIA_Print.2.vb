@@ -11,9 +11,8 @@ Imports GALDEREN_SI.Cal_frm
 
 
 Namespace GALDEREN_SI
-Partial Module GARDENIA_Print
+Partial Module AEC_Print
 
-    Public MD() As Cal_Frame.Member_Data
 
 #Region " 断面力（永久荷重時）出力関数群 "
 
@@ -490,7 +489,6 @@ mkp_mem_list_end:
     ' 【引　数】  GALDEREN : 計算データ
     ' 【戻り値】  なし
     '-------------------------------------------------------------------
-    Public Pkd() As JBP_Array
     ''' <summary>
     ''' Writes one design member-force file per load direction 0 to 3, named GALDEREN_00EBP.PDT to
     ''' GALDEREN_03EBP.PDT. Directions whose sw_N and sw_M sum to zero are skipped.
@@ -570,7 +568,6 @@ mkp_mem_list_end:
         Next
     End Sub
 
-    Private KMj() As String
 
     ''' <summary>
     ''' Only nonzero Knt entries get a label, numbered from 1; zero entries get an empty string. For

@@ -4,7 +4,7 @@ Imports BMP_FILEp
 Imports System.IO.Compression
 
 Namespace GALDEREN_SI
-Partial Module GARDENIA_Print
+Partial Module AEC_Print
     ' *****************************************************************************
     '　概略検討　bp作用外力諸量
     '

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Namespace GALDEREN_SI
-Partial Module GARDENIA_Print
+Partial Module AEC_Print
 
     ''' <summary>
     ''' 断面設計（梁の設計用応力） HRP60.PFM

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 Imports System
 Namespace GALDEREN_SI
-Partial Module GARDENIA_Print
+Partial Module AEC_Print
 
 #Region "HRコマンド用関数(KMWS)"
     '-----------------------------------------------------------------------

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Namespace GALDEREN_SI
-Partial Module GARDENIA_Print
+Partial Module AEC_Print
 
 #Region "配置・ジョイント"
 #End Region

@@ -1,6 +1,6 @@
 Imports Microsoft.VisualBasic
 Namespace GALDEREN_SI
-Partial Module GARDENIA_Print
+Partial Module AEC_Print
     ''' <summary>
     ''' Writes the section-check pages for every entry of jbp. sw 0 and 1 take the diameter switch
     ''' from jbk(0), 2 and 3 from jbk(1). Any other sw leaves sTKei at 0.

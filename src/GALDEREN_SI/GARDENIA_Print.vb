@@ -2,12 +2,10 @@ Option Strict Off
 Option Explicit On
 Imports AS_MSGBOX.MSG_Utility
 Namespace GALDEREN_SI
-Partial Module GARDENIA_Print
+Partial Module AEC_Print
     ''' <summary>
     ''' These arrays must be assigned before mkp_Sgn_list runs, because it reads their Length.
     ''' </summary>
-    Dim cj() As Cal_Frame.Joint_Data '節点情報クラスの配列宣言
-    Dim Mm() As Cal_Frame.Member_Data '部材情報クラスの配列宣言
 
     Private Sub mkp_Sgn_list(ByVal wfp As Integer,
                              ByRef q As Integer, ByVal vk As String,
