@@ -13,6 +13,8 @@ Module basHaspCheck
     Private Const RetValue2 As Integer = 47607
     Private Const RetValue3 As Integer = 51736
     Private Const RetValue4 As Integer = 4100
+    Public Srial_No As String       'シリアル番号
+    Public key_tbl(35) As String    '暗号化テーブル
     Declare Function HaspLogIn Lib "AECHSP32.DLL" _
                                (ByVal SeedCode As Integer, _
                                 ByVal ProgramNum As Integer, _
@@ -136,6 +138,18 @@ Module basHaspCheck
         Ret = HaspLogOut(SeedCode, ProgramNum, pass1, pass2, _
                         RetValue1, RetValue2, RetValue3, RetValue4, SP_MODE)
         Return Ret
+    End Function
+
+    '----------------------------------------------------------------------------------
+    '機能：シリアル番号チェック関数
+    '引数：s ： AECPRO.KEY から変換したシリアル番号
+    '戻値：True  ： 発行済みのシリアル番号
+    '     False ： それ以外
+    '備考：発行済みシリアル番号の一覧はこのソースに無いため、どの番号も認めない。
+    '     False の間は HASPキーに問い合わせず、funLogin は -1 を返す。
+    '----------------------------------------------------------------------------------
+    Function funChkSrial(ByVal s As String) As Boolean
+        funChkSrial = False
     End Function
 End Module
 End Namespace

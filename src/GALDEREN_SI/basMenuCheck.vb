@@ -4,6 +4,15 @@ Imports GALDEREN_SI
 
 Namespace GALDEREN_SI
 Module basMenuCheck
+    Public SP_MODE As Integer           'プロテクト認証結果（-1：評価版モード）
+    Public NetMode As Integer           'プロテクト器の種類（0：Sentinel 1：HASP 2：Webライセンス 99：認証回避）
+    Public oSuperPro As Superpro        'Sentinelプロテクト器
+    Public g_UserName As String         '会社名
+    Public g_UserPcno As String         'PC番号
+    Public g_UserID As String           'ユーザーID
+    Public g_UserPass As String         'パスワード
+    Public g_PDC As Integer             'ユーザー登録で選んだプロテクト器の種類
+    Public g_ModeFlag As Integer        'Webライセンスの利用形態
     '----------------------------------------------------------------------------------
     '機能：HASPキー認証結果によって、メニューを使用不可にする
     '引数：なし
@@ -128,6 +137,50 @@ Module basMenuCheck
         '   メニューチェックの制御関数を実行する
         Sp_Pro_Menu_Check()
 
+    End Sub
+
+    '----------------------------------------------------------------------------------
+    '機能：使用するプロテクト器の種類を取得する
+    '引数：なし
+    '戻値：なし
+    '備考：種類はユーザー登録（frmAbout）でレジストリの PDC に保存され、frmMain_Load が
+    '     g_PDC に読み込んでいる。未登録なら 0（Sentinel）となり、キーが無ければ評価版になる。
+    '----------------------------------------------------------------------------------
+    Public Sub GetNetMode()
+        NetMode = g_PDC
+    End Sub
+
+    '----------------------------------------------------------------------------------
+    '機能：Sentinelプロテクト器の認証関数
+    '引数：なし
+    '戻値：なし（SP_MODE ： 1 認証成功 / -1 認証失敗）
+    '備考：本プログラム用のキーが見つからなければ評価版モードとする
+    '----------------------------------------------------------------------------------
+    Public Sub Sp_Pro_Env()
+        If oSuperPro.FindUnit(ProgramNum) = Superpro.SP_SUCCESS Then
+            SP_MODE = 1
+        Else
+            SP_MODE = -1
+        End If
+    End Sub
+
+    '----------------------------------------------------------------------------------
+    '機能：使用期限警告
+    '引数：wOwner ： 警告の親フォーム
+    '戻値：なし
+    '備考：LMDate（使用期限日）と TDDate（当日日付）は Webライセンスの ymd が設定する。
+    '     どちらかが日付でなければ何もしない。期限まで30日以内なら警告する。
+    '----------------------------------------------------------------------------------
+    Public Sub Expiry_Msg(ByVal wOwner As Form)
+        Dim nDay As Long
+
+        If IsDate(LMDate) = False Or IsDate(TDDate) = False Then Exit Sub
+
+        nDay = DateDiff(DateInterval.Day, CDate(TDDate), CDate(LMDate))
+        If nDay <= 30 Then
+            MessageBox.Show(wOwner, "使用期限は " & Format(CDate(LMDate), "yyyy/MM/dd") & " です。" & vbCrLf & _
+                            "残り " & CStr(nDay) & " 日です。", "使用期限", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End If
     End Sub
 End Module
 End Namespace

@@ -6,6 +6,9 @@ Namespace GALDEREN_SI
 Module basNetKey
 
     Public g_Avoid As Boolean       'ネットキー初期化時の認証回避フラグ
+    Public g_WebLicense As GARDENIALicense2.Class1  'Webライセンス認証
+    Public LMDate As String         '使用期限日
+    Public TDDate As String         '当日日付（認証サーバー）
 
     ''' <summary>
     ''' This marks the pass file ON and keeps the other fields. The result is always -1.
