@@ -83,7 +83,7 @@ Partial Public Class FrmM_GnkJkn
         Lbl_gm5g(0) = Lbl_gm0500 : Lbl_gm5g(1) = Lbl_gm0501 : Lbl_gm5g(2) = Lbl_gm0502
         Lbl_gm5g(3) = Lbl_gm0503 : Lbl_gm5g(4) = Lbl_gm0504 : Lbl_gm5g(5) = Lbl_gm0505
         Lbl_gm5g(6) = Lbl_gm0506 : Lbl_gm5g(7) = Lbl_gm0507 : Lbl_gm5g(8) = Lbl_gm0508
-        Lbl_gm5g(9) = Lbl_gm0510 : Lbl_gm5g(10) = Lbl_gm0510 : Lbl_gm5g(11) = Lbl_gm0511
+        Lbl_gm5g(9) = Lbl_gm0509 : Lbl_gm5g(10) = Lbl_gm0510 : Lbl_gm5g(11) = Lbl_gm0511
         Lbl_gm5g(12) = Lbl_gm0512 : Lbl_gm5g(13) = Lbl_gm0513 : Lbl_gm5g(14) = Lbl_gm0514
         Lbl_gm5g(15) = Lbl_gm0515 : Lbl_gm5g(16) = Lbl_gm0516 : Lbl_gm5g(17) = Lbl_gm0517
         Lbl_gm5g(18) = Lbl_gm0518 : Lbl_gm5g(19) = Lbl_gm0519 : Lbl_gm5g(20) = Lbl_gm0520
