@@ -395,15 +395,18 @@ Namespace GALDEREN_SI
         ''' <summary>
         ''' Rule: in each row, a cell of column c is locked (read-only, grey; an image cell is
         ''' unticked and shows Img_Enb_False) while the cell of column cSrc holds s. Rules are kept
-        ''' until the columns are made again; a repeated rule is ignored. Rules run when a source
-        ''' cell changes, when a tick is clicked, on new rows and in Set_GridofCellEditData.
+        ''' until the columns are made again; a repeated rule is ignored. Rules run when added, when
+        ''' a source cell changes, when a tick is clicked, on new rows and in Set_GridofCellEditData.
         ''' </summary>
         Public Sub Set_CellTVal(ByVal c As Integer, ByVal cSrc As Integer, ByVal s As String)
             Dim t As TValRule
             t.Col = c
             t.SrcCol = cSrc
             t.Val = s
-            If Not TRules.Contains(t) Then TRules.Add(t)
+            If Not TRules.Contains(t) Then
+                TRules.Add(t)
+                Call Set_GridofCellEditData()
+            End If
         End Sub
 
         ''' <summary>Applies the rules and the images to every row, after data has been put in.</summary>

@@ -155,7 +155,7 @@ Partial Module AEC_PFM_list
                 w_s(1) = ""
                 w_s(2) = "1011"
                 For j = 0 To UBound(nc)
-                    If grp(nc(j)) <> "" And j > 0 AndAlso grp(nc(j)) = grp(nc(j - 1)) Then
+                    If j > 0 AndAlso grp(nc(j)) <> "" AndAlso grp(nc(j)) = grp(nc(j - 1)) Then
                         w_s(0) = w_s(0) & ",@"
                         w_s(1) = w_s(1) & ",@"
                         w_s(2) = w_s(2) & ",@"
