@@ -545,12 +545,21 @@ Namespace GALDEREN_SI
             MyBase.OnCellValueChanged(e)
         End Sub
 
-        ''' <summary>A drop-down choice is committed at once so the rules follow it.</summary>
-        Protected Overrides Sub OnCurrentCellDirtyStateChanged(ByVal e As EventArgs)
-            MyBase.OnCurrentCellDirtyStateChanged(e)
-            If IsCurrentCellDirty And TypeOf CurrentCell Is DataGridViewComboBoxCell Then
-                CommitEdit(DataGridViewDataErrorContexts.Commit)
+        ''' <summary>
+        ''' A choice picked in a drop-down cell is committed at once, so the rules follow it (Mono's
+        ''' drop-down editor does not mark the cell dirty by itself).
+        ''' </summary>
+        Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
+            Dim cb As ComboBox = TryCast(e.Control, ComboBox)
+            If cb IsNot Nothing Then
+                RemoveHandler cb.SelectionChangeCommitted, AddressOf Cmb_Committed
+                AddHandler cb.SelectionChangeCommitted, AddressOf Cmb_Committed
             End If
+            MyBase.OnEditingControlShowing(e)
+        End Sub
+        Private Sub Cmb_Committed(ByVal sender As Object, ByVal e As EventArgs)
+            NotifyCurrentCellDirty(True)
+            CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
         Protected Overrides Sub OnRowsAdded(ByVal e As DataGridViewRowsAddedEventArgs)
