@@ -13,10 +13,10 @@ Module Include
     ''' </summary>
     Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" _
 (ByVal hWnd As Integer, _
-ByVal lpOperation As String, _
-ByVal lpFile As String, _
-ByVal lpParameters As String, _
-ByVal lpDirectory As String, _
+<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpOperation As String, _
+<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpFile As String, _
+<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpParameters As String, _
+<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpDirectory As String, _
 ByVal nShowCmd As Integer) As Integer
 
     Public GALDERENData As GALDEREN_data
