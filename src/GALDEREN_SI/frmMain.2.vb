@@ -438,6 +438,7 @@ Partial Class frmMain
 
         frmMainName = "鋼管式・矢板式上部工2 Ver" + SYSTEM_VER + " - "
         galderen_newName = frmMainName + "無題"
+        g_VerCheckFlag = CBool(GetSetting("GALDEREN_SI2X", "Settings", "VerCheckFlag", "False"))
         MenuItem_NewVer.Checked = g_VerCheckFlag
 
         '最後に使われたファイル
