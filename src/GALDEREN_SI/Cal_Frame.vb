@@ -153,6 +153,7 @@ Partial Module Cal_Frame
                 ReDim skp(0)
                 ReDim skp_x(0)
                 ktp(0) = 0
+                cj(0).Jnt = 0 : cj(0).pJnt = 0
             Case 1
                 ReDim ktp(khn.KuiNum(0) - 1)
                 ReDim ktp_x(khn.KuiNum(0) - 1)

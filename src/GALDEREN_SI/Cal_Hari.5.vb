@@ -249,9 +249,9 @@ Partial Module Cal_Hari
         ' Sw_Sekkei selects the output file. Read_Examine uses the same switch to choose the
         ' matching reader.
         If GALDEREN.khn.Sw_Sekkei = 0 Then
-            FileOpen(fp, Include.GALDEREN_CPATH + "rky_Data.txt", OpenMode.Output)
+            FileOpen(fp, Include.GALDEREN_CPATH + "Rky_Data.txt", OpenMode.Output)
         Else
-            FileOpen(fp, Include.GALDEREN_CPATH + "rgk_Data.txt", OpenMode.Output)
+            FileOpen(fp, Include.GALDEREN_CPATH + "Rgk_Data.txt", OpenMode.Output)
         End If
 
         ' The version line comes first. The readers treat any first line other than "KNTP" as this

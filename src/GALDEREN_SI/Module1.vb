@@ -113,7 +113,7 @@ Module StrTool
     ''' Pads on the left to width i. Text as long as i or longer is returned unchanged and never
     ''' cut.
     ''' </summary>
-    Public Function ValToStr(ByVal X As Object, ByVal fx As String, Optional ByVal i As Integer = 0)
+    Public Function ValToStr(ByVal X As Object, ByVal fx As String, Optional ByVal i As Integer = 11)
         Dim str_temp
         str_temp = Format(X, fx)
         If i - Len(str_temp) > 0 Then

@@ -11,20 +11,6 @@ Partial Public Class frmMain
     ''' data check, the key check and the save prompt have passed.
     ''' </summary>
     Private Sub MenuItem_RunCal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem_RunCal.Click, ToolStripButton4.Click
-        Dim I As Integer
-        Dim II As Integer
-        Dim jj As Integer
-        Dim SW As Integer
-        Dim NP As Integer
-        Dim NpKT As Integer
-        Dim Np2 As Integer
-        Dim np10(9) As Integer
-        Dim Swkj(3) As Integer
-        Dim fp As String
-
-        For I = 0 To 3
-            Swkj(I) = 0
-        Next
 
         'タブ①～⑩の合否判定･･･開発時の機能
         Call ChkGALDERENData()
@@ -47,6 +33,29 @@ Partial Public Class frmMain
         If SP_MODE < 0 Then
             Exit Sub
         End If
+        Call RunCal_Main()
+    End Sub
+
+    ''' <summary>
+    ''' The part of MenuItem_RunCal_Click after the key check: save prompt, calculation, result
+    ''' files and Disp_Rslt.
+    ''' </summary>
+    Friend Sub RunCal_Main()
+        Dim I As Integer
+        Dim II As Integer
+        Dim jj As Integer
+        Dim SW As Integer
+        Dim NP As Integer
+        Dim NpKT As Integer
+        Dim Np2 As Integer
+        Dim np10(9) As Integer
+        Dim Swkj(3) As Integer
+        Dim fp As String
+
+        For I = 0 To 3
+            Swkj(I) = 0
+        Next
+
         '途中終了･･･保存確認ダイアログ表示後、キャンセルが選択された場合 -> "2"が返る
         If CInt(SaveCheck()) = 2 Then
             Exit Sub
