@@ -80,6 +80,15 @@ Public Module CalcData
 End Module
 
 Public Class CalcTests
+    Implements IDisposable
+
+    ''' <summary>Each test ends with File > New, so the next one starts from the template.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        OnModal = Nothing
+        Dim f As frmMain = MainForm()
+        OnUI(Sub() f.MenuItem_New.PerformClick())
+    End Sub
+
     Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
@@ -123,16 +132,12 @@ Public Class CalcTests
                       bending = Cells(Page(m, "Tool_Bt8", "GridofKyoy1000"), 1)
                       Return False
                   End Function
-        Try
-            Assert.Equal(0, OnUI(Function()
-                                     ' Evaluation mode: the Calculate menu is disabled.
-                                     Assert.False(f.F_ToolStripMenuItem02.Enabled)
-                                     CalcData.Fill(f, 0)
-                                     Return CalcData.Calculate(f)
-                                 End Function))
-        Finally
-            OnModal = Nothing
-        End Try
+        Assert.Equal(0, OnUI(Function()
+                                 ' Evaluation mode: the Calculate menu is disabled.
+                                 Assert.False(f.F_ToolStripMenuItem02.Enabled)
+                                 CalcData.Fill(f, 0)
+                                 Return CalcData.Calculate(f)
+                             End Function))
         Assert.Contains("計算終了", Messages)
         ' Across the width: span 5 m between pins 0.5 m from each end, 60 kN/m:
         ' M(3.0) = 60·5²/8 - 60·0.5²/2 = 180.
@@ -157,14 +162,10 @@ Public Class CalcTests
                       bending = Cells(Page(m, "Tool_Bt2", "GridofGenk1000"), 2)
                       Return False
                   End Function
-        Try
-            Assert.Equal(0, OnUI(Function()
-                                     CalcData.Fill(f, 1)
-                                     Return CalcData.Calculate(f)
-                                 End Function))
-        Finally
-            OnModal = Nothing
-        End Try
+        Assert.Equal(0, OnUI(Function()
+                                 CalcData.Fill(f, 1)
+                                 Return CalcData.Calculate(f)
+                             End Function))
         Assert.Equal({"Tool_Bt1", "Tool_Bt2", "Tool_Bt3", "Tool_Bt4"}, pages)
         ' Across the width, first support: Md = 60·0.5²/2 = 7.5. Lower face D16 at 125 (As
         ' 1588.5): fcd = 24/1.3 = 18.5, fyd = 345, d = 2000 - 100,
@@ -183,17 +184,13 @@ Public Class CalcTests
                       If m.Name = "frmError" Then shown.Add(m.Text & ":" & Find(Of Label)(m, "Lbl_gm").Text)
                       Return False
                   End Function
-        Try
-            OnUI(Sub()
-                     CalcData.Fill(f, 0)
-                     GALDERENData.khn.B_Widths = 0
-                     Assert.Equal(1, Data_Check(GALDERENData))
-                     GALDERENData.khn.B_Widths = 6
-                     Assert.Equal(0, Data_Check(GALDERENData))
-                 End Sub)
-        Finally
-            OnModal = Nothing
-        End Try
+        OnUI(Sub()
+                 CalcData.Fill(f, 0)
+                 GALDERENData.khn.B_Widths = 0
+                 Assert.Equal(1, Data_Check(GALDERENData))
+                 GALDERENData.khn.B_Widths = 6
+                 Assert.Equal(0, Data_Check(GALDERENData))
+             End Sub)
         Assert.Equal({"【基本条件】－条件その１:上部工形状－幅が入力されていません"}, shown)
     End Sub
 
@@ -269,16 +266,12 @@ Public Class CalcTests
                       Find(Of Button)(m, "Btn_OK").PerformClick()
                       Return True
                   End Function
-        Try
-            OnUI(Sub()
-                     CalcData.Fill(f, 0)
-                     CalcData.Calculate(f)
-                     ' Results again (Calculate > Results, behind the disabled menu).
-                     f.MenuItem_RunDsp.PerformClick()
-                 End Sub)
-        Finally
-            OnModal = Nothing
-        End Try
+        OnUI(Sub()
+                 CalcData.Fill(f, 0)
+                 CalcData.Calculate(f)
+                 ' Results again (Calculate > Results, behind the disabled menu).
+                 f.MenuItem_RunDsp.PerformClick()
+             End Sub)
         Assert.StartsWith("13,13;－,－;125,125;6,6;－,－;125,125;－,－|187.500;1013.4;", before)
         ' D16 at 125: As 1588.5, σs = 187.5·10⁶/(0.000836·0.963613·1000·1900²) = 64.474; the
         ' second support keeps D13.
