@@ -303,8 +303,6 @@ Partial Public Class frmMain
 
     Private Sub MenuItem_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem_Print.Click, ToolStripButton5.Click
 
-        Dim p As System.Diagnostics.Process
-
         'カレントドライブ･パス変更
         ChDrive(GALDEREN_PATH)
         ChDir(GALDEREN_PATH)
@@ -314,26 +312,37 @@ Partial Public Class frmMain
         If SP_MODE < 0 Then
             Exit Sub
         End If
+        Call Print_Main()
+    End Sub
 
+    ''' <summary>
+    ''' The part of MenuItem_Print_Click after the key check, in the program folder: old report
+    ''' files deleted, the report written (AEC_Print_Data) and the viewer run until it closes.
+    ''' </summary>
+    Friend Sub Print_Main()
+        Dim p As System.Diagnostics.Process
+
+        ' The report files are written with upper-case extensions, and the patterns match case on
+        ' Linux.
         '旧出力ファイルの削除
-        If Dir("*.pfm") <> "" Then
-            Kill("*.pfm")
+        If Dir("*.PFM") <> "" Then
+            Kill("*.PFM")
         End If
 
-        If Dir("*.pdt") <> "" Then
-            Kill("*.pdt")
+        If Dir("*.PDT") <> "" Then
+            Kill("*.PDT")
         End If
 
-        If Dir("*.pfa") <> "" Then
-            Kill("*.pfa")
+        If Dir("*.PFA") <> "" Then
+            Kill("*.PFA")
         End If
 
-        If Dir("*.pza") <> "" Then
-            Kill("*.pza")
+        If Dir("*.PZA") <> "" Then
+            Kill("*.PZA")
         End If
 
-        If Dir("Z*.pzk") <> "" Then
-            Kill("Z*.pzk")
+        If Dir("Z*.PZK") <> "" Then
+            Kill("Z*.PZK")
         End If
 
         If GALDEREN_Chk.sw_CAL Then
