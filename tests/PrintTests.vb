@@ -25,7 +25,7 @@ Public Class PrintTests
     Private Shared Function CalculateAndPrint(sekkei As Integer, stale As String) As String()
         Dim f As frmMain = MainForm()
         Dim log As String = Path.Combine(GALDEREN_PATH, "VIEWAEC2007.log")
-        Messages.Clear()
+        Dim seen As Integer = Messages.Count
         OnUI(Sub()
                  ' Evaluation mode: the Print menu is disabled.
                  Assert.False(f.MenuItem_Print.Enabled)
@@ -37,7 +37,7 @@ Public Class PrintTests
                  f.Print_Main()
              End Sub)
         Assert.False(File.Exists(Path.Combine(GALDEREN_PATH, stale)))
-        Assert.DoesNotContain(Messages, Function(m) m.Contains("見つかりません"))
+        Assert.DoesNotContain(Messages.Skip(seen), Function(m) m.Contains("見つかりません"))
         Return File.ReadAllLines(log)
     End Function
 
@@ -91,7 +91,6 @@ Public Class PrintTests
     Public Sub WithoutCalculation_SaysSoAndWritesNothing()
         Dim f As frmMain = MainForm()
         Dim log As String = Path.Combine(GALDEREN_PATH, "VIEWAEC2007.log")
-        Messages.Clear()
         OnUI(Sub()
                  f.MenuItem_New.PerformClick()
                  File.Delete(log)
@@ -99,7 +98,7 @@ Public Class PrintTests
                  ChDir(GALDEREN_PATH)
                  f.Print_Main()
              End Sub)
-        Assert.Contains("計算が行われていません", Messages)
+        Assert.Equal("計算が行われていません", Messages.Last())
         Assert.False(File.Exists(Path.Combine(GALDEREN_PATH, "PFM_LIST.PFA")))
         Assert.False(File.Exists(log))
     End Sub
