@@ -195,7 +195,7 @@ Public Class CalcTests
     End Sub
 
     <Fact>
-    Public Sub FrameSolver_SimpleBeamAndCantilever()
+    Public Sub FrameSolver_SimpleBeamCantileverAndSprings()
         Dim f As frmMain = MainForm()
         OnUI(Sub()
                  ' Pins at both ends of the 6 m width.
@@ -210,6 +210,22 @@ Public Class CalcTests
         ' The front face above the pile top, a cantilever of L = 3 - 1.2 = 1.8 fixed at the pile
         ' top, w = 20: shear wL = 36 and moment -wL²/2 = -32.4 at the fixed end.
         Assert.Equal(New Double() {0, 36, -32.4}, Forces("0000").First())
+        ' On springs (Kv = 10⁵ kN/m) instead of pins, at 0.5 and 5.5 across and 2.5 to 17.5 along:
+        ' the springs carry the whole load (reactions 360 and 1200 kN), and across, with two
+        ' springs, the moments are the pinned ones, 60·5²/8 - 60·0.5²/2 = 180 at midspan.
+        OnUI(Sub()
+                 CalcData.Fill(f, 0)
+                 For i As Integer = 1 To 3
+                     GALDERENData.khn.JKN(i).sw_KuiJKN = 2 : GALDERENData.khn.JKN(i).Ip = 2 : GALDERENData.khn.JKN(i).Kv = 100000
+                 Next
+                 f.Set_FileOpen_Form()
+                 CalcData.Calculate(f)
+             End Sub)
+        Dim loads() As String = File.ReadAllLines(GALDEREN_CPATH & "CSV_Data.txt")
+        Assert.Contains("自重,360.000,360.000", loads)
+        Assert.Contains("自重,1200.000,1200.000", loads)
+        Assert.Contains(Forces("1000"), Function(r) r(0) = 3 And r(2) = 180)
+        Assert.Contains(Forces("1000"), Function(r) r(0) = 0.5 And r(2) = -7.5)
     End Sub
 
     <Fact>

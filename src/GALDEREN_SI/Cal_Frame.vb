@@ -210,8 +210,8 @@ Partial Module Cal_Frame
                                     cj(Mm(j).ep).Jnt = 0
                                     cj(Mm(j).ep).pJnt = 0
                                 Else
-                                    cj(Mm(j).sp).pJnt = 3            '任意バネ支持
-                                    cj(Mm(j).sp).kh(0) = khn.JKN(sw).Kv
+                                    cj(Mm(j).ep).pJnt = 3            '任意バネ支持
+                                    cj(Mm(j).ep).kh(0) = khn.JKN(sw).Kv
                                 End If
                             Else
                                 If khn.JKN(sw).sw_JKN(i) = 0 Then   '単純支持
@@ -247,8 +247,8 @@ Partial Module Cal_Frame
                                     cj(sp).Jnt = 0
                                     cj(sp).pJnt = 0
                                 Else
-                                    cj(Mm(j).sp).pJnt = 3            '任意バネ支持
-                                    cj(Mm(j).sp).kh(0) = khn.JKN(sw).Kv
+                                    cj(sp).pJnt = 3            '任意バネ支持
+                                    cj(sp).kh(0) = khn.JKN(sw).Kv
                                 End If
                             Else
                                 If khn.JKN(sw).sw_JKN(i) = 0 Then   '単純支持
@@ -341,8 +341,8 @@ Partial Module Cal_Frame
                                     cj(Mm(j).ep).Jnt = 0
                                     cj(Mm(j).ep).pJnt = 0
                                 Else
-                                    cj(Mm(j).sp).pJnt = 3            '任意バネ支持
-                                    cj(Mm(j).sp).kh(0) = khn.JKN(sw).Kv
+                                    cj(Mm(j).ep).pJnt = 3            '任意バネ支持
+                                    cj(Mm(j).ep).kh(0) = khn.JKN(sw).Kv
                                 End If
                             Else
                                 If khn.JKN(sw).sw_JKN(i) = 0 Then   '単純支持
@@ -376,8 +376,8 @@ Partial Module Cal_Frame
                                     cj(sp).Jnt = 0
                                     cj(sp).pJnt = 0
                                 Else
-                                    cj(Mm(j).sp).pJnt = 3            '任意バネ支持
-                                    cj(Mm(j).sp).kh(0) = khn.JKN(sw).Kv
+                                    cj(sp).pJnt = 3            '任意バネ支持
+                                    cj(sp).kh(0) = khn.JKN(sw).Kv
                                 End If
                             Else
                                 If khn.JKN(sw).sw_JKN(i) = 0 Then   '単純支持
