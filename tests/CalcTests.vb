@@ -151,6 +151,24 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Public Sub Calculate_StopsAtTheKeyCheckInEvaluationMode()
+        Dim f As frmMain = MainForm()
+        Dim n As Integer = Messages.Count
+        OnUI(Sub()
+                 CalcData.Fill(f, 0)
+                 File.Delete(GALDEREN_CPATH & "Cal_Data.txt")
+                 f.MenuItem_RunCal.PerformClick()
+             End Sub)
+        Assert.Contains(Messages.Skip(n), Function(m) m.Contains("評価版モード"))
+        Assert.DoesNotContain("計算終了", Messages.Skip(n))
+        Assert.DoesNotContain("FrmRslt_B", Messages.Skip(n))
+        Assert.False(File.Exists(GALDEREN_CPATH & "Cal_Data.txt"))
+        ' Results before any calculation: none to show.
+        OnUI(Sub() f.MenuItem_RunDsp.PerformClick())
+        Assert.Equal("計算が行われていません", Messages.Last())
+    End Sub
+
+    <Fact>
     Public Sub LimitState_CalculatesAndShowsResults()
         Dim f As frmMain = MainForm()
         Dim pages As New List(Of String), bending As String = ""
