@@ -153,6 +153,7 @@ Partial Module Cal_Frame
                 ReDim skp(0)
                 ReDim skp_x(0)
                 ktp(0) = 0
+                cj(0).Jnt = 0 : cj(0).pJnt = 0
             Case 1
                 ReDim ktp(khn.KuiNum(0) - 1)
                 ReDim ktp_x(khn.KuiNum(0) - 1)
@@ -209,8 +210,8 @@ Partial Module Cal_Frame
                                     cj(Mm(j).ep).Jnt = 0
                                     cj(Mm(j).ep).pJnt = 0
                                 Else
-                                    cj(Mm(j).sp).pJnt = 3            '任意バネ支持
-                                    cj(Mm(j).sp).kh(0) = khn.JKN(sw).Kv
+                                    cj(Mm(j).ep).pJnt = 3            '任意バネ支持
+                                    cj(Mm(j).ep).kh(0) = khn.JKN(sw).Kv
                                 End If
                             Else
                                 If khn.JKN(sw).sw_JKN(i) = 0 Then   '単純支持
@@ -246,8 +247,8 @@ Partial Module Cal_Frame
                                     cj(sp).Jnt = 0
                                     cj(sp).pJnt = 0
                                 Else
-                                    cj(Mm(j).sp).pJnt = 3            '任意バネ支持
-                                    cj(Mm(j).sp).kh(0) = khn.JKN(sw).Kv
+                                    cj(sp).pJnt = 3            '任意バネ支持
+                                    cj(sp).kh(0) = khn.JKN(sw).Kv
                                 End If
                             Else
                                 If khn.JKN(sw).sw_JKN(i) = 0 Then   '単純支持
@@ -340,8 +341,8 @@ Partial Module Cal_Frame
                                     cj(Mm(j).ep).Jnt = 0
                                     cj(Mm(j).ep).pJnt = 0
                                 Else
-                                    cj(Mm(j).sp).pJnt = 3            '任意バネ支持
-                                    cj(Mm(j).sp).kh(0) = khn.JKN(sw).Kv
+                                    cj(Mm(j).ep).pJnt = 3            '任意バネ支持
+                                    cj(Mm(j).ep).kh(0) = khn.JKN(sw).Kv
                                 End If
                             Else
                                 If khn.JKN(sw).sw_JKN(i) = 0 Then   '単純支持
@@ -375,8 +376,8 @@ Partial Module Cal_Frame
                                     cj(sp).Jnt = 0
                                     cj(sp).pJnt = 0
                                 Else
-                                    cj(Mm(j).sp).pJnt = 3            '任意バネ支持
-                                    cj(Mm(j).sp).kh(0) = khn.JKN(sw).Kv
+                                    cj(sp).pJnt = 3            '任意バネ支持
+                                    cj(sp).kh(0) = khn.JKN(sw).Kv
                                 End If
                             Else
                                 If khn.JKN(sw).sw_JKN(i) = 0 Then   '単純支持
