@@ -276,18 +276,16 @@ Public Class CalcTests
     Public Sub RebarEdit_ChangesTheCheckAndOkWritesItBack()
         Dim f As frmMain = MainForm()
         Dim before As String = "", after As String = "", again As String = ""
-        Dim shown As Integer = 0
         OnModal = Function(m)
                       If m.Name <> "FrmRslt_B" Then Return False
-                      shown += 1
-                      Dim tk As DataGridView = Nothing
                       Dim check As DataGridView = Page(m, "Tool_Bt8", "GridofKyoy1000")
-                      tk = Find(Of DataGridView)(m, "GridofKyoyTK10")
-                      If shown > 1 Then
-                          again = Cells(tk, 2) & "|" & Cells(check, 1)
+                      Dim tk As DataGridView = Find(Of DataGridView)(m, "GridofKyoyTK10")
+                      Dim shear As DataGridView = Find(Of DataGridView)(m, "GridofKyoy1001")
+                      If before <> "" Then
+                          again = Cells(tk, 2) & "|" & Cells(check, 1) & "|" & Cells(shear, 1)
                           Return False
                       End If
-                      before = Cells(tk, 2) & "|" & Cells(check, 1)
+                      before = Cells(tk, 2) & "|" & Cells(check, 1) & "|" & Cells(shear, 1)
                       ' Each support and span section on its own, then the first support's upper
                       ' main bar changed from D13 to D16 in place (double-click, choose, leave).
                       Find(Of ComboBox)(m, "Cmb_TKEdt").SelectedIndex = 2
@@ -296,22 +294,27 @@ Public Class CalcTests
                       Dim cmb As ComboBox = Find(Of ComboBox)(tk.Parent, "Cmb_Edk000")
                       cmb.SelectedIndex = cmb.FindString("  16")
                       GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cmb, {EventArgs.Empty})
-                      after = Cells(tk, 2) & "|" & Cells(check, 1)
+                      after = Cells(tk, 2) & "|" & Cells(check, 1) & "|" & Cells(shear, 1)
                       Find(Of Button)(m, "Btn_OK").PerformClick()
                       Return True
                   End Function
         OnUI(Sub()
                  CalcData.Fill(f, 0)
+                 ' Along the length, stirrups D10 at 250 (Aw = 2·4·71.33 = 570.6).
+                 For y As Integer = 0 To 1
+                     GALDERENData.jbk(1).HTK(y).TKei = 2 : GALDERENData.jbk(1).HTK(y).Pich = 250
+                     GALDERENData.jbk(1).HTK(y).Angl = 90 : GALDERENData.jbk(1).HTK(y).Cple = 4
+                 Next
                  CalcData.Calculate(f)
                  ' Results again (Calculate > Results, behind the disabled menu).
                  f.MenuItem_RunDsp.PerformClick()
              End Sub)
-        Assert.StartsWith("13,13;－,－;125,125;6,6;－,－;125,125;－,－|187.500;1013.4;", before)
+        Assert.StartsWith("13,13;－,－;125,125;6,6;－,－;125,125;10,10|187.500;1013.4;", before)
         ' D16 at 125: As 1588.5, σs = 187.5·10⁶/(0.000836·0.963613·1000·1900²) = 64.474; the
-        ' second support keeps D13.
-        Assert.Equal("16,13;－,－;125,125;6,6;－,－;125,125;－,－|187.500;1588.5;626.6;0.988;9.000;0.110;64.474;180.000;0.358", after)
+        ' second support keeps D13, and the stirrups keep their area.
+        Assert.Equal("16,13;－,－;125,125;6,6;－,－;125,125;10,10|187.500;1588.5;626.6;0.988;9.000;0.110;64.474;180.000;0.358|", after.Substring(0, after.LastIndexOf("|") + 1))
+        Assert.Contains(";570.600;", after)
         Assert.Equal(after, again)
-        Dim rky As String = File.ReadAllText(GALDEREN_CPATH & "Rky_Data.txt")
-        Assert.Contains("   1588.500,", rky)
+        Assert.Contains("   1588.500,", File.ReadAllText(GALDEREN_CPATH & "Rky_Data.txt"))
     End Sub
 End Class

@@ -36,6 +36,9 @@ Public Module TestStart
                                 ready.Set()
                                 Application.Run()
                             End Sub)
+        ' The UI thread leaves its message loop before the test domain unloads; aborting it inside
+        ' the loop can hang the unload under Mono.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() host.Invoke(New MethodInvoker(AddressOf Application.ExitThread))
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()

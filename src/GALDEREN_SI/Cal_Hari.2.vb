@@ -784,7 +784,7 @@ Partial Module Cal_Hari
 		If (jbp.HTK.Kei = 0) Then
 			jbp.HTK.Ashk = 0
 		Else
-			jbp.HTK.Ashk = Marume.funMarume(Cal_HTK_As(jbp.HTK.Kei, jbp.HTK.Cple, jbp.HTK.Pich, Ssw, Hksw), 1, Include.MRE_SW)
+			jbp.HTK.Ashk = Marume.funMarume(Cal_HTK_As(CInt(jbp.HTK.Kei), jbp.HTK.Cple, jbp.HTK.Pich, Ssw, Hksw), 1, Include.MRE_SW)
 		End If
 	End Sub
 	''' <summary>

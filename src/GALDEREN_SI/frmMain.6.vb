@@ -11,7 +11,6 @@ Partial Public Class frmMain
     ''' data check, the key check and the save prompt have passed.
     ''' </summary>
     Private Sub MenuItem_RunCal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem_RunCal.Click, ToolStripButton4.Click
-
         'タブ①～⑩の合否判定･･･開発時の機能
         Call ChkGALDERENData()
         '
