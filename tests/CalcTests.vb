@@ -139,6 +139,9 @@ Public Class CalcTests
                                  Return CalcData.Calculate(f)
                              End Function))
         Assert.Contains("計算終了", Messages)
+        ' The data the calculation read back, in the program's 11-column fields.
+        Assert.Contains("     20.000     $延長", File.ReadAllLines(GALDEREN_CPATH & "Cal_Data.txt", Text.Encoding.GetEncoding("Shift_JIS")))
+        Assert.True(File.Exists(GALDEREN_PATH & "/GALDEREN_WIN.CAL"))
         ' Across the width: span 5 m between pins 0.5 m from each end, 60 kN/m:
         ' M(3.0) = 60·5²/8 - 60·0.5²/2 = 180.
         Assert.Contains(Forces("1000"), Function(r) r(0) = 3 And r(2) = 180)
