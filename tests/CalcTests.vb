@@ -102,7 +102,7 @@ Public Class CalcTests
         Return String.Join(";", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Take(n).Select(Function(c) CStr(c.Value)))))
     End Function
 
-    ''' <summary>Clicks the result window's page button and returns its bending-check grid.</summary>
+    ''' <summary>Clicks the result window's page button and returns the named grid on that page.</summary>
     Private Shared Function Page(m As Form, button As String, grid As String) As DataGridView
         Find(Of ToolStrip)(m, "ToolStrip1").Items(button).PerformClick()
         Return Find(Of DataGridView)(m, grid)
