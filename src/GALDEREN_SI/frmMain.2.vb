@@ -594,6 +594,7 @@ Partial Class frmMain
         For i = 0 To grd.RowCount - 1
             grd.Rows(i).Height = 21
             grd.Rows(i).HeaderCell.Value = CStr(i + 1) + "列目"
+            grd.Rows(i).Visible = True
         Next
 
         ' Column 0 shows positions to three decimals, for example 1.250.
