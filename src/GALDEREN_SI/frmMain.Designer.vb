@@ -488,13 +488,13 @@ Partial Class frmMain
         '
         Me.MenuItem_Input002.Name = "MenuItem_Input002"
         Me.MenuItem_Input002.Size = New System.Drawing.Size(161, 22)
-        Me.MenuItem_Input002.Text = "法線平行方向(&B)"
+        Me.MenuItem_Input002.Text = "法線直角方向(&B)"
         '
         'MenuItem_Input003
         '
         Me.MenuItem_Input003.Name = "MenuItem_Input003"
         Me.MenuItem_Input003.Size = New System.Drawing.Size(161, 22)
-        Me.MenuItem_Input003.Text = "法線直角方向(&C)"
+        Me.MenuItem_Input003.Text = "法線平行方向(&C)"
         '
         'MenuItem_Input004
         '
