@@ -210,6 +210,11 @@ Partial Public Class FrmM_HkoSgn
 
         ' sw_Dsp stays 0 for the whole fill and becomes 1 only after the last drawing step.
         sw_Dsp = 0
+        ' The section list is rebuilt from this direction's data below; the section shown before
+        ' (cmb_HR_n, shared by both directions) and the old list are dropped first, so no grid is
+        ' saved to or filled from a section of the other direction or of the previous file.
+        cmb_HR_n = -1
+        Cmb_gm0200.Items.Clear()
         For a = 0 To 1
             Set_Cmb_KWS_Lst(MFrm, Index, a, GALDERENData.khn.sww, GALDERENData.khn.Sw_Sekkei)
         Next a
