@@ -274,4 +274,192 @@ Public Class ScreenTests
                  Assert.True(Ctl(Of RadioButton)(t, "Opt_gm0501").Checked)
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub MainWindowGrids_HaveTheRowsColumnsAndCellKindsTheirSetUpAsksFor()
+        Dim f As frmMain = NewFile()
+        OnUI(Sub()
+                 ' Pile positions: one text column, one row per pile of the template.
+                 Dim pile As AEC_GRID = f.GridofPile00
+                 Assert.Equal(1, pile.ColumnCount)
+                 Assert.IsType(Of DataGridViewTextBoxColumn)(pile.Columns(0))
+                 Assert.Equal("列位置(m)", pile.Columns(0).HeaderCell.Value)
+                 Assert.Equal("鋼材列", pile.TopLeftHeaderCell.Value)
+                 Assert.Equal(1, pile.RowCount)
+                 Assert.Equal("1列目", pile.Rows(0).HeaderCell.Value)
+                 Assert.Equal("0.000", pile.Rows(0).Cells(0).Value)
+                 ' Support conditions: a drop-down and a spring value, 30 rows of which the pile
+                 ' count shows.
+                 Dim stn As AEC_GRID = f.GridofStn00
+                 Assert.Equal(2, stn.ColumnCount)
+                 Dim kind As DataGridViewComboBoxColumn = Assert.IsType(Of DataGridViewComboBoxColumn)(stn.Columns(0))
+                 Assert.Equal({"ピン", "固定", "ばね"}, kind.Items.Cast(Of String)())
+                 Assert.IsType(Of DataGridViewTextBoxColumn)(stn.Columns(1))
+                 Assert.Equal("ばね値(kN/m)", stn.Columns(1).HeaderCell.Value)
+                 Assert.Equal(30, stn.RowCount)
+                 Assert.True(stn.Rows(0).Visible)
+                 Assert.False(stn.Rows(1).Visible)
+                 Assert.Equal("ピン", stn.Rows(0).Cells(0).Value)
+                 ' Load lists: check boxes, ten horizontal loads and seven vertical ones.
+                 Assert.IsType(Of DataGridViewCheckBoxColumn)(f.GridofCmbiList000.Columns(0))
+                 Assert.Equal(10, f.GridofCmbiList000.RowCount)
+                 Assert.Equal("波力", f.GridofCmbiList000.Rows(0).HeaderCell.Value)
+                 Assert.Equal(7, f.GridofCmbiList001.RowCount)
+                 Assert.Equal("自重", f.GridofCmbiList001.Rows(0).HeaderCell.Value)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DirectionScreenLoadGrids_SetUpBySetGridGPowAndSetGridKuiTo()
+        Dim f As frmMain = NewFile()
+        OnUI(Sub()
+                 f.Opt_gm0015.Checked = True
+                 f.Chk_gm0000.Checked = True
+                 f.Tool_Bt2.PerformClick()
+                 Dim t As TabControl = f.Tab_gm(1)
+                 t.SelectedIndex = 1
+                 ' Distributed loads along the depth: lower and upper ends, 50 rows, three decimals.
+                 Dim gp As AEC_GRID = Ctl(Of AEC_GRID)(t, "GridofGPow000")
+                 Assert.Equal(4, gp.ColumnCount)
+                 Assert.Equal(50, gp.RowCount)
+                 Assert.Equal("下限作用" & vbCr & "位置" & vbCr & "(m)", gp.Columns(0).HeaderText)
+                 Assert.Equal("上限作用" & vbCr & "荷重" & vbCr & "(kN/m²)", gp.Columns(3).HeaderText)
+                 ' Across the width the ends are left and right.
+                 Assert.StartsWith("左側作用", Ctl(Of AEC_GRID)(t, "GridofGPow002").Columns(0).HeaderText)
+                 Assert.Equal(3, Ctl(Of AEC_GRID)(t, "GridofGPow001").ColumnCount)
+                 TypeCell(gp, 0, 0, "2")
+                 Assert.Equal("2.000", gp.Rows(0).Cells(0).Value)
+                 ' Pile-top forces: M and H (V on the vertical page), two rows per pile.
+                 Dim kt As AEC_GRID = Ctl(Of AEC_GRID)(t, "GridofKuiTo000")
+                 Assert.Equal(2, kt.ColumnCount)
+                 Assert.Equal(60, kt.RowCount)
+                 Assert.Equal("H" & vbCr & "(kN)", kt.Columns(1).HeaderText)
+                 Assert.Equal("V" & vbCr & "(kN)", Ctl(Of AEC_GRID)(t, "GridofKuiTo002").Columns(1).HeaderText)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FormsWithResourcesOrRebuiltDesignerCode_Build()
+        OnUI(Sub()
+                 Using h As New frmM_KMSkju_H, v As New frmM_KMSkju_V
+                     ' The check-mark images of the combination grids.
+                     Assert.Equal(2, h.ImageList1.Images.Count)
+                     Assert.Equal(2, v.ImageList1.Images.Count)
+                 End Using
+                 Using d As New FrmM_HkoSgn
+                     Assert.NotNull(d.Pic_gm0100.Image)
+                     Assert.NotNull(d.Pic_gm0200.Image)
+                 End Using
+                 Using e As New frmError
+                     Assert.NotNull(e.Pic_gm00.Image)
+                 End Using
+                 Using b As New frmBmEdit
+                     Assert.NotNull(b.Icon)
+                 End Using
+                 Using r As New FrmRslt_B
+                     Assert.NotNull(r.Tool_Bt1.Image)
+                 End Using
+                 Using r As New frmRslt
+                     Assert.NotNull(r.Tool_Bt1.Image)
+                     ' Placed by InitializeComponentPart12.
+                     Assert.NotNull(r.Label170.Parent)
+                     Assert.NotNull(r.AeC_GRID6.Parent)
+                 End Using
+                 Using g As New FrmM_GnkJkn
+                     Assert.Equal(5, g.Tab_C005.TabCount)
+                     Assert.Same(g.Tab_P050, g.Txt_gm0500.Parent.Parent.Parent)
+                 End Using
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CombinationGrid_PairedLoadsLockEachOtherAndARowTakesSixTicks()
+        Dim f As frmMain = NewFile()
+        OnUI(Sub()
+                 f.Opt_gm0015.Checked = True
+                 f.Chk_gm0000.Checked = True
+                 f.Tool_Bt4.PerformClick()
+                 Dim g As AEC_GRID = Ctl(Of AEC_GRID)(f.Tab_gm(3).TabPages(0), "GridofCombi000")
+                 ' Berthing force (column 8) and pulling force (column 9) exclude each other in a case.
+                 ClickCell(g, 3, 8)
+                 Assert.True(g.ImgValue(3, 8))
+                 Assert.True(g.Rows(3).Cells(9).ReadOnly)
+                 Assert.Same(g.Img_Enb_False(9), g.Rows(3).Cells(9).Value)
+                 ClickCell(g, 3, 9)
+                 Assert.False(g.ImgValue(3, 9))
+                 ' Unticking frees it again.
+                 ClickCell(g, 3, 8)
+                 Assert.False(g.Rows(3).Cells(9).ReadOnly)
+                 ClickCell(g, 3, 9)
+                 Assert.True(g.ImgValue(3, 9))
+                 Assert.True(g.Rows(3).Cells(8).ReadOnly)
+
+                 ' A case takes at most six loads.
+                 For Each c As Integer In {0, 1, 4, 10, 11}
+                     ClickCell(g, 3, c)
+                 Next
+                 Messages.Clear()
+                 ClickCell(g, 3, 12)
+                 Assert.False(g.ImgValue(3, 12))
+                 Assert.Contains(Messages, Function(m) m.Contains("6個まで"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PilePositionGrid_WritesThreeDecimalsAndRefusesText()
+        Dim f As frmMain = NewFile()
+        OnUI(Sub()
+                 f.Tab_C000.SelectedIndex = 1
+                 Dim pile As AEC_GRID = f.GridofPile00
+                 TypeCell(pile, 0, 0, "1.25")
+                 Assert.Equal("1.250", pile.Rows(0).Cells(0).Value)
+                 TypeCell(pile, 0, 0, "abc")
+                 Assert.Equal("1.250", pile.Rows(0).Cells(0).Value)
+                 TypeCell(pile, 0, 0, "")
+                 Assert.Equal("", pile.Rows(0).Cells(0).Value)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DirectionScreens_TheSectionShownStaysWithItsScreenAndItsFile()
+        Dim f As frmMain = NewFile()
+        Dim Setup As Action = Sub()
+                                  f.Opt_gm0015.Checked = True
+                                  f.Chk_gm0000.Checked = True
+                                  f.Chk_gm0002.Checked = True
+                                  f.Txt_gm0013.Text = "3"
+                                  f.Txt_gm0017.Text = "2"
+                                  f.ValidateChildren()
+                              End Sub
+        OnUI(Sub()
+                 Setup()
+                 ' Perpendicular: detailed members, shear reinforcement on, the last of 5 sections.
+                 f.Tool_Bt2.PerformClick()
+                 Dim t As TabControl = f.Tab_gm(1)
+                 Ctl(Of CheckBox)(t, "Chk_gm0220").Checked = True
+                 Ctl(Of CheckBox)(t, "Chk_gm0200").Checked = True
+                 Dim g As AEC_GRID = Ctl(Of AEC_GRID)(t, "GridofBz_Edt01")
+                 Ctl(Of Button)(t, "Btn_gm0203").PerformClick()
+                 TypeCell(g, 2, 0, "90")
+                 ' Parallel, 3 sections: it opens on its own first section.
+                 f.Tool_Bt3.PerformClick()
+                 Dim u As TabControl = f.Tab_gm(2)
+                 Assert.True(u.Visible)
+                 Assert.Equal(0, Ctl(Of ComboBox)(u, "Cmb_gm0200").SelectedIndex)
+                 f.Tool_Bt2.PerformClick()
+                 Assert.Equal(90, GALDERENData.jbk(0).jbp_V(4).JBkb(0))
+                 Assert.Equal(0, GALDERENData.jbk(1).jbp_V(2).JBkb(0))
+                 Ctl(Of Button)(t, "Btn_gm0203").PerformClick()
+                 Assert.Equal("90", g.Rows(2).Cells(0).Value)
+
+                 ' A new file opens the screen on the new data.
+                 f.MenuItem_New.PerformClick()
+                 Setup()
+                 f.Tool_Bt2.PerformClick()
+                 Assert.True(t.Visible)
+                 Assert.False(Ctl(Of CheckBox)(t, "Chk_gm0200").Checked)
+                 Assert.Equal(0, Ctl(Of ComboBox)(t, "Cmb_gm0200").SelectedIndex)
+                 Assert.Equal("0", g.Rows(2).Cells(0).Value)
+             End Sub)
+    End Sub
 End Class
