@@ -462,4 +462,22 @@ Public Class ScreenTests
                  Assert.Equal("0", g.Rows(2).Cells(0).Value)
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub PileCountTypedThenToolButton_TheCountIsTakenAsWhenTheBoxIsLeft()
+        Dim f As frmMain = NewFile()
+        OnUI(Sub()
+                 f.Opt_gm0015.Checked = True
+                 f.Chk_gm0000.Checked = True
+                 f.Tab_C000.SelectedIndex = 1
+                 ' The cursor stays in the box: a tool button takes no focus.
+                 f.ActiveControl = f.Txt_gm0013
+                 f.Txt_gm0013.Text = "3"
+                 f.Tool_Bt2.PerformClick()
+                 Assert.True(f.Tab_gm(1).Visible)
+                 Assert.Equal(3, GALDERENData.khn.KuiNum(0))
+                 Assert.Equal(3, f.GridofPile00.RowCount)
+                 Assert.Equal(5, Ctl(Of ComboBox)(f.Tab_gm(1), "Cmb_gm0200").Items.Count)
+             End Sub)
+    End Sub
 End Class

@@ -407,6 +407,9 @@ Partial Public Class frmMain
                 GridofPile(i).EndEdit()
                 '杭仕様のグリッドに配列のサイズを変更する場合は、値をセーブしておく
                 If hNum <> GridofPile(i).RowCount Then
+                    ' The box still holds the cursor (tool buttons and menus take no focus), so its
+                    ' own check, which also sizes the support arrays and grids read below, runs here.
+                    If i = 0 Then Txt_gm0013_Validating(Txt_gm0013, Nothing) Else Txt_gm0017_Validating(Txt_gm0017, Nothing)
                     ' Column 0 is copied out before resizing and written back up to the new row
                     ' count. Growing from 3 to 5 rows keeps rows 0 to 2; shrinking from 5 to 3
                     ' drops rows 3 and 4.
