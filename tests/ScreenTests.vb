@@ -8,9 +8,13 @@ Imports System.Reflection
 Public Class ScreenTests
     Implements IDisposable
 
-    ''' <summary>Each test leaves the template data behind it, as File > New gives it.</summary>
+    ''' <summary>
+    ''' Each test leaves the template data behind it, as File > New gives it, with the window
+    ''' repainted (a paint still queued when the run ends can stop the runner's unload).
+    ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         NewFile()
+        OnUI(Sub() Application.DoEvents())
     End Sub
 
     ''' <summary>A control of the main window found by name (the sub-forms' tabs hang on it).</summary>
@@ -398,10 +402,10 @@ Public Class ScreenTests
                  For Each c As Integer In {0, 1, 4, 10, 11}
                      ClickCell(g, 3, c)
                  Next
-                 Messages.Clear()
+                 Dim said As Integer = Messages.Count
                  ClickCell(g, 3, 12)
                  Assert.False(g.ImgValue(3, 12))
-                 Assert.Contains(Messages, Function(m) m.Contains("6個まで"))
+                 Assert.Contains(Messages.Skip(said), Function(m) m.Contains("6個まで"))
              End Sub)
     End Sub
 
