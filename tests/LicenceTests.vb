@@ -72,7 +72,16 @@ Public Class LicenceTests
 
     ''' <summary>Closes the main window and starts it again, as a restart of the program does.</summary>
     Friend Shared Function Restart() As frmMain
-        OnUI(Sub() Global.My.MyProject.Forms.frmMain.Close())
+        ' The input forms whose pages the main window took over are made anew too, as in a new run.
+        OnUI(Sub()
+                 With Global.My.MyProject.Forms
+                     .frmMain.Close()
+                     .FrmM_GnkJkn = Nothing
+                     .FrmM_CalJkn = Nothing
+                     .frmM_KMSkju = Nothing
+                     .FrmRslt_B = Nothing
+                 End With
+             End Sub)
         Return MainForm()
     End Function
 End Class

@@ -217,9 +217,9 @@ Public Class ScreenTests
                  f.Tool_Bt5.PerformClick()
                  Dim t As TabControl = f.Tab_gm(4)
                  Assert.True(t.Visible)
-                 ' Template: section forces reduced by 1.000, smallest bar D 6, allowable stress
-                 ' design (the limit-state group is off).
-                 Assert.True(Ctl(Of CheckBox)(t, "Chk_gm0411").Checked)
+                 ' Template: no reduction of the section forces (factor 1.000), smallest bar D 6,
+                 ' allowable stress design (the limit-state group is off).
+                 Assert.False(Ctl(Of CheckBox)(t, "Chk_gm0411").Checked)
                  Assert.Equal("1.000", Ctl(Of TextBox)(t, "Txt_gm0400").Text)
                  Assert.Equal("D 6", Ctl(Of ComboBox)(t, "Cmb_gm0400").Text)
                  Assert.False(Ctl(Of GroupBox)(t, "Gpb_gm0400").Enabled)
