@@ -111,9 +111,9 @@ End Module
 Module StrTool
     ''' <summary>
     ''' Pads on the left to width i. Text as long as i or longer is returned unchanged and never
-    ''' cut.
+    ''' cut. Without i the width is 11, the field width OpenFileAs reads the data file with.
     ''' </summary>
-    Public Function ValToStr(ByVal X As Object, ByVal fx As String, Optional ByVal i As Integer = 0)
+    Public Function ValToStr(ByVal X As Object, ByVal fx As String, Optional ByVal i As Integer = 11)
         Dim str_temp
         str_temp = Format(X, fx)
         If i - Len(str_temp) > 0 Then
