@@ -32,8 +32,9 @@ Partial Module FILE_IO
     End Function
 
     ''' <summary>
-    ''' Splits at the last backslash, and the path keeps it: "C:\D\a.ykz" gives "C:\D\" and "a.ykz".
-    ''' With no backslash the loop ends at 0, so the path is empty and the name is the whole string.
+    ''' Splits at the last backslash or slash (Mono's file dialogs give "/"), and the path keeps it:
+    ''' "C:\D\a.ykz" gives "C:\D\" and "a.ykz". With neither the loop ends at 0, so the path is
+    ''' empty and the name is the whole string.
     ''' </summary>
     Public Sub GetFilePath(ByVal Moji As String, ByRef FPath As String, ByRef FName As String)
         Dim i As Integer
@@ -44,7 +45,7 @@ Partial Module FILE_IO
             Exit Sub
         End If
         For i = Len(Moji) To 1 Step -1
-            If Mid(Moji, i, 1) = "\" Then Exit For
+            If Mid(Moji, i, 1) = "\" Or Mid(Moji, i, 1) = "/" Then Exit For
         Next
         FPath = Mid(Moji, 1, i)
         FName = Mid(Moji, i + 1)
@@ -184,7 +185,7 @@ Partial Module FILE_IO
         If StrConv(Right(StrOpenFileName, 3), vbLowerCase) = "ykz" Then
             ziji = 1
         Else
-            If StrConv(Right(StrOpenFileName, 3), vbLowerCase) = "galderen" Then
+            If StrConv(Right(StrOpenFileName, 8), vbLowerCase) = "galderen" Then
                 ziji = 1
             End If
         End If
@@ -202,8 +203,8 @@ Partial Module FILE_IO
 
         GetFilePath(StrOpenFileName, GALDEREN_FPath, GALDEREN_FTitle)
 
-        ' Assumes a four-character extension such as ".ykz".
-        StrFName = Left(GALDEREN_FTitle, Len(GALDEREN_FTitle) - 4)
+        ' The name without its extension, ".ykz" or ".galderen".
+        StrFName = Left(GALDEREN_FTitle, InStrRev(GALDEREN_FTitle, ".") - 1)
         ' Zipped files are unpacked into a cleared working folder and their result data is read
         ' from Cal_Data.txt. Any other file is read in place, with its results taken from the
         ' ".cal" file beside it.

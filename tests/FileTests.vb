@@ -1,0 +1,149 @@
+Imports System.IO.Compression
+Imports System.Reflection
+Imports System.Text
+
+''' <summary>
+''' The file jobs: New, Open (.ykz and the older .galderen), Save and Save As, the recent-file
+''' lists, Import of a .iyk, drag-and-drop, the load-combination .cmb files and the .ykz zip. The
+''' file dialogs are answered as a user does: the name typed into the dialog and Open/Save pressed.
+''' The recent lists live in the user's settings; each test puts back what was there.
+''' </summary>
+Public Class FileTests
+    Implements IDisposable
+
+    Private Shared ReadOnly SJIS As Encoding = Encoding.GetEncoding("Shift_JIS")
+    Private ReadOnly savedLists As New Dictionary(Of String, Object)
+
+    Public Sub New()
+        For Each key As String In {ThisKey, ThisKey_Imp}
+            savedLists(key) = GetAllSettings(ThisApp, key)
+        Next
+        Messages.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        OnModal = Nothing
+        Answer = MsgBoxResult.Ok
+        For Each key As String In savedLists.Keys
+            Try
+                DeleteSetting(ThisApp, key)
+            Catch ex As Exception
+            End Try
+            Dim list As Object = savedLists(key)
+            If list IsNot Nothing Then
+                For i As Integer = 0 To UBound(list)
+                    SaveSetting(ThisApp, key, list(i, 0), list(i, 1))
+                Next
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Answers the program's next file dialogs in turn (Nothing presses Cancel). Mono's file
+    ''' dialogs are forms of their own, shown modally.
+    ''' </summary>
+    Private Shared Sub ChooseFiles(ParamArray names As String())
+        Dim queue As New Queue(Of String)(names)
+        Dim busy As Boolean
+        OnModal = Function(m)
+                      If m.GetType().Name <> "DialogForm" Then Return False
+                      If busy Then Return True
+                      busy = True
+                      Dim name As String = queue.Dequeue()
+                      Dim hidden As EventHandler = Nothing
+                      hidden = Sub(s, e)
+                                   busy = m.Visible
+                                   If Not busy Then RemoveHandler m.VisibleChanged, hidden
+                               End Sub
+                      AddHandler m.VisibleChanged, hidden
+                      m.BeginInvoke(New MethodInvoker(
+                          Sub()
+                              If name Is Nothing Then
+                                  m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                              Else
+                                  m.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = name
+                                  m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                              End If
+                          End Sub))
+                      Return True
+                  End Function
+    End Sub
+
+    ''' <summary>The main window after File > New: the template's data, nothing changed.</summary>
+    Private Shared Function NewProject() As frmMain
+        Dim f As frmMain = MainForm()
+        OnUI(Sub() f.MenuItem_New.PerformClick())
+        Return f
+    End Function
+
+    ''' <summary>A design file written by the program's own writer (sw 0 data, 1 results).</summary>
+    Private Shared Sub WriteDesign(fileName As String, sw As Integer, name As String, length As Double)
+        Dim d As GALDEREN_data = GALDERENData
+        d.khn.Name = name
+        d.khn.B_Length = length
+        SaveFileAs(fileName, sw, d)
+    End Sub
+
+    ''' <summary>A .ykz as the program packs it: the work folder's data file and result file.</summary>
+    Private Shared Function MakeYkz(dir As String, title As String, name As String, length As Double) As String
+        Dim work As String = TempDir()
+        WriteDesign(work & "GALDEREN_Data.txt", 0, name, length)
+        WriteDesign(work & "Cal_Data.txt", 1, name, length)
+        File.WriteAllText(work & "Dmg_Data.txt", "result " & name, SJIS)
+        ZipFile.CreateFromDirectory(work, dir & title & ".ykz")
+        Return dir & title & ".ykz"
+    End Function
+
+    <Fact>
+    Public Sub New_MenuLoadsTemplateOverChangedInput()
+        Dim f As frmMain = NewProject()
+        Dim templateName As String = GALDERENData.khn.Name
+        OnUI(Sub()
+                 f.Txt_gm0000.Text = "変更した名称"
+                 f.Txt_gm0001.Text = "99.5"
+                 f.MenuItem_New.PerformClick()
+             End Sub)
+        Assert.Equal(templateName, GALDERENData.khn.Name)
+        Assert.Equal(templateName, f.Txt_gm0000.Text)
+        Assert.NotEqual("99.500", f.Txt_gm0001.Text)
+        Assert.Equal(galderen_newName, f.Text)
+        Assert.Equal(GALDEREN_PATH & "\DATA", GALDEREN_FPath)
+        Assert.Equal(1, GALDEREN_Chk.sw_CAL)
+        Assert.Equal(0, FState.Dirty)
+    End Sub
+
+    <Fact>
+    Public Sub Open_Ykz_FromMenuUnpacksAndShowsIt()
+        Dim f As frmMain = NewProject()
+        Dim dir As String = TempDir()
+        Dim ykz As String = MakeYkz(dir, "桟橋A", "開くテスト", 23.25)
+        ChooseFiles(ykz)
+        OnUI(Sub() f.MenuItem_Open.PerformClick())
+        Assert.Equal("開くテスト", GALDERENData.khn.Name)
+        Assert.Equal(23.25, GALDERENData.khn.B_Length)
+        Assert.Equal("開くテスト", f.Txt_gm0000.Text)
+        Assert.Equal("23.250", f.Txt_gm0001.Text)
+        Assert.Equal(frmMainName & "桟橋A", f.Text)
+        ' The results packed with it are read, and the work folder holds the unpacked files.
+        Assert.Equal(0, GALDEREN_Chk.sw_CAL)
+        Assert.Equal("result 開くテスト", File.ReadAllText(GALDEREN_CPATH & "Dmg_Data.txt", SJIS))
+        Assert.Equal(ykz, f.MenuItem_RecentFile02.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Open_GalderenFromMenuTakesItsResultFiles()
+        Dim f As frmMain = NewProject()
+        Dim dir As String = TempDir()
+        WriteDesign(dir & "旧形式.galderen", 0, "旧データ", 31.5)
+        WriteDesign(dir & "旧形式.cal", 1, "旧データ", 31.5)
+        File.WriteAllText(dir & "旧形式.dmg", "old result", SJIS)
+        ChooseFiles(dir & "旧形式.galderen")
+        OnUI(Sub() f.MenuItem_Open.PerformClick())
+        Assert.Equal("旧データ", GALDERENData.khn.Name)
+        Assert.Equal("31.500", f.Txt_gm0001.Text)
+        Assert.Equal(frmMainName & "旧形式", f.Text)
+        Assert.Equal(0, GALDEREN_Chk.sw_CAL)
+        Assert.Equal("old result", File.ReadAllText(GALDEREN_CPATH & "Dmg_data.txt", SJIS))
+        Assert.Equal(1, ZIP_SW)
+    End Sub
+End Class
