@@ -146,4 +146,128 @@ Public Class FileTests
         Assert.Equal("old result", File.ReadAllText(GALDEREN_CPATH & "Dmg_data.txt", SJIS))
         Assert.Equal(1, ZIP_SW)
     End Sub
+
+    <Fact>
+    Public Sub SaveAs_ThenSave_WritesYkzThatOpensWithTheSameInput()
+        ' Save and Save As are disabled in evaluation mode: this begins behind the licence check,
+        ' with what their menu handlers call after it.
+        Dim f As frmMain = NewProject()
+        Dim ykz As String = TempDir() & "保存テスト.ykz"
+        ChooseFiles(ykz)
+        Dim saved As Boolean = OnUI(Function()
+                                        f.Txt_gm0000.Text = "保存した名称"
+                                        f.Txt_gm0001.Text = "17.125"
+                                        f.ChkGALDERENData()
+                                        Return File_SaveAs()
+                                    End Function)
+        Assert.True(saved)
+        Assert.Equal(frmMainName & "保存テスト", f.Text)
+        ' Save of a titled project writes the same file again, with no dialog.
+        OnUI(Sub()
+                 f.Txt_gm0001.Text = "18.5"
+                 f.ChkGALDERENData()
+                 File_Save()
+                 f.MenuItem_New.PerformClick()
+             End Sub)
+        Assert.NotEqual(18.5, GALDERENData.khn.B_Length)
+        ChooseFiles(ykz)
+        OnUI(Sub() f.MenuItem_Open.PerformClick())
+        Assert.Equal("保存した名称", GALDERENData.khn.Name)
+        Assert.Equal(18.5, GALDERENData.khn.B_Length)
+        Assert.Equal("18.500", f.Txt_gm0001.Text)
+        ' The reopened data writes out exactly as it was saved.
+        Dim again As String = TempDir() & "again.txt"
+        SaveFileAs(again, 0, GALDERENData)
+        Using zip As ZipArchive = ZipFile.OpenRead(ykz), r As New StreamReader(zip.GetEntry("GALDEREN_Data.txt").Open(), SJIS)
+            Assert.Equal(r.ReadToEnd(), File.ReadAllText(again, SJIS))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveAs_OntoExistingFile_NoAsksAgainAndCancelStops()
+        Dim f As frmMain = NewProject()
+        Dim dir As String = TempDir()
+        File.WriteAllText(dir & "既存.ykz", "old")
+        ' No: the dialog comes again and the other name is taken; the existing file is kept.
+        Answer = MsgBoxResult.No
+        ChooseFiles(dir & "既存.ykz", dir & "別名.ykz")
+        Assert.True(OnUI(Function() File_SaveAs()))
+        Assert.Contains(Messages, Function(m) m.Contains("既存の［") AndAlso m.Contains("に上書きしますか？"))
+        Assert.Equal("old", File.ReadAllText(dir & "既存.ykz"))
+        Assert.True(File.Exists(dir & "別名.ykz"))
+        Assert.Equal(frmMainName & "別名", f.Text)
+        ' Cancel: nothing is written and the title stays.
+        Answer = MsgBoxResult.Cancel
+        ChooseFiles(dir & "既存.ykz")
+        Assert.False(OnUI(Function() File_SaveAs()))
+        Assert.Equal("old", File.ReadAllText(dir & "既存.ykz"))
+        Assert.Equal(frmMainName & "別名", f.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RecentFiles_NewestFirstKeptInSettingsAndReopened()
+        ' The recent-file items are disabled in evaluation mode: this begins behind the licence
+        ' check, with the items' handler.
+        Dim f As frmMain = NewProject()
+        Dim dir As String = TempDir()
+        Dim a As String = MakeYkz(dir, "最近A", "A", 1.0)
+        Dim b As String = MakeYkz(dir, "最近B", "B", 2.0)
+        OnUI(Sub()
+                 File_Open(1, a)
+                 File_Open(1, b)
+             End Sub)
+        Assert.Equal(b, f.MenuItem_RecentFile02.Text)
+        Assert.Equal(a, f.MenuItem_RecentFile03.Text)
+        Assert.Equal(b, GetSetting(ThisApp, ThisKey, "RecentFile1"))
+        Assert.Equal(a, GetSetting(ThisApp, ThisKey, "RecentFile2"))
+        ' The second item reopens A, which moves to the top.
+        Dim handler As MethodInfo = GetType(frmMain).GetMethod("MenuItem_RecentFile01_Click", BindingFlags.NonPublic Or BindingFlags.Instance)
+        OnUI(Sub() handler.Invoke(f, {f.MenuItem_RecentFile03, EventArgs.Empty}))
+        Assert.Equal("A", GALDERENData.khn.Name)
+        Assert.Equal(frmMainName & "最近A", f.Text)
+        Assert.Equal(a, f.MenuItem_RecentFile02.Text)
+        Assert.Equal(b, f.MenuItem_RecentFile03.Text)
+        ' The next start reads the list back in the same order.
+        OnUI(Sub()
+                 f.MenuItem_RecentFile02.Text = ""
+                 f.MenuItem_RecentFile03.Text = ""
+                 GetRecentFile()
+             End Sub)
+        Assert.Equal(a, f.MenuItem_RecentFile02.Text)
+        Assert.Equal(b, f.MenuItem_RecentFile03.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Open_MissingFile_SaysSoAndKeepsTheProject()
+        Dim f As frmMain = NewProject()
+        Dim dir As String = TempDir()
+        Dim title As String = f.Text
+        For Each missing As String In {dir & "無い.ykz", dir & "無い.galderen"}
+            Messages.Clear()
+            Assert.Equal(1, OnUI(Function() CInt(File_Open(1, missing))))
+            Assert.Contains("ファイルが見つかりません", Messages)
+            Assert.Equal(title, f.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Zip_PackedWorkFolderUnpacksTheSameFiles()
+        ' Issue 4: the .ykz is a zip of the work folder's files.
+        Dim work As String = TempDir()
+        File.WriteAllText(work & "GALDEREN_Data.txt", "20000" & vbCrLf & "日本語の名称", SJIS)
+        File.WriteAllBytes(work & "Cal_Data.txt", {0, 1, 2, 255})
+        Dim ykz As String = TempDir() & "p.ykz"
+        File.WriteAllText(ykz, "an older project file")
+        Zip_Process.File_to_Zip(GALDEREN_PATH, work, ykz)
+        Dim other As String = TempDir()
+        File.WriteAllText(other & "Cal_Data.txt", "stale")
+        File.WriteAllText(other & "Other.txt", "kept")
+        Zip_Process.Zip_to_File(GALDEREN_PATH, other, ykz)
+        Assert.Equal(File.ReadAllBytes(work & "GALDEREN_Data.txt"), File.ReadAllBytes(other & "GALDEREN_Data.txt"))
+        Assert.Equal(File.ReadAllBytes(work & "Cal_Data.txt"), File.ReadAllBytes(other & "Cal_Data.txt"))
+        Assert.Equal("kept", File.ReadAllText(other & "Other.txt"))
+        Using zip As ZipArchive = ZipFile.OpenRead(ykz)
+            Assert.Equal({"Cal_Data.txt", "GALDEREN_Data.txt"}, zip.Entries.Select(Function(x) x.FullName).OrderBy(Function(x) x, StringComparer.Ordinal))
+        End Using
+    End Sub
 End Class

@@ -335,10 +335,11 @@ Partial Module FILE_IO
         Dim MyArray As Object
 
         If GetSetting(ThisApp, ThisKey, "RecentFile1", "") <> Nothing Then
-            ' Each row is a key/value pair, and column 1 holds the file path.
+            ' The stored pairs give the count; each slot reads its own key, since the pairs come back
+            ' in no fixed order (Mono returns them in hash order).
             MyArray = GetAllSettings(ThisApp, ThisKey)
             For i As Integer = 0 To UBound(MyArray)
-                RecentFile(i + 1).Text = MyArray(i, 1)
+                RecentFile(i + 1).Text = GetSetting(ThisApp, ThisKey, "RecentFile" & i + 1, "")
                 RecentFile(i + 1).Visible = True
             Next
         End If
@@ -394,7 +395,7 @@ Partial Module FILE_IO
         If GetSetting(ThisApp, ThisKey_Imp, "RecentImpFile1", "") <> Nothing Then
             MyArray = GetAllSettings(ThisApp, ThisKey_Imp)
             For i As Integer = 0 To UBound(MyArray)
-                RecentImpFile(i + 1).Text = MyArray(i, 1)
+                RecentImpFile(i + 1).Text = GetSetting(ThisApp, ThisKey_Imp, "RecentImpFile" & i + 1, "")
                 RecentImpFile(i + 1).Visible = True
             Next
         End If

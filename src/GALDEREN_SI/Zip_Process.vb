@@ -16,14 +16,19 @@ Module Zip_Process
     End Sub
 
     ''' <summary>
-    ''' Unpacks the project file (.ykz) into the work folder, replacing files of the same name.
+    ''' Unpacks the project file (.ykz) into the work folder, replacing files of the same name. A
+    ''' missing or unreadable file unpacks nothing; the caller's read of GALDEREN_Data.txt then
+    ''' reports it.
     ''' </summary>
     Public Sub Zip_to_File(ByVal AppPath As String, ByVal WorkPath As String, ByVal ZipName As String)
-        Using zip As ZipArchive = ZipFile.OpenRead(ZipName)
-            For Each ent As ZipArchiveEntry In zip.Entries
-                ent.ExtractToFile(WorkPath & ent.Name, True)
-            Next
-        End Using
+        Try
+            Using zip As ZipArchive = ZipFile.OpenRead(ZipName)
+                For Each ent As ZipArchiveEntry In zip.Entries
+                    ent.ExtractToFile(WorkPath & ent.Name, True)
+                Next
+            End Using
+        Catch ex As Exception
+        End Try
     End Sub
 End Module
 End Namespace
