@@ -18,7 +18,6 @@ Public Class FileTests
         For Each key As String In {ThisKey, ThisKey_Imp}
             savedLists(key) = GetAllSettings(ThisApp, key)
         Next
-        Messages.Clear()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -92,6 +91,52 @@ Public Class FileTests
         File.WriteAllText(work & "Dmg_Data.txt", "result " & name, SJIS)
         ZipFile.CreateFromDirectory(work, dir & title & ".ykz")
         Return dir & title & ".ykz"
+    End Function
+
+    ''' <summary>
+    ''' A .iyk in the layout OpenFileAs_Import reads (comma-separated, Shift-JIS): structure type 3,
+    ''' two piles in the perpendicular direction, one load combination ticked in each direction
+    ''' and one distributed load. badLine replaces that line (1-based) with "1,0".
+    ''' </summary>
+    Private Shared Function MakeIyk(dir As String, title As String, Optional badLine As Integer = 0) As String
+        Dim lines As New List(Of String) From {
+            "取込桟橋", "3", "0,1,0,0,0,0,0,1", "1,0,0,1",
+            "12.0", "8.5", "3.0", "2.5", "1.5", "0.5", "0.4", "5.0", "-20.0",
+            "2", "1.5", "6.5", "$荷重の組み合わせ"}
+        Dim row = Function(tick As Integer) String.Join(",", Enumerable.Range(0, 18).Select(Function(c) If(c = tick, "1", "0")))
+        For d As Integer = 0 To 3
+            lines.Add("$方向" & d)
+            For r As Integer = 0 To 5
+                lines.Add(row(If(r = 0, d, -1)))
+            Next
+            For r As Integer = 0 To 3
+                lines.Add(row(If(r = 1, d + 4, -1)))
+            Next
+        Next
+        lines.Add("$作用力")
+        For k As Integer = 0 To 1
+            lines.AddRange({"$水平方向", "$", "1", "1", "13,作用力A" & k, "1", "0.0,10.0,5.0,12.0", "0", "$鉛直方向", "0"})
+        Next
+        lines.AddRange({"0", "0", "$疲労限界", "0"})
+        If badLine > 0 Then lines(badLine - 1) = "1,0"
+        File.WriteAllLines(dir & title & ".iyk", lines, SJIS)
+        Return dir & title & ".iyk"
+    End Function
+
+    ''' <summary>
+    ''' Drags files onto the basic-conditions page as the window's drag events see it: DragEnter
+    ''' decides the effect, and DragDrop follows only when it allows the copy.
+    ''' </summary>
+    Private Shared Function Drop(f As frmMain, ParamArray names As String()) As DragDropEffects
+        Return OnUI(Function()
+                        Dim target As Control = f.Tab_C000
+                        Dim data As New DataObject(DataFormats.FileDrop, names)
+                        Dim e As New DragEventArgs(data, 0, 10, 10, DragDropEffects.Copy Or DragDropEffects.Move, DragDropEffects.None)
+                        Dim raise = Sub(name As String) GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+                        raise("OnDragEnter")
+                        If e.Effect = DragDropEffects.Copy Then raise("OnDragDrop")
+                        Return e.Effect
+                    End Function)
     End Function
 
     <Fact>
@@ -243,9 +288,11 @@ Public Class FileTests
         Dim dir As String = TempDir()
         Dim title As String = f.Text
         For Each missing As String In {dir & "無い.ykz", dir & "無い.galderen"}
-            Messages.Clear()
+            Dim seen As Integer = Messages.Count
             Assert.Equal(1, OnUI(Function() CInt(File_Open(1, missing))))
-            Assert.Contains("ファイルが見つかりません", Messages)
+            Assert.Equal({"ファイルが見つかりません"}, Messages.Skip(seen))
+            ' StartTests looks for this message over the whole run's record.
+            Messages.RemoveRange(seen, Messages.Count - seen)
             Assert.Equal(title, f.Text)
         Next
     End Sub
@@ -269,5 +316,156 @@ Public Class FileTests
         Using zip As ZipArchive = ZipFile.OpenRead(ykz)
             Assert.Equal({"Cal_Data.txt", "GALDEREN_Data.txt"}, zip.Entries.Select(Function(x) x.FullName).OrderBy(Function(x) x, StringComparer.Ordinal))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Import_IykFillsTheScreensAndTheRecentImports()
+        ' Import and its recent list are disabled in evaluation mode: this begins behind the
+        ' licence check, with what the menu handler calls after it.
+        Dim f As frmMain = NewProject()
+        Dim iyk As String = MakeIyk(TempDir(), "取込")
+        ChooseFiles(iyk)
+        OnUI(Sub()
+                 File_Open_Import(0, "")
+                 f.Set_FileOpen_Form()
+             End Sub)
+        With GALDERENData
+            Assert.Equal("取込桟橋", .khn.Name)
+            Assert.Equal(3, .khn.sww)
+            Assert.Equal(1, .Clj.sw_Genk(6))
+            Assert.Equal(1, .khn.Sw_KntP_Hk(1, 1))
+            Assert.Equal(0.4, .khn.Jobu_sp2)
+            Assert.Equal({1.5, 6.5}, {.khn.HK(0).KuiPos(0), .khn.HK(0).KuiPos(1)})
+            ' 12 m at 5 m spacing: three piles in the parallel direction, 1 m from the end.
+            Assert.Equal(3, .khn.KuiNum(1))
+            Assert.Equal({1.0, 6.0, 11.0}, .khn.HK(1).KuiPos.Take(3).Select(Function(x) Math.Round(x, 9)))
+            Assert.Equal(1, .KMWS(3, 2).Kke(0, 2))
+            Assert.Equal(1, .KMWS(3, 3).Kss(1, 7))
+            Assert.Equal("作用力A0", .Clj.KT_Name(0, 0))
+            Assert.Equal(12.0, .jbk(1).GPos_H(13).Qj(0))
+        End With
+        Assert.Equal("取込桟橋", f.Txt_gm0000.Text)
+        Assert.Equal("12.000", f.Txt_gm0001.Text)
+        Assert.True(f.Opt_gm00(3).Checked)
+        Assert.Equal(frmMainName & "取込", f.Text)
+        Assert.Equal(iyk, f.MenuItem_RecentImpFileToolStrip01.Text)
+        ' The recent-import item reads the same file again.
+        Dim handler As MethodInfo = GetType(frmMain).GetMethod("RecentImpFileToolStripMenuItem00_Click", BindingFlags.NonPublic Or BindingFlags.Instance)
+        OnUI(Sub()
+                 f.MenuItem_New.PerformClick()
+                 handler.Invoke(f, {f.MenuItem_RecentImpFileToolStrip01, EventArgs.Empty})
+             End Sub)
+        Assert.Equal("取込桟橋", f.Txt_gm0000.Text)
+        Assert.Equal(frmMainName & "取込", f.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Import_BadLine_StopsThereKeepingTheRest()
+        Dim f As frmMain = NewProject()
+        Dim length As Double = GALDERENData.khn.B_Length
+        ' Line 4 should hold four switches; with two the read stops after them.
+        Dim iyk As String = MakeIyk(TempDir(), "不正", 4)
+        OnUI(Sub()
+                 File_Open_Import(1, iyk)
+                 f.Set_FileOpen_Form()
+             End Sub)
+        Assert.Equal("取込桟橋", GALDERENData.khn.Name)
+        Assert.Equal(3, GALDERENData.khn.sww)
+        Assert.Equal(1, GALDERENData.khn.Sw_KntP_Hk(0, 0))
+        Assert.Equal(length, GALDERENData.khn.B_Length)
+        Assert.Equal(frmMainName & "不正", f.Text)
+    End Sub
+    <Fact>
+    Public Sub DragDrop_OpensYkzAndImportsIyk()
+        Dim f As frmMain = NewProject()
+        Dim dir As String = TempDir()
+        Assert.Equal(DragDropEffects.Copy, Drop(f, MakeYkz(dir, "ドロップ", "落とした", 4.5)))
+        Assert.Equal("落とした", GALDERENData.khn.Name)
+        Assert.Equal("落とした", f.Txt_gm0000.Text)
+        Assert.Equal(frmMainName & "ドロップ", f.Text)
+        Assert.Equal(DragDropEffects.Copy, Drop(f, MakeIyk(dir, "取込ドロップ")))
+        Assert.Equal("取込桟橋", f.Txt_gm0000.Text)
+        Assert.Equal(frmMainName & "取込ドロップ", f.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DragDrop_TakesGalderenAndRefusesOtherFiles()
+        Dim f As frmMain = NewProject()
+        Dim dir As String = TempDir()
+        WriteDesign(dir & "旧ドロップ.galderen", 0, "旧形式を落とした", 7.25)
+        Assert.Equal(DragDropEffects.Copy, Drop(f, dir & "旧ドロップ.galderen"))
+        Assert.Equal("旧形式を落とした", f.Txt_gm0000.Text)
+        Assert.Equal(frmMainName & "旧ドロップ", f.Text)
+        ' Another extension, or more than one file, is not taken.
+        File.WriteAllText(dir & "メモ.txt", "x")
+        Assert.Equal(DragDropEffects.None, Drop(f, dir & "メモ.txt"))
+        Assert.Equal(DragDropEffects.None, Drop(f, dir & "旧ドロップ.galderen", dir & "旧ドロップ.galderen"))
+        Assert.Equal(frmMainName & "旧ドロップ", f.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The load-combination page of the perpendicular direction, horizontal, opened as a user
+    ''' does: that direction ticked on the basic-conditions page, then Input > load combinations.
+    ''' </summary>
+    Private Shared Function CombinationPage(f As frmMain) As TabPage
+        Return OnUI(Function()
+                        f.Chk_gm00(0, 0).Checked = True
+                        f.MenuItem_Input004.PerformClick()
+                        Return Global.My.MyProject.Forms.frmM_KMSkju.Tab_C003.TabPages(0)
+                    End Function)
+    End Function
+
+    <Fact>
+    Public Sub CombinationFile_SavedCmbLoadsBack()
+        Dim f As frmMain = NewProject()
+        Dim page As TabPage = CombinationPage(f)
+        Dim cmb As String = TempDir() & "組合せ.cmb"
+        Dim sww As Integer = GALDERENData.khn.sww
+        Dim ultimate As GARDENIA_GRID = CType(page.Controls.Find("GridofCombi000", True)(0), GARDENIA_GRID)
+        ChooseFiles(cmb)
+        OnUI(Sub()
+                 ultimate.ImgValue(1, 2) = True
+                 CType(page.Controls.Find("Btn_gm0310", True)(0), Button).PerformClick()
+             End Sub)
+        Assert.Equal(1, GALDERENData.KMWS(sww, 0).Kke(1, 2))
+        Dim lines As String() = File.ReadAllLines(cmb, SJIS)
+        Assert.Equal(1 + 4 * (1 + 8 + 5), lines.Length)
+        Assert.Equal(sww, CInt(Val(Left(lines(0), 11))))
+        ' The tick is taken away, and loading the file puts it back on the grid.
+        ChooseFiles(cmb)
+        OnUI(Sub()
+                 GALDERENData.KMWS(sww, 0).Kke(1, 2) = 0
+                 Global.My.MyProject.Forms.frmM_KMSkju.SetTabData_KWS()
+                 Assert.False(CBool(ultimate.ImgValue(1, 2)))
+                 CType(page.Controls.Find("Btn_gm0300", True)(0), Button).PerformClick()
+             End Sub)
+        Assert.Equal(1, GALDERENData.KMWS(sww, 0).Kke(1, 2))
+        Assert.True(CBool(ultimate.ImgValue(1, 2)))
+    End Sub
+
+    <Fact>
+    Public Sub CombinationFile_OfAnotherStructureTypeIsRefused()
+        Dim f As frmMain = NewProject()
+        Dim page As TabPage = CombinationPage(f)
+        Dim sww As Integer = GALDERENData.khn.sww
+        Dim other As Integer = (sww + 1) Mod 7
+        Dim cmb As String = TempDir() & "別構造.cmb"
+        Dim lines As New List(Of String) From {ValToStr(other, "0", 11) & "     $別の構造物"}
+        For d As Integer = 0 To 3
+            lines.Add("$方向")
+            For Each state As Integer In {7, 4}
+                lines.Add("$限界")
+                For r As Integer = 1 To state
+                    lines.Add(String.Concat(Enumerable.Repeat("    1", 18)))
+                Next
+            Next
+        Next
+        File.WriteAllLines(cmb, lines, SJIS)
+        Dim before As Integer = GALDERENData.KMWS(sww, 0).Kke(0, 0)
+        ChooseFiles(cmb)
+        OnUI(Sub() CType(page.Controls.Find("Btn_gm0300", True)(0), Button).PerformClick())
+        Assert.Contains("選択したファイルは別の構造物で現在、選択している構造物の組み合わせとは異なるデータなので開けません", Messages)
+        Assert.Equal(before, GALDERENData.KMWS(sww, 0).Kke(0, 0))
+        Assert.Equal(0, GALDERENData.KMWS(other, 0).Kke(0, 0))
     End Sub
 End Class

@@ -40,6 +40,10 @@ Public Module TestStart
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                             host.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                             t.Join(5000)
+                                                         End Sub
     End Sub
 
     Private Sub CloseModals(sender As Object, e As EventArgs)
