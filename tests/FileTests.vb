@@ -250,6 +250,22 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub SaveAs_KeepsTheProjectsResults()
+        Dim f As frmMain = NewProject()
+        Dim dir As String = TempDir()
+        ChooseFiles(MakeYkz(dir, "計算済", "結果あり", 9.0))
+        OnUI(Sub() f.MenuItem_Open.PerformClick())
+        Assert.Equal(0, GALDEREN_Chk.sw_CAL)
+        ChooseFiles(dir & "計算済の写し.ykz")
+        Assert.True(OnUI(Function() File_SaveAs()))
+        ' The copy holds the results, and they stay shown as there.
+        Using zip As ZipArchive = ZipFile.OpenRead(dir & "計算済の写し.ykz")
+            Assert.NotNull(zip.GetEntry("Cal_Data.txt"))
+        End Using
+        Assert.Equal(0, GALDEREN_Chk.sw_CAL)
+    End Sub
+
+    <Fact>
     Public Sub RecentFiles_NewestFirstKeptInSettingsAndReopened()
         ' The recent-file items are disabled in evaluation mode: this begins behind the licence
         ' check, with the items' handler.

@@ -111,10 +111,10 @@ Partial Module FILE_IO
         Loop While (Yn = 0)
         If StrFileName <> "" Then
             File_SaveData(StrFileName, 1, 1)
-            ' File_SaveData has just set GALDEREN_FTitle to the new name with its extension; cutting
-            ' four characters leaves the name for the ".cal" file.
+            ' File_SaveData has just set GALDEREN_FTitle to the new name with its extension. The new
+            ' file packs the work folder, so the results are read from its Cal_Data.txt, as Open does.
             StrFName = Left(GALDEREN_FTitle, Len(GALDEREN_FTitle) - 4)
-            GALDEREN_Chk.sw_CAL = OpenFileAs(GALDEREN_FPath & StrFName & ".cal", 1, GALDEREN_Chk)
+            GALDEREN_Chk.sw_CAL = OpenFileAs(GALDEREN_CPATH & "Cal_Data.txt", 1, GALDEREN_Chk)
             If GALDEREN_Chk.sw_CAL = 0 Then
                 MRE_SW = GALDEREN_Chk.Clj.Sw_Marume
             End If
