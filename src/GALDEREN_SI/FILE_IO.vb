@@ -32,8 +32,9 @@ Partial Module FILE_IO
     End Function
 
     ''' <summary>
-    ''' Splits at the last backslash, and the path keeps it: "C:\D\a.ykz" gives "C:\D\" and "a.ykz".
-    ''' With no backslash the loop ends at 0, so the path is empty and the name is the whole string.
+    ''' Splits at the last backslash or slash (Mono's file dialogs give "/"), and the path keeps it:
+    ''' "C:\D\a.ykz" gives "C:\D\" and "a.ykz". With neither the loop ends at 0, so the path is
+    ''' empty and the name is the whole string.
     ''' </summary>
     Public Sub GetFilePath(ByVal Moji As String, ByRef FPath As String, ByRef FName As String)
         Dim i As Integer
@@ -44,7 +45,7 @@ Partial Module FILE_IO
             Exit Sub
         End If
         For i = Len(Moji) To 1 Step -1
-            If Mid(Moji, i, 1) = "\" Then Exit For
+            If Mid(Moji, i, 1) = "\" Or Mid(Moji, i, 1) = "/" Then Exit For
         Next
         FPath = Mid(Moji, 1, i)
         FName = Mid(Moji, i + 1)
@@ -110,10 +111,10 @@ Partial Module FILE_IO
         Loop While (Yn = 0)
         If StrFileName <> "" Then
             File_SaveData(StrFileName, 1, 1)
-            ' File_SaveData has just set GALDEREN_FTitle to the new name with its extension; cutting
-            ' four characters leaves the name for the ".cal" file.
+            ' File_SaveData has just set GALDEREN_FTitle to the new name with its extension. The new
+            ' file packs the work folder, so the results are read from its Cal_Data.txt, as Open does.
             StrFName = Left(GALDEREN_FTitle, Len(GALDEREN_FTitle) - 4)
-            GALDEREN_Chk.sw_CAL = OpenFileAs(GALDEREN_FPath & StrFName & ".cal", 1, GALDEREN_Chk)
+            GALDEREN_Chk.sw_CAL = OpenFileAs(GALDEREN_CPATH & "Cal_Data.txt", 1, GALDEREN_Chk)
             If GALDEREN_Chk.sw_CAL = 0 Then
                 MRE_SW = GALDEREN_Chk.Clj.Sw_Marume
             End If
@@ -184,7 +185,7 @@ Partial Module FILE_IO
         If StrConv(Right(StrOpenFileName, 3), vbLowerCase) = "ykz" Then
             ziji = 1
         Else
-            If StrConv(Right(StrOpenFileName, 3), vbLowerCase) = "galderen" Then
+            If StrConv(Right(StrOpenFileName, 8), vbLowerCase) = "galderen" Then
                 ziji = 1
             End If
         End If
@@ -202,8 +203,8 @@ Partial Module FILE_IO
 
         GetFilePath(StrOpenFileName, GALDEREN_FPath, GALDEREN_FTitle)
 
-        ' Assumes a four-character extension such as ".ykz".
-        StrFName = Left(GALDEREN_FTitle, Len(GALDEREN_FTitle) - 4)
+        ' The name without its extension, ".ykz" or ".galderen".
+        StrFName = Left(GALDEREN_FTitle, InStrRev(GALDEREN_FTitle, ".") - 1)
         ' Zipped files are unpacked into a cleared working folder and their result data is read
         ' from Cal_Data.txt. Any other file is read in place, with its results taken from the
         ' ".cal" file beside it.
@@ -334,10 +335,11 @@ Partial Module FILE_IO
         Dim MyArray As Object
 
         If GetSetting(ThisApp, ThisKey, "RecentFile1", "") <> Nothing Then
-            ' Each row is a key/value pair, and column 1 holds the file path.
+            ' The stored pairs give the count; each slot reads its own key, since the pairs come back
+            ' in no fixed order (Mono returns them in hash order).
             MyArray = GetAllSettings(ThisApp, ThisKey)
             For i As Integer = 0 To UBound(MyArray)
-                RecentFile(i + 1).Text = MyArray(i, 1)
+                RecentFile(i + 1).Text = GetSetting(ThisApp, ThisKey, "RecentFile" & i + 1, "")
                 RecentFile(i + 1).Visible = True
             Next
         End If
@@ -393,7 +395,7 @@ Partial Module FILE_IO
         If GetSetting(ThisApp, ThisKey_Imp, "RecentImpFile1", "") <> Nothing Then
             MyArray = GetAllSettings(ThisApp, ThisKey_Imp)
             For i As Integer = 0 To UBound(MyArray)
-                RecentImpFile(i + 1).Text = MyArray(i, 1)
+                RecentImpFile(i + 1).Text = GetSetting(ThisApp, ThisKey_Imp, "RecentImpFile" & i + 1, "")
                 RecentImpFile(i + 1).Visible = True
             Next
         End If
