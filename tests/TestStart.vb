@@ -40,12 +40,14 @@ Public Module TestStart
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
-        ' The UI thread leaves its message loop before the test domain unloads; aborting it inside
-        ' the loop can hang the unload under Mono.
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
-                                                             host.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
-                                                             t.Join(5000)
-                                                         End Sub
+        ' The UI thread leaves its message loop before the test domain unloads or the run ends;
+        ' aborting it inside the loop can hang the unload under Mono.
+        Dim leave As EventHandler = Sub()
+                                        host.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                        t.Join(5000)
+                                    End Sub
+        AddHandler AppDomain.CurrentDomain.DomainUnload, leave
+        AddHandler AppDomain.CurrentDomain.ProcessExit, leave
     End Sub
 
     Private Sub CloseModals(sender As Object, e As EventArgs)
