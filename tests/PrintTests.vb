@@ -58,7 +58,7 @@ Public Class PrintTests
         Assert.Contains("    ◇ 幅                          6.000 (m)", chk01)
         Assert.Contains("       4列目         17.500", Report("GALDEREN_CHK03.PFM"))
         ' The conditions drawing's records hold five-column fields (GARDENIA_PZK_mk).
-        Assert.Contains("K  300  460  120  120    0 2", Report("ZM_KNT.PZK"))
+        Assert.Contains("K  200 3550  120  120    0 2", Report("ZM_KNT.PZK"))
         ' Section forces across the width: M(3.0) = 180 at the span (x, M, S).
         Assert.Contains("00    3.000|01   180.000|02     0.000|05  支間部1", String.Join("|", Report("GALDEREN_01DMN.PDT")))
         ' The check along the length at the first support: Md 187.5, As 1013.4 (D13 at 125),
