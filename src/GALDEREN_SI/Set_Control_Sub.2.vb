@@ -9,6 +9,29 @@ Partial Module Set_Control_Sub
     '--------------------------------------------------
 
     ''' <summary>
+    ''' The frame every numeric input grid here shares: nCol text columns, nRow rows 18 high, row
+    ''' and column headers centred, the column header height fixed at HeadH.
+    ''' </summary>
+    Private Sub Set_Grid_Frame(ByVal Grid As AEC_GRID, ByVal nCol As Integer, ByVal nRow As Integer, ByVal HeadW As Integer, ByVal HeadH As Integer)
+        Dim r As Integer
+
+        With Grid
+            .Set_GridofRowCount_TxtAll(nCol)
+
+            .RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+            .ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+
+            .RowCount = nRow
+            .RowHeadersWidth = HeadW
+            .ColumnHeadersHeight = HeadH
+            For r = 0 To .RowCount - 1
+                .Rows(r).Height = 18
+            Next r
+        End With
+    End Sub
+
+    ''' <summary>
     ''' 荷重（等変分布荷重・集中荷重）入力グリッドをセットする。
     ''' Index 0 is the distributed-load table read as Xi, Qi, Xj, Qj (Set_Grid_GPow_Data /
     ''' Get_Grid_GPow_Data, Draw_Kju_Data), Index 1 the concentrated-load table ys, Pk, Mk. sw 0 is a
@@ -21,7 +44,6 @@ Partial Module Set_Control_Sub
     ''' <param name="sw">0:水平方向 1:鉛直方向</param>
     ''' <param name="Lbl">ヘルプメッセージを表示するステータスラベル</param>
     Public Sub Set_Grid_GPow(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal sw As Integer, ByVal Lbl As ToolStripStatusLabel)
-        Dim r As Integer
         Dim c As Integer
         Dim Mj(1) As String
 
@@ -33,30 +55,21 @@ Partial Module Set_Control_Sub
             Mj(1) = "右側作用"
         End If
 
+        Set_Grid_Frame(Grid, If(Index = 0, 4, 3), 50, 50, 56)
         With Grid
-            .RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-            .ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-
             Select Case Index
                 Case 0 '等変分布荷重
-                    .Set_GridofRowCount_TxtAll(4)
                     .Columns(0).HeaderText = Mj(0) & vbCr & "位置" & vbCr & "(m)"
                     .Columns(1).HeaderText = Mj(0) & vbCr & "荷重" & vbCr & "(kN/m²)"
                     .Columns(2).HeaderText = Mj(1) & vbCr & "位置" & vbCr & "(m)"
                     .Columns(3).HeaderText = Mj(1) & vbCr & "荷重" & vbCr & "(kN/m²)"
                     .AEC_GridName = "等変分布荷重"
                 Case 1 '集中荷重
-                    .Set_GridofRowCount_TxtAll(3)
                     .Columns(0).HeaderText = "作用" & vbCr & "位置" & vbCr & "(m)"
                     .Columns(1).HeaderText = "作用" & vbCr & "荷重" & vbCr & "(kN)"
                     .Columns(2).HeaderText = "作用" & vbCr & "モーメント" & vbCr & "(kN・m)"
                     .AEC_GridName = "集中荷重"
             End Select
-
-            .RowCount = 50
-            .RowHeadersWidth = 50
-            .ColumnHeadersHeight = 56
 
             ' Every column holds a number written as "##0.000", as the data routines do.
             For c = 0 To .Columns.Count - 1
@@ -64,10 +77,6 @@ Partial Module Set_Control_Sub
                 .Columns(c).DefaultCellStyle.Font = moFnt
                 .Set_KetaMoji(c, "##0.000", True)
             Next c
-            ' Row numbers are written by Set_Grid_GPow_Data for the filled rows only.
-            For r = 0 To .RowCount - 1
-                .Rows(r).Height = 18
-            Next r
 
             .AEC_HelpMsgCtl = Lbl
             .AEC_HelpMsgFlag = True
@@ -85,19 +94,10 @@ Partial Module Set_Control_Sub
     ''' <param name="sw">0:水平方向 1:鉛直方向</param>
     ''' <param name="Lbl">ヘルプメッセージを表示するステータスラベル</param>
     Public Sub Set_Grid_KuiTo(ByVal Grid As AEC_GRID, ByVal sw As Integer, ByVal Lbl As ToolStripStatusLabel)
-        Dim r As Integer
         Dim c As Integer
 
+        Set_Grid_Frame(Grid, 2, 60, 73, 42)
         With Grid
-            .Set_GridofRowCount_TxtAll(2)
-
-            .RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-            .ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-
-            .RowCount = 60
-            .RowHeadersWidth = 73
-            .ColumnHeadersHeight = 42
 
             .Columns(0).HeaderText = "M" & vbCr & "(kN・m)"
             If sw = 0 Then
@@ -111,9 +111,6 @@ Partial Module Set_Control_Sub
                 .Columns(c).DefaultCellStyle.Font = moFnt
                 .Set_KetaMoji(c, "###0.000", True)
             Next c
-            For r = 0 To .RowCount - 1
-                .Rows(r).Height = 18
-            Next r
 
             .AEC_GridName = "作用力"
             .AEC_HelpMsgCtl = Lbl
@@ -130,19 +127,10 @@ Partial Module Set_Control_Sub
     ''' </summary>
     ''' <param name="Grid">波条件グリッド</param>
     Public Sub Set_Grid_Hr(ByVal Grid As AEC_GRID)
-        Dim r As Integer
         Dim c As Integer
 
+        Set_Grid_Frame(Grid, 2, 20, 50, 42)
         With Grid
-            .Set_GridofRowCount_TxtAll(2)
-
-            .RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-            .ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-
-            .RowCount = 20
-            .RowHeadersWidth = 50
-            .ColumnHeadersHeight = 42
 
             .Columns(0).HeaderText = "波高" & vbCr & "H (m)"
             .Columns(0).Width = 70
@@ -154,9 +142,6 @@ Partial Module Set_Control_Sub
             For c = 0 To .Columns.Count - 1
                 .Columns(c).DefaultCellStyle.Font = moFnt
             Next c
-            For r = 0 To .RowCount - 1
-                .Rows(r).Height = 18
-            Next r
 
             .AEC_GridName = "波条件"
         End With
@@ -173,19 +158,10 @@ Partial Module Set_Control_Sub
     ''' <param name="Grid">荷重グリッド</param>
     ''' <param name="Index">0:波の山 1:波の谷</param>
     Public Sub Set_Grid_HrGPow(ByVal Grid As AEC_GRID, ByVal Index As Integer)
-        Dim r As Integer
         Dim c As Integer
 
+        Set_Grid_Frame(Grid, 4, 50, 50, 56)
         With Grid
-            .Set_GridofRowCount_TxtAll(4)
-
-            .RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-            .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-            .ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-
-            .RowCount = 50
-            .RowHeadersWidth = 50
-            .ColumnHeadersHeight = 56
 
             Select Case Index
                 Case 0
@@ -203,9 +179,6 @@ Partial Module Set_Control_Sub
                 .Columns(c).DefaultCellStyle.Font = moFnt
                 .Set_KetaMoji(c, "##0.000", True)
             Next c
-            For r = 0 To .RowCount - 1
-                .Rows(r).Height = 18
-            Next r
 
             .AEC_GridName = "等変分布荷重"
         End With
