@@ -12,7 +12,6 @@ Partial Public Class FrmR_Gnk
     ''' </summary>
     Public Sub Set_Control()
         Dim i As Integer
-        Dim j As Integer
 
         '照査グリッド（GridofGenk(I) は照査 I = 0 ～ 6）
         ReDim GridofGenk(6)
@@ -71,16 +70,8 @@ Partial Public Class FrmR_Gnk
             Set_Grid_TK(GridofGnkTK(i), i, m_Index)
         Next i
 
-        ' Combo 0 lists the bar sizes, combo 1 the same with "なし" first, so its SelectedIndex is
-        ' the HTK.TKei the Leave handler stores (0 none, k for tkK(k - 1)). Both stay hidden until
-        ' a double-click places one over a cell.
         For i = 0 To 1
-            Set_Cmb_TKK_Rst_List(Cmb_Edtg(i, 0), 0)
-            Set_Cmb_TKK_Rst_List(Cmb_Edtg(i, 1), 1)
-            For j = 0 To 1
-                Cmb_Edtg(i, j).Visible = False
-            Next j
-            Txt_Edtg(i).Visible = False
+            Set_Edit_Ctl(Cmb_Edtg(i, 0), Cmb_Edtg(i, 1), Txt_Edtg(i))
         Next i
 
     End Sub

@@ -12,7 +12,6 @@ Partial Public Class FrmR_Kyy
     ''' </summary>
     Public Sub Set_Control()
         Dim i As Integer
-        Dim j As Integer
 
         '許容応力度法の照査グリッド（0:曲げ 1:せん断）
         ReDim GridofKyoy(1)
@@ -66,16 +65,8 @@ Partial Public Class FrmR_Kyy
             Set_Grid_TK(GridofKyyTK(i), i, m_Index)
         Next i
 
-        ' Combo 0 lists the bar sizes, combo 1 the same with "なし" first, so its SelectedIndex is
-        ' the HTK.TKei the Leave handler stores (0 none, k for tkK(k - 1)). Both stay hidden until
-        ' a double-click places one over a cell.
         For i = 0 To 1
-            Set_Cmb_TKK_Rst_List(Cmb_Edtk(i, 0), 0)
-            Set_Cmb_TKK_Rst_List(Cmb_Edtk(i, 1), 1)
-            For j = 0 To 1
-                Cmb_Edtk(i, j).Visible = False
-            Next j
-            Txt_Edtk(i).Visible = False
+            Set_Edit_Ctl(Cmb_Edtk(i, 0), Cmb_Edtk(i, 1), Txt_Edtk(i))
         Next i
 
     End Sub

@@ -470,5 +470,18 @@ Module Inc_FrmR
 
     End Sub
 
+    ''' <summary>
+    ''' Readies one bar list's editors: combo 0 lists the bar sizes, combo 1 the same with "なし"
+    ''' first, so its SelectedIndex is the HTK.TKei the Leave handler stores (0 none, k for
+    ''' tkK(k - 1)). All stay hidden until a double-click places one over a cell.
+    ''' </summary>
+    Public Sub Set_Edit_Ctl(ByVal Cmb0 As ComboBox, ByVal Cmb1 As ComboBox, ByVal Txt As TextBox)
+        Set_Cmb_TKK_Rst_List(Cmb0, 0)
+        Set_Cmb_TKK_Rst_List(Cmb1, 1)
+        Cmb0.Visible = False
+        Cmb1.Visible = False
+        Txt.Visible = False
+    End Sub
+
 End Module
 End Namespace

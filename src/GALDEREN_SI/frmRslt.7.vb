@@ -131,19 +131,8 @@ Partial Public Class frmRslt
                 Set_Grid_TK(GridofGnkTK(k, i), i, k)
                 Set_Grid_TK(GridofKyyTK(k, i), i, k)
 
-                ' Combo 0 lists the bar sizes, combo 1 the same with "なし" first (its
-                ' SelectedIndex is the HTK.TKei stored). All editors stay hidden until a
-                ' double-click places one over a cell.
-                Set_Cmb_TKK_Rst_List(Cmb_Edtg(k, i, 0), 0)
-                Set_Cmb_TKK_Rst_List(Cmb_Edtg(k, i, 1), 1)
-                Set_Cmb_TKK_Rst_List(Cmb_Edtk(k, i, 0), 0)
-                Set_Cmb_TKK_Rst_List(Cmb_Edtk(k, i, 1), 1)
-                For j = 0 To 1
-                    Cmb_Edtg(k, i, j).Visible = False
-                    Cmb_Edtk(k, i, j).Visible = False
-                Next j
-                Txt_Edtg(k, i).Visible = False
-                Txt_Edtk(k, i).Visible = False
+                Set_Edit_Ctl(Cmb_Edtg(k, i, 0), Cmb_Edtg(k, i, 1), Txt_Edtg(k, i))
+                Set_Edit_Ctl(Cmb_Edtk(k, i, 0), Cmb_Edtk(k, i, 1), Txt_Edtk(k, i))
             Next i
         Next k
 
