@@ -17,7 +17,7 @@ Public Module CalcData
             Next
             .B_Length = 20 : .B_Widths = 6
             .Jobu_Up_z = 3 : .Jobu_Up_h = 3 : .Jobu_Dw = 1 : .K_TopPos = 1.2
-            .Fck = 24 : .Eck = 25 : .Ess = 200 : .Fyk = 345 : .Fuk = 490 : .SGm = 180
+            .Fck = 24 : .Eck = 25 : .Ess = 200 : .Fyk = 345 : .Fuk = 490
             .KuiNum(0) = 2 : .KuiNum(1) = 4
             .HK(0).KuiPos = If(across, {0.5, 5.5}).Concat({0.0}).ToArray()
             .HK(1).KuiPos = {2.5, 7.5, 12.5, 17.5, 0}
@@ -47,12 +47,10 @@ Public Module CalcData
                 GALDERENData.KMWS(0, x * 2 + k).Kss(0, 0) = sekkei
             Next
         Next
-        ' Limit states: load, member and structure factors 1.0, material factors 1.3 (concrete)
-        ' and 1.0 (steel), crack width 0.0035 c, stirrup stress limit 120 N/mm2; checks 0-4 on.
+        ' The template's load factors 1.00 and allowable rebar stress 180 N/mm2 are kept. Limit
+        ' states: member and structure factors 1.0, material factors 1.3 (concrete) and 1.0
+        ' (steel), crack width 0.0035 c, stirrup stress limit 120 N/mm2; checks 0-4 on.
         With GALDERENData.Gnk
-            For i As Integer = 0 To .GanmaF.Length - 1
-                .GanmaF(i \ 64, (i \ 4) Mod 16, i Mod 4) = 1
-            Next
             .GanmaM = New Double(,) {{1.3, 1.3, 1.3}, {1, 1, 1}}
             .GanmaB = New Double(,) {{1, 1, 1, 1}, {1, 1, 1, 1}, {1, 1, 1, 1}}
             .GanmaI = {1, 1, 1, 1, 1, 1}
@@ -216,6 +214,27 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Public Sub LimitState_ShelfFilledThroughTheEnabledBoxesOnly_PassesTheDataCheck()
+        Dim f As frmMain = MainForm()
+        OnUI(Sub()
+                 CalcData.Fill(f, 1)
+                 ' 棚式, then the load factors typed where the screen lets the user type.
+                 f.Opt_gm0014.Checked = True
+                 f.Tool_Bt6.PerformClick()
+                 Dim boxes() As TextBox = Enumerable.Range(500, 120).Select(Function(n) CType(f.Tab_gm(5).Controls.Find("Txt_gm0" & n, True)(0), TextBox)).ToArray()
+                 Assert.Contains(boxes, Function(b) Not b.Enabled)
+                 For Each b As TextBox In boxes.Where(Function(x) x.Enabled)
+                     b.Text = "1.10"
+                 Next
+                 ' The rebar's allowable stress box is for the allowable-stress method only.
+                 Assert.False(f.Txt_gm0012.Enabled)
+                 f.Tool_Bt1.PerformClick()
+                 Assert.Equal(4, GALDERENData.khn.sww)
+                 Assert.Equal(0, Data_Check(GALDERENData))
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FrameSolver_SimpleBeamCantileverAndSprings()
         Dim f As frmMain = MainForm()
         OnUI(Sub()
@@ -279,6 +298,7 @@ Public Class CalcTests
     Public Sub RebarEdit_ChangesTheCheckAndOkWritesItBack()
         Dim f As frmMain = MainForm()
         Dim before As String = "", after As String = "", again As String = ""
+        Dim okShown As Boolean
         OnModal = Function(m)
                       If m.Name <> "FrmRslt_B" Then Return False
                       Dim check As DataGridView = Page(m, "Tool_Bt8", "GridofKyoy1000")
@@ -298,7 +318,10 @@ Public Class CalcTests
                       cmb.SelectedIndex = cmb.FindString("  16")
                       GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cmb, {EventArgs.Empty})
                       after = Cells(tk, 2) & "|" & Cells(check, 1) & "|" & Cells(shear, 1)
-                      Find(Of Button)(m, "Btn_OK").PerformClick()
+                      ' OK lies within the window, below the pages, where the user can press it.
+                      Dim ok As Button = Find(Of Button)(m, "Btn_OK")
+                      okShown = m.ClientRectangle.Contains(m.RectangleToClient(ok.RectangleToScreen(ok.ClientRectangle)))
+                      ok.PerformClick()
                       Return True
                   End Function
         OnUI(Sub()
@@ -318,6 +341,7 @@ Public Class CalcTests
         Assert.Equal("16,13;－,－;125,125;6,6;－,－;125,125;10,10|187.500;1588.5;626.6;0.988;9.000;0.110;64.474;180.000;0.358|", after.Substring(0, after.LastIndexOf("|") + 1))
         Assert.Contains(";570.600;", after)
         Assert.Equal(after, again)
+        Assert.True(okShown)
         Assert.Contains("   1588.500,", File.ReadAllText(GALDEREN_CPATH & "Rky_Data.txt"))
     End Sub
 End Class

@@ -146,8 +146,11 @@ Public Class FileTests
         OnUI(Sub()
                  f.Txt_gm0000.Text = "変更した名称"
                  f.Txt_gm0001.Text = "99.5"
+                 ' the last project's results in the work folder
+                 File.WriteAllText(GALDEREN_CPATH & "Cal_Data.txt", "old results")
                  f.MenuItem_New.PerformClick()
              End Sub)
+        Assert.Empty(Directory.GetFiles(GALDEREN_CPATH))
         Assert.Equal(templateName, GALDERENData.khn.Name)
         Assert.Equal(templateName, f.Txt_gm0000.Text)
         Assert.NotEqual("99.500", f.Txt_gm0001.Text)
@@ -395,7 +398,11 @@ Public Class FileTests
     Public Sub DragDrop_OpensYkzAndImportsIyk()
         Dim f As frmMain = NewProject()
         Dim dir As String = TempDir()
+        Dim seen As Integer = Messages.Count
+        ' Unsaved changes: in evaluation mode a drop asks no save question, as Open doesn't.
+        OnUI(Sub() f.Txt_gm0000.Text = "未保存の変更")
         Assert.Equal(DragDropEffects.Copy, Drop(f, MakeYkz(dir, "ドロップ", "落とした", 4.5)))
+        Assert.DoesNotContain(Messages.Skip(seen), Function(m) m.Contains("保存しますか"))
         Assert.Equal("落とした", GALDERENData.khn.Name)
         Assert.Equal("落とした", f.Txt_gm0000.Text)
         Assert.Equal(frmMainName & "ドロップ", f.Text)
@@ -434,6 +441,8 @@ Public Class FileTests
     <Fact>
     Public Sub CombinationFile_SavedCmbLoadsBack()
         Dim f As frmMain = NewProject()
+        ' The last structure type, 胸壁・防潮堤.
+        OnUI(Sub() f.Opt_gm0017.Checked = True)
         Dim page As TabPage = CombinationPage(f)
         Dim cmb As String = TempDir() & "組合せ.cmb"
         Dim sww As Integer = GALDERENData.khn.sww
@@ -446,7 +455,7 @@ Public Class FileTests
         Assert.Equal(1, GALDERENData.KMWS(sww, 0).Kke(1, 2))
         Dim lines As String() = File.ReadAllLines(cmb, SJIS)
         Assert.Equal(1 + 4 * (1 + 8 + 5), lines.Length)
-        Assert.Equal(sww, CInt(Val(Left(lines(0), 11))))
+        Assert.Equal(ValToStr(7, "0", 11) & "     $胸壁・防潮堤", lines(0))
         ' The tick is taken away, and loading the file puts it back on the grid.
         ChooseFiles(cmb)
         OnUI(Sub()

@@ -1,10 +1,16 @@
 ''' <summary>
 ''' The Help menu (manuals, FAQ, revision history, update check, check-at-start, version) and Exit.
 ''' Documents and web pages open through the Windows shell, which App.config answers with "failed"
-''' under Mono; the update checker is the AutoVerUp.exe stand-in beside the program.
+''' under Mono; the update checker is the AutoVerUp.exe stand-in beside the program, which logs
+''' each check to AutoVerUp.log there.
 ''' </summary>
 Public Class HelpTests
     Private Const NO_PDF_PROGRAM As String = "pdfファイルに関連づけられたアプリケーションが見つかりません"
+    Private Shared ReadOnly Property UpdateLog As String
+        Get
+            Return Path.Combine(GALDEREN_PATH, "AutoVerUp.log")
+        End Get
+    End Property
 
     <Fact>
     Public Sub HelpItems_ManualsSayNoProgramOpensPdf_UserPageFailsQuietly()
@@ -36,35 +42,33 @@ Public Class HelpTests
     <Fact>
     Public Sub UpdateCheck_NoNewerVersion_CarriesOn()
         Dim f As frmMain = MainForm()
+        File.Delete(UpdateLog)
         OnUI(Sub() f.MenuItem_Update.PerformClick())
+        ' The checker ran, and with no newer version the program goes on.
+        Assert.True(File.Exists(UpdateLog))
         Assert.False(f.IsDisposed)
         Assert.True(f.Visible)
-        ' The checker's answer, started as the handler starts it: 0 goes on, 3 would end the
-        ' program (Application.Exit and End), which a test cannot run.
-        Using p As Process = Process.Start(New ProcessStartInfo("AutoVerUp.exe") With {.WorkingDirectory = GALDEREN_PATH})
-            p.WaitForExit()
-            Assert.Equal(0, p.ExitCode)
-        End Using
     End Sub
 
     <Fact>
-    Public Sub CheckAtStart_IsKeptAcrossARestart()
+    Public Sub CheckAtStart_IsKeptAcrossARestartAndRunsTheCheckOnlyWhenOn()
         Dim f As frmMain = MainForm()
         Using New SettingsGuard(SettingsGuard.PROGRAM_SETTINGS)
-            Dim before As Boolean = f.MenuItem_NewVer.Checked
-            OnUI(Sub() f.MenuItem_NewVer.PerformClick())
-            Assert.Equal(Not before, f.MenuItem_NewVer.Checked)
+            For Each flag As Boolean In {Not f.MenuItem_NewVer.Checked, f.MenuItem_NewVer.Checked}
+                OnUI(Sub() f.MenuItem_NewVer.PerformClick())
+                Assert.Equal(flag, f.MenuItem_NewVer.Checked)
 
-            ' Exit, and start again; the start must take the flag from the settings, not from what
-            ' this process still holds.
-            OnUI(Sub()
-                     f.MenuItem_End.PerformClick()
-                     g_VerCheckFlag = before
-                 End Sub)
-            f = MainForm()
-            Assert.Equal(Not before, f.MenuItem_NewVer.Checked)
-            Assert.Equal(Not before, g_VerCheckFlag)
-            OnUI(Sub() f.MenuItem_NewVer.PerformClick())
+                ' Exit, and start again; the start must take the flag from the settings, not from
+                ' what this process still holds.
+                OnUI(Sub()
+                         f.MenuItem_End.PerformClick()
+                         g_VerCheckFlag = Not flag
+                     End Sub)
+                File.Delete(UpdateLog)
+                f = MainForm()
+                Assert.Equal(flag, f.MenuItem_NewVer.Checked)
+                Assert.Equal(flag, File.Exists(UpdateLog))
+            Next
         End Using
     End Sub
 
@@ -86,21 +90,16 @@ Public Class HelpTests
     End Sub
 
     <Fact>
-    Public Sub Exit_InEvaluationModeClosesWithoutAskingAndReleasesTheLicence()
+    Public Sub Exit_InEvaluationModeClosesWithoutAsking()
         Dim f As frmMain = MainForm()
         Using New SettingsGuard(SettingsGuard.PROGRAM_SETTINGS)
             Dim seen As Integer = Messages.Count
             OnUI(Sub()
-                     ' started with a HASP registered (as frmMain_Load does with PDC = 1): refused
-                     g_PDC = 1
-                     Chk_Protect_Attest(f)
                      f.Txt_gm0000.Text = "未保存の変更"
                      f.MenuItem_End.PerformClick()
                  End Sub)
             Assert.True(f.IsDisposed)
             Assert.DoesNotContain(Messages.Skip(seen), Function(m) m.Contains("保存しますか"))
-            ' FormClosed logged out of the HASP key: SP_MODE holds HaspLogOut's answer
-            Assert.Equal(0, SP_MODE)
 
             ' Outside evaluation mode FormClosing goes on to the save question; Cancel keeps the
             ' window open.

@@ -61,6 +61,8 @@ Public Class PrintTests
         Assert.Contains("K  200 3550  120  120    0 2", Report("ZM_KNT.PZK"))
         ' Section forces across the width: M(3.0) = 180 at the span (x, M, S).
         Assert.Contains("00    3.000|01   180.000|02     0.000|05  支間部1", String.Join("|", Report("GALDEREN_01DMN.PDT")))
+        ' The header names the project without its extension (File > New's UNTITLED.GALDEREN).
+        Assert.EndsWith("        UNTITLED", Report("GALDEREN_01DMN.PDT")(1))
         ' The check along the length at the first support: Md 187.5, As 1013.4 (D13 at 125),
         ' σs 100.398 ≤ 180, as the calculation found.
         Dim kyk As String = String.Join("|", Report("GALDEREN_03KYK.PDT"))

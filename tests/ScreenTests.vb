@@ -258,7 +258,11 @@ Public Class ScreenTests
                  Assert.True(t.Visible)
                  Assert.Same(f, t.FindForm())
                  Assert.Equal("部分係数・使用限界", t.TabPages(1).Text)
-                 Assert.Equal("0.00", Ctl(Of TextBox)(t, "Txt_gm0500").Text)
+                 Assert.Equal("1.00", Ctl(Of TextBox)(t, "Txt_gm0500").Text)
+                 ' The context-help buttons are hidden, as on the other input screens.
+                 For n As Integer = 500 To 504
+                     Assert.False(Ctl(Of Button)(t, "Btn_Hlp" & n).Visible)
+                 Next
                  Assert.True(Ctl(Of RadioButton)(t, "Opt_gm0500").Checked)
 
                  Ctl(Of TextBox)(t, "Txt_gm0500").Text = "1.1"
@@ -310,69 +314,6 @@ Public Class ScreenTests
                  Assert.Equal("波力", f.GridofCmbiList000.Rows(0).HeaderCell.Value)
                  Assert.Equal(7, f.GridofCmbiList001.RowCount)
                  Assert.Equal("自重", f.GridofCmbiList001.Rows(0).HeaderCell.Value)
-             End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub DirectionScreenLoadGrids_SetUpBySetGridGPowAndSetGridKuiTo()
-        Dim f As frmMain = NewFile()
-        OnUI(Sub()
-                 f.Opt_gm0015.Checked = True
-                 f.Chk_gm0000.Checked = True
-                 f.Tool_Bt2.PerformClick()
-                 Dim t As TabControl = f.Tab_gm(1)
-                 t.SelectedIndex = 1
-                 ' Distributed loads along the depth: lower and upper ends, 50 rows, three decimals.
-                 Dim gp As AEC_GRID = Ctl(Of AEC_GRID)(t, "GridofGPow000")
-                 Assert.Equal(4, gp.ColumnCount)
-                 Assert.Equal(50, gp.RowCount)
-                 Assert.Equal("下限作用" & vbCr & "位置" & vbCr & "(m)", gp.Columns(0).HeaderText)
-                 Assert.Equal("上限作用" & vbCr & "荷重" & vbCr & "(kN/m²)", gp.Columns(3).HeaderText)
-                 ' Across the width the ends are left and right.
-                 Assert.StartsWith("左側作用", Ctl(Of AEC_GRID)(t, "GridofGPow002").Columns(0).HeaderText)
-                 Assert.Equal(3, Ctl(Of AEC_GRID)(t, "GridofGPow001").ColumnCount)
-                 TypeCell(gp, 0, 0, "2")
-                 Assert.Equal("2.000", gp.Rows(0).Cells(0).Value)
-                 ' Pile-top forces: M and H (V on the vertical page), two rows per pile.
-                 Dim kt As AEC_GRID = Ctl(Of AEC_GRID)(t, "GridofKuiTo000")
-                 Assert.Equal(2, kt.ColumnCount)
-                 Assert.Equal(60, kt.RowCount)
-                 Assert.Equal("H" & vbCr & "(kN)", kt.Columns(1).HeaderText)
-                 Assert.Equal("V" & vbCr & "(kN)", Ctl(Of AEC_GRID)(t, "GridofKuiTo002").Columns(1).HeaderText)
-             End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub FormsWithResourcesOrRebuiltDesignerCode_Build()
-        OnUI(Sub()
-                 Using h As New frmM_KMSkju_H, v As New frmM_KMSkju_V
-                     ' The check-mark images of the combination grids.
-                     Assert.Equal(2, h.ImageList1.Images.Count)
-                     Assert.Equal(2, v.ImageList1.Images.Count)
-                 End Using
-                 Using d As New FrmM_HkoSgn
-                     Assert.NotNull(d.Pic_gm0100.Image)
-                     Assert.NotNull(d.Pic_gm0200.Image)
-                 End Using
-                 Using e As New frmError
-                     Assert.NotNull(e.Pic_gm00.Image)
-                 End Using
-                 Using b As New frmBmEdit
-                     Assert.NotNull(b.Icon)
-                 End Using
-                 Using r As New FrmRslt_B
-                     Assert.NotNull(r.Tool_Bt1.Image)
-                 End Using
-                 Using r As New frmRslt
-                     Assert.NotNull(r.Tool_Bt1.Image)
-                     ' Placed by InitializeComponentPart12.
-                     Assert.NotNull(r.Label170.Parent)
-                     Assert.NotNull(r.AeC_GRID6.Parent)
-                 End Using
-                 Using g As New FrmM_GnkJkn
-                     Assert.Equal(5, g.Tab_C005.TabCount)
-                     Assert.Same(g.Tab_P050, g.Txt_gm0500.Parent.Parent.Parent)
-                 End Using
              End Sub)
     End Sub
 

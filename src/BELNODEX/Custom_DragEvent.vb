@@ -70,8 +70,10 @@ Module Custom_DragEvent
 			If data.Length = 1 Then
 				frmMain.ChkGALDERENData()
 				' A SaveCheck result of 2 abandons the drop before anything is loaded.
-				If CInt(SaveCheck()) = 2 Then
-					Exit Sub
+				If SP_MODE <> -1 Then
+					If CInt(SaveCheck()) = 2 Then
+						Exit Sub
+					End If
 				End If
 
 				' Same order as in DragEnter. If neither check accepts the file, nothing is

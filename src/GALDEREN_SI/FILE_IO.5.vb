@@ -17,10 +17,8 @@ Partial Module FILE_IO
                 sw.WriteLine(Format(Now, "yy/MM/dd"))
                 ' "hh" gives the 12-hour clock with no AM/PM marker.
                 sw.WriteLine(Format(Now, "hh:mm:ss"))
-                ' Drops a 4-character extension, e.g. "abc.cmb" becomes "abc"; a title shorter
-                ' than 4 characters raises an error, which is caught, and the later lines are not
-                ' written.
-                sw.WriteLine(Left(GALDEREN_FTitle, Len(GALDEREN_FTitle) - 4))
+                ' Drops the extension, e.g. "abc.galderen" becomes "abc", as File_Open_SetFMenu does.
+                sw.WriteLine(Left(GALDEREN_FTitle, InStrRev(GALDEREN_FTitle, ".") - 1))
                 sw.WriteLine(GALDEREN_FPath)
                 sw.Close()
             End Using
@@ -222,10 +220,11 @@ STT_KScode:
                         WC = ValToStr(GALDEREN.khn.sww, "0", 11) & "     $カーテン式・自立式（鋼管杭）"
                     Case 6
                         WC = ValToStr(GALDEREN.khn.sww, "0", 11) & "     $自立式（鋼矢板・鋼管矢板）"
+                    Case 7
+                        WC = ValToStr(GALDEREN.khn.sww, "0", 11) & "     $胸壁・防潮堤"
 
                 End Select
 
-                ' For a code outside 0 to 6, WC stays empty and the first line is blank.
                 cmb_file.WriteLine(WC)
 
 

@@ -254,6 +254,7 @@ Partial Module FILE_IO
 
         cmb_HR_n = -1
         ' Load the template from the program folder as the starting data.
+        DeleteFolder(GALDEREN_CPATH)
         GALDEREN_FTitle = "無題.galderen"
         ' クリエイトの引数
         OpenFileAs(GALDEREN_PATH + "\NewFile.galderen", 0, GALDERENData)

@@ -351,6 +351,11 @@ Partial Public Class FrmM_GnkJkn
         Put(Me.Pic_gm0600, "Pic_gm0600", Me.Tab_P054, 456, 72, 472, 448, Nothing)
         Me.Pic_gm0600.BackColor = Color.White : Me.Pic_gm0600.BorderStyle = BorderStyle.FixedSingle
 
+        ' The context-help buttons stay hidden, as on the other input screens.
+        For Each Btn As Button In {Me.Btn_Hlp500, Me.Btn_Hlp501, Me.Btn_Hlp502, Me.Btn_Hlp503, Me.Btn_Hlp504}
+            Btn.Visible = False
+        Next
+
         '
         'FrmM_GnkJkn
         '

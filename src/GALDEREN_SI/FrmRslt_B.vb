@@ -86,6 +86,8 @@ Public Class FrmRslt_B
         Me.SpC_gm0000.Left = 1
         ' This must come after the page locations are set, since Bottom depends on Location.
         Me.SpC_gm0000.Top = Tab_gm(0).Bottom
+        ' The window holds the pages and the OK/Cancel bar, however the fonts have scaled them.
+        Me.ClientSize = New Size(Math.Max(Me.ClientSize.Width, Math.Max(Tab_gm(0).Right, Me.SpC_gm0000.Right)), Math.Max(Me.ClientSize.Height, Me.SpC_gm0000.Bottom))
 
 
         For i = 0 To 7

@@ -502,6 +502,8 @@ Partial Public Class frmMain
 
         ' The splash form is released only once the main form is actually on screen.
         frmSplash.Dispose()
+        ' ヘルプ > 起動時に最新バージョンをチェック: the update check of ヘルプ > 最新バージョンの確認.
+        If g_VerCheckFlag Then MenuItem_Update_Click(Me, EventArgs.Empty)
 
     End Sub
 
