@@ -447,6 +447,9 @@ Public Class FileTests
         Dim cmb As String = TempDir() & "組合せ.cmb"
         Dim sww As Integer = GALDERENData.khn.sww
         Dim ultimate As GARDENIA_GRID = CType(page.Controls.Find("GridofCombi000", True)(0), GARDENIA_GRID)
+        ' The save button lies above the main window's status bar, where the user can press it.
+        Dim save As Button = CType(page.Controls.Find("Btn_gm0310", True)(0), Button)
+        Assert.True(OnUI(Function() f.RectangleToClient(save.RectangleToScreen(save.ClientRectangle)).Bottom <= f.StatusStrip1.Top))
         ChooseFiles(cmb)
         OnUI(Sub()
                  ultimate.ImgValue(1, 2) = True

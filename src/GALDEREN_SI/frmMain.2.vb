@@ -473,6 +473,8 @@ Partial Class frmMain
 
         ' Checking the first button raises CheckedChanged, which opens the first input tab.
         ToolBt(0).Checked = True
+        ' The window holds the pages above the status bar, however the fonts have scaled them.
+        Me.ClientSize = New Size(Me.ClientSize.Width, Math.Max(Me.ClientSize.Height, Tab_gm.Max(Function(t) t.Bottom) + StatusStrip1.Height))
 
         Me.StartPosition = FormStartPosition.CenterScreen
 
