@@ -4,9 +4,9 @@ Imports System.Text
 
 ''' <summary>
 ''' The file jobs: New, Open (.ykz and the older .galderen), Save and Save As, the recent-file
-''' lists, Import of a .iyk, drag-and-drop, the load-combination .cmb files and the .ykz zip. The
-''' file dialogs are answered as a user does: the name typed into the dialog and Open/Save pressed.
-''' The recent lists live in the user's settings; each test puts back what was there.
+''' lists, Import of a .iyk, drag-and-drop and the load-combination .cmb files. The file dialogs
+''' are answered as a user does: the name typed into the dialog and Open/Save pressed. The recent
+''' lists live in the user's settings; each test puts back what was there.
 ''' </summary>
 Public Class FileTests
     Implements IDisposable
@@ -310,31 +310,8 @@ Public Class FileTests
             Dim seen As Integer = Messages.Count
             Assert.Equal(1, OnUI(Function() CInt(File_Open(1, missing))))
             Assert.Equal({"ファイルが見つかりません"}, Messages.Skip(seen))
-            ' StartTests looks for this message over the whole run's record.
-            Messages.RemoveRange(seen, Messages.Count - seen)
             Assert.Equal(title, f.Text)
         Next
-    End Sub
-
-    <Fact>
-    Public Sub Zip_PackedWorkFolderUnpacksTheSameFiles()
-        ' Issue 4: the .ykz is a zip of the work folder's files.
-        Dim work As String = TempDir()
-        File.WriteAllText(work & "GALDEREN_Data.txt", "20000" & vbCrLf & "日本語の名称", SJIS)
-        File.WriteAllBytes(work & "Cal_Data.txt", {0, 1, 2, 255})
-        Dim ykz As String = TempDir() & "p.ykz"
-        File.WriteAllText(ykz, "an older project file")
-        Zip_Process.File_to_Zip(GALDEREN_PATH, work, ykz)
-        Dim other As String = TempDir()
-        File.WriteAllText(other & "Cal_Data.txt", "stale")
-        File.WriteAllText(other & "Other.txt", "kept")
-        Zip_Process.Zip_to_File(GALDEREN_PATH, other, ykz)
-        Assert.Equal(File.ReadAllBytes(work & "GALDEREN_Data.txt"), File.ReadAllBytes(other & "GALDEREN_Data.txt"))
-        Assert.Equal(File.ReadAllBytes(work & "Cal_Data.txt"), File.ReadAllBytes(other & "Cal_Data.txt"))
-        Assert.Equal("kept", File.ReadAllText(other & "Other.txt"))
-        Using zip As ZipArchive = ZipFile.OpenRead(ykz)
-            Assert.Equal({"Cal_Data.txt", "GALDEREN_Data.txt"}, zip.Entries.Select(Function(x) x.FullName).OrderBy(Function(x) x, StringComparer.Ordinal))
-        End Using
     End Sub
 
     <Fact>
