@@ -447,6 +447,8 @@ Partial Module Cal_Hari
                     dSegxp(0, 0) = maxpls(0)
                     dSegxp(1, 0) = maxpls(1)
                 Next j
+                m_dmaxSddsg(i, 0) = maxpls(0)
+                m_dmaxSddsg(i, 1) = maxpls(1)
 
                 ' This is a one-entry search. It keeps the same positive/negative and side
                 ' selection as the combination path.
@@ -485,7 +487,7 @@ Partial Module Cal_Hari
                     If Math.Abs(dsmaxp(k)) > Math.Abs(maxpls(k)) Or Math.Abs(dsmaxp(k) - maxpls(k)) < 0.0001 Then
                         m_dmaxSddsg(i, k) = dsmaxp(k)
 
-                        For j = 0 To nKe(i, 10) - 1
+                        For j = 0 To gKs(i, 10) - 1
                             m_dGfssg(i, j, k) = dGfsmegi(NNds(k), NNps(k, NNds(k)), j)
                             m_dSsgex(i, j, k) = dGfsmegp(NNds(k), NNps(k, NNds(k)), j)
                         Next j
