@@ -366,6 +366,7 @@ Module Draw_Gmn
         ' Drawing went only to Pic_bm; Invalidate asks the PictureBox to repaint so the result
         ' appears.
         Pic_gm.Invalidate()
+        Font.Dispose()
 
     End Sub
 
@@ -480,6 +481,8 @@ Module Draw_Gmn
         X3 = 15
         Y3 = 180
         Pic_bm.DrawString(St, Font, Brushes.Cyan, X3, Y3)
+        Font.Dispose()
+        myPen.Dispose()
 
 
         Pic_gm.Invalidate()
