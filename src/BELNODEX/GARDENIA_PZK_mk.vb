@@ -73,7 +73,7 @@ Partial Module GARDENIA_PZK_mk
             ' heights of it, the end is pushed past that gap so the two leaders stay apart.
             If (yy(0) - j) < CInt(dd_mz(0) * 1.6) Then
                 xx(2) = CInt(xx(1) - dd_mz(0) / 2)
-                yy(2) = j + CInt((d_mz(0) * 1.6))
+                yy(2) = j + CInt((dd_mz(0) * 1.6))
             Else
                 xx(2) = CInt(xx(1) - dd_mz(0) / 2)
                 yy(2) = yy(0)
