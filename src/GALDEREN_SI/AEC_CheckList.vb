@@ -202,6 +202,7 @@ Module GARDENIA_CheckList
             If (GALDEREN.khn.Sw_KntP_Hk(0, 0) <> 0 And GALDEREN.khn.Sw_KntP_D(0, 0) <> 0) Then
                 Line = "    水平"
                 PrintLine(fp4, Line)
+                chk_flg(0) = 1
             End If
             If (GALDEREN.khn.Sw_KntP_Hk(0, 1) <> 0 And GALDEREN.khn.Sw_KntP_D(0, 1) <> 0) Then
                 Line = "    鉛直"
