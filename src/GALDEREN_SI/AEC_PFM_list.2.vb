@@ -330,7 +330,7 @@ Partial Module AEC_PFM_list
         PrintLine(fp, buf)
         buf = ""
         PrintLine(fp, buf)
-        buf = "    f$Spcd$Z : 0.20(f'$Scd$Z)$U1/3$Z"
+        buf = "    f$Svcd$Z : 0.20(f'$Scd$Z)$U1/3$Z"
         PrintLine(fp, buf)
         ' Worked numbers: d = 1000 mm gives βd = 1.0 and d = 500 mm gives 2^(1/4) ≈ 1.19. The 1.5
         ' cap applies once d falls below about 198 mm (1000/1.5^4).
