@@ -155,7 +155,7 @@ Partial Module AEC_PFM_list
         PrintLine(fp, Str)
         Str = "RCF_HKY99.PFM"
         PrintLine(fp, Str)
-        Str = "25"
+        Str = "24"
         PrintLine(fp, Str)
         Str = ""
         PrintLine(fp, Str)
