@@ -353,7 +353,7 @@ Partial Module AEC_PFM_list
         PrintLine(fp, out_data)
 
 
-        out_data = "3,1,1,1"
+        out_data = "3,1,1"
         PrintLine(fp, out_data)
 
         out_data = "-$00,$20 ,$21 "
