@@ -685,9 +685,9 @@ Partial Module AEC_Print
                             PrintLine(fp, ktp_sftk) ' 2015.02.12
                             If sw = 0 Or sw = 2 Then
                                 If s = 0 Then
-                                    ktp_sftk = "00  せん断－上側"
+                                    ktp_sftk = "00  せん断－海側"
                                 Else
-                                    ktp_sftk = "00  せん断－下側"
+                                    ktp_sftk = "00  せん断－陸側"
                                 End If
                             Else
                                 If s = 0 Then
@@ -922,9 +922,9 @@ Partial Module AEC_Print
                             PrintLine(fp, ktp_sftk) ' 2015.02.12
                             If sw = 0 Or sw = 2 Then
                                 If s = 0 Then
-                                    ktp_sftk = "00  せん断－上側"
+                                    ktp_sftk = "00  せん断－海側"
                                 Else
-                                    ktp_sftk = "00  せん断－下側"
+                                    ktp_sftk = "00  せん断－陸側"
                                 End If
                             Else
                                 If s = 0 Then
