@@ -340,6 +340,7 @@ Partial Module AEC_Print
             AS_MSG_BOX.AS_MSG("DMGファイルが見つかりません", vbOKOnly, "エラー", Nothing)
             FileClose(M1)
             FileClose(M2)
+            FileClose(M3)
         End Try
     End Sub
 
