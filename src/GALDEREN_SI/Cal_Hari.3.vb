@@ -32,7 +32,7 @@ Partial Module Cal_Hari
             For i = 0 To 12
                 If Kei2 = TKK.tkK(i) Then Exit For
             Next
-            Cal_As_Pich = Cal_As_Pich + _
+            If i <= 12 Then Cal_As_Pich = Cal_As_Pich + _
                 funMarume(Math.PI * (TKK.ktk(i) ^ 2) / 4.0#, 3, MRE_SW) * Dnn
         End If
     End Function
@@ -58,7 +58,7 @@ Partial Module Cal_Hari
             For i = 0 To 12
                 If Kei2 = TKK.tkK(i) Then Exit For
             Next
-            Cal_As_TKHn = Cal_As_TKHn + _
+            If i <= 12 Then Cal_As_TKHn = Cal_As_TKHn + _
                 funMarume(Math.PI * (TKK.ktk(i) ^ 2) / 4.0#, 3, MRE_SW) * (Dnn - 1.0#)
         End If
     End Function
@@ -73,6 +73,7 @@ Partial Module Cal_Hari
             If Kei1 = TKK.tkK(i) Then Exit For
         Next
 
+        If i > 12 Then Return 0.0#
         Return Cal_HTK_As(Math.PI * (TKK.ktk(i) ^ 2) / 4.0#, Cple, Pich, Ssw, Hksw)
 
     End Function
