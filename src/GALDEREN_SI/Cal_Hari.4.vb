@@ -84,6 +84,8 @@ Partial Module Cal_Hari
                 ' The moment is scaled by 10^6 before dividing by the section terms.
                 dMml = Math.Abs(jbp.HRG.m_dMp(gosa, i) * 1000000.0#)
                 dkk = jbp.HRG.m_dkk(i)
+                ddy = jbp.m_ddy(i)
+                dd2 = jbp.m_dd2(i)
                 jbp.HRG.m_dSgca(gosa, i) = Marume.funMarume(dMml / jbp.m_db / ddy / ddy / jbp.HRG.m_dCc(i), 3, MRE_SW)
                 ' The stress used for the concrete fatigue range is 0.75 of the edge stress.
                 jbp.HRG.m_dSgcb(gosa, i) = Marume.funMarume(0.75 * jbp.HRG.m_dSgca(gosa, i), 3, MRE_SW)
@@ -126,6 +128,9 @@ Partial Module Cal_Hari
 
             For i = 0 To 1
                 dMml = Math.Abs(jbp.HRG.m_dMpg(i) * 1000000.0#)
+                dkk = jbp.HRG.m_dkk(i)
+                ddy = jbp.m_ddy(i)
+                dd2 = jbp.m_dd2(i)
                 jbp.HRG.m_dSgcp(i) = Marume.funMarume(dMml / jbp.m_db / ddy / ddy / jbp.HRG.m_dCc(i) * 3.0# / 4.0#, 3, MRE_SW)
                 jbp.HRG.m_dSgspe(i, 0) = Marume.funMarume(jbp.HRG.m_dSgcp(i) * dNe * (1.0# - dkk) / dkk, 3, MRE_SW)
                 jbp.HRG.m_dSgspe(i, 1) = Marume.funMarume(jbp.HRG.m_dSgcp(i) * dNe * (1.0# - dd2 / dkk / ddy), 3, MRE_SW)
@@ -187,21 +192,19 @@ Partial Module Cal_Hari
                     jbp.HRG.m_dZNic(i) = jbp.HRG.m_dZNic(i) + jbp.HRG.m_dNicb(gosa, i)
                 End If
             Next
-            For gosa = 0 To 1
-                ' When no case counts, the sum is zero and the strength check is skipped. Fcrd and
-                ' the ratio keep their previous values.
-                If jbp.HRG.m_dZNic(i) > 0.0# Then
-                    ' Strength at the summed cycles: k1·fcd·(1 - σp/fcd)·(1 - log10 ΣN / ka).
-                    ' Example: ΣN = 10^4 gives a last factor of 0.6.
-                    jbp.HRG.m_dFcrd(i) = dk1 * TKK.m_dFcd(2) * (1.0# - jbp.HRG.m_dSgcp(i) / TKK.m_dFcd(2)) * (1.0# - Math.Log10(jbp.HRG.m_dZNic(i)) / dka)
-                    jbp.HRG.m_dFcrd(i) = Marume.funMarume(jbp.HRG.m_dFcrd(i), 3, MRE_SW)
-                    ' Failure when γi·σrd / (frd / γb) > 1.
-                    jbp.HRG.hgSgFcrd(i) = GALDEREN.Gnk.GanmaI(5) * jbp.HRG.m_dSgcrd(i) / (jbp.HRG.m_dFcrd(i) / GALDEREN.Gnk.GanmaB(0, 3))
-                    If jbp.HRG.hgSgFcrd(i) > 1.0# Then
-                        Cal_Genk_Jbp_hg = Cal_Genk_Jbp_hg + 1
-                    End If
+            ' When no case counts, the sum is zero and the strength check is skipped. Fcrd and
+            ' the ratio keep their previous values.
+            If jbp.HRG.m_dZNic(i) > 0.0# Then
+                ' Strength at the summed cycles: k1·fcd·(1 - σp/fcd)·(1 - log10 ΣN / ka).
+                ' Example: ΣN = 10^4 gives a last factor of 0.6.
+                jbp.HRG.m_dFcrd(i) = dk1 * TKK.m_dFcd(2) * (1.0# - jbp.HRG.m_dSgcp(i) / TKK.m_dFcd(2)) * (1.0# - Math.Log10(jbp.HRG.m_dZNic(i)) / dka)
+                jbp.HRG.m_dFcrd(i) = Marume.funMarume(jbp.HRG.m_dFcrd(i), 3, MRE_SW)
+                ' Failure when γi·σrd / (frd / γb) > 1.
+                jbp.HRG.hgSgFcrd(i) = GALDEREN.Gnk.GanmaI(5) * jbp.HRG.m_dSgcrd(i) / (jbp.HRG.m_dFcrd(i) / GALDEREN.Gnk.GanmaB(0, 3))
+                If jbp.HRG.hgSgFcrd(i) > 1.0# Then
+                    Cal_Genk_Jbp_hg = Cal_Genk_Jbp_hg + 1
                 End If
-            Next
+            End If
 
             '                                                           'ｼｮﾀｲ Rｽﾞ   
             jbp.HRG.m_dFai(i) = jbp.m_dkmn(i)
@@ -339,7 +342,7 @@ Partial Module Cal_Hari
                 dAshk = jbp.HTK.Ashk
                 dPich = jbp.HTK.Pich
                 ' The lever arm is taken as d/1.15.
-                dDcc = ddy / 1.15
+                dDcc = jbp.m_ddy(i) / 1.15
                 ' α is recomputed from HTK.Kei and replaces the main-bar value for the stirrup
                 ' checks.
                 dalf = 1.0# * (0.81 - 0.003 * jbp.HTK.Kei)
@@ -361,7 +364,7 @@ Partial Module Cal_Hari
                     ' When shear is below k2·Vcd the stirrup stress is not positive. N is then 0,
                     ' and 326 excludes it.
                     If dSgwi > 0.0# And jbp.HRG.m_dSgwrd(i) > 0.0# Then
-                        dTul = 190.0# * 10.0# ^ dalf / Math.Abs(dSgwi) * (1.0# - jbp.HRG.m_dSgwrd(i) / TKK.m_dFud(2)) / GALDEREN.Gnk.GanmaM(1, 2)
+                        dTul = 190.0# * 10.0# ^ dalf / Math.Abs(dSgwi) * (1.0# - jbp.HRG.m_dSgwpd(i) / TKK.m_dFud(2)) / GALDEREN.Gnk.GanmaM(1, 2)
                     Else
                         dTul = 0.0#
                     End If
