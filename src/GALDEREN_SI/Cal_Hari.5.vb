@@ -170,9 +170,9 @@ Partial Module Cal_Hari
                         Exit For
                     End If
                 Next J
-                ' Above the last breakpoint the value is held at the table end (0.55 tension, 2.4
+                ' At or above the last breakpoint the value is held at the table end (0.55 tension, 2.4
                 ' shear).
-                If m_dFck > ckFa(4) Then m_dTuca(I) = ckFb(4)
+                If m_dFck >= ckFa(4) Then m_dTuca(I) = ckFb(4)
                 m_dTuca(I) = Marume.funMarume(m_dTuca(I), 2, MRE_SW)
             Next I
 
@@ -195,7 +195,7 @@ Partial Module Cal_Hari
                     Exit For
                 End If
             Next J
-            If m_dFck > ckFa(4) Then m_dSgca = ckFb(4)
+            If m_dFck >= ckFa(4) Then m_dSgca = ckFb(4)
             m_dSgca = Marume.funMarume(m_dSgca, 2, MRE_SW)
         End Sub
 
