@@ -687,6 +687,7 @@ Module Draw_Dat
                 Case 2
                     n = Grid2.CurrentCell.RowIndex
                     x1 = Val(Grid2.Rows(n).Cells(0).Value) : y1 = 0 : x2 = Val(Grid2.Rows(n).Cells(0).Value) : y2 = Val(Grid2.Rows(n).Cells(2).Value) * -1
+                    If y2 <= 0 Then n = -1 Else n = 1
                     zx0 = Int((x1 - x_min(sw1)) * z_scl(sw1)) + idX : zy0 = Int((y_max(sw1) - y1) * z_scl(sw1)) + idY
                     zx1 = Int((x2 - x_min(sw1)) * z_scl(sw1)) + idX : zy1 = y2 * y_scl(sw1) + Int(y_max(sw1) * z_scl(sw1)) + idY
                     '
@@ -836,6 +837,7 @@ Module Draw_Dat
                 Case 2
                     n = Grid2.CurrentCell.RowIndex
                     y1 = Val(Grid2.Rows(n).Cells(0).Value) : x1 = 0 : y2 = Val(Grid2.Rows(n).Cells(0).Value) : x2 = Val(Grid2.Rows(n).Cells(2).Value) * -1
+                    If x2 <= 0 Then n = -1 Else n = 1
                     zx0 = Int((x1 - x_min(sw1)) * z_scl(sw1)) + idX : zy0 = Int((y_max(sw1) - y1) * z_scl(sw1)) + idY
                     zx1 = x2 * y_scl(sw1) + Int((0 - x_min(sw1)) * z_scl(sw1)) + idX : zy1 = Int((y_max(sw1) - y2) * z_scl(sw1)) + idY
                     '
