@@ -806,7 +806,7 @@ Partial Module FILE_IO
                     Next i
                     A = sr.ReadLine()
                     GALDEREN.GHR.GPos_V(m1).npS = Val(Mid$(A, 1, 11))
-                    For i = 0 To GALDEREN.GHR.GPos_V(m1).npT - 1
+                    For i = 0 To GALDEREN.GHR.GPos_V(m1).npS - 1
                         A = sr.ReadLine()
                         GALDEREN.GHR.GPos_V(m1).ys(i) = Val(Mid$(A, 1, 11))
                         GALDEREN.GHR.GPos_V(m1).Pk(i) = Val(Mid$(A, 12, 11))
