@@ -1143,7 +1143,7 @@ Partial Module FILE_IO
                            & "     " & "$集中荷重作用数"
                     .WriteLine(Ch)
 
-                    For K = 0 To GALDEREN.GHR.GPos_V(J).npT - 1
+                    For K = 0 To GALDEREN.GHR.GPos_V(J).npS - 1
                         Ch = ""
                         Ch = Ch _
                             & StrTool.ValToStr(GALDEREN.GHR.GPos_V(J).ys(K), "##0.000")
@@ -1174,6 +1174,7 @@ Partial Module FILE_IO
             End If
 
         Catch ex As Exception
+            Call AS_MSG_BOX.AS_MSG("ファイルの保存に失敗しました" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "保存エラー")
         End Try
     End Sub
 
