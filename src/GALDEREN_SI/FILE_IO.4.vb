@@ -1053,8 +1053,8 @@ Partial Module FILE_IO
                                                 ErMsgMoji = "等変分布荷重が重複して入力されています" & Chr(13) & _
                                                 Gr_Moji(0, HCm(x).Cmb10_h(y))
                                                 ErMsgTitl = "【法直方向】－『荷重－水平方向』"
-                                                frmError.ShowDialog()
                                                 ErMsgPath = HlpPathM & "#page=" & PrePage + 5
+                                                frmError.ShowDialog()
                                                 GoTo ErrJp
                                             End If
                                         Next xx
