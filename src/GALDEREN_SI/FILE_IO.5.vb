@@ -15,8 +15,8 @@ Partial Module FILE_IO
         Try
             Using sw As New System.IO.StreamWriter("TIMEDATE", False, Encoding.GetEncoding("Shift-JIS"))
                 sw.WriteLine(Format(Now, "yy/MM/dd"))
-                ' "hh" gives the 12-hour clock with no AM/PM marker.
-                sw.WriteLine(Format(Now, "hh:mm:ss"))
+                ' "HH" gives the 24-hour clock.
+                sw.WriteLine(Format(Now, "HH:mm:ss"))
                 ' Drops the extension, e.g. "abc.galderen" becomes "abc", as File_Open_SetFMenu does.
                 sw.WriteLine(Left(GALDEREN_FTitle, InStrRev(GALDEREN_FTitle, ".") - 1))
                 sw.WriteLine(GALDEREN_FPath)
@@ -129,8 +129,8 @@ STT_KScode:
 
         Open_File_KMWS = 0
 
-        ' Any read error is swallowed, so a short or malformed file can leave KMWS partly
-        ' overwritten with no message.
+        ' A read error is reported and -1 returned, but a short or malformed file can leave KMWS
+        ' partly overwritten.
         Try
             'open file
             Using cmb_file As New System.IO.StreamReader _
@@ -181,7 +181,8 @@ STT_KScode:
                 Next ii
             End Using
         Catch ex As Exception
-
+            Call AS_MSG_BOX.AS_MSG("ファイルの読み込みに失敗しました" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "読込エラー")
+            Open_File_KMWS = -1
         End Try
 
     End Function
@@ -275,7 +276,8 @@ STT_KScode:
                 cmb_file.Close()
             End Using
         Catch ex As Exception
-
+            Call AS_MSG_BOX.AS_MSG("ファイルの保存に失敗しました" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "保存エラー")
+            Save_File_KMWS = -1
         End Try
 
     End Function
