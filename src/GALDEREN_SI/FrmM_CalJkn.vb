@@ -525,7 +525,7 @@ Partial Public Class FrmM_CalJkn
         ' Drops the selection a double-click makes.
         tmptxt.SelectionLength = 0
     End Sub
-    Private Sub Txt_gm0400_MouseMove(sender As Object, e As MouseEventArgs) Handles Txt_gm0403.MouseDown, Txt_gm0402.MouseDown, Txt_gm0401.MouseDown, Txt_gm0400.MouseMove
+    Private Sub Txt_gm0400_MouseMove(sender As Object, e As MouseEventArgs) Handles Txt_gm0403.MouseDown, Txt_gm0402.MouseDown, Txt_gm0401.MouseDown, Txt_gm0400.MouseDown
         Dim tmptxt As TextBox
         tmptxt = CType(sender, TextBox)
         tmptxt.SelectAll()
