@@ -546,7 +546,7 @@ Partial Public Class FrmM_HkoSgn
         Grid = DirectCast(sender, AEC_GRID)
         N = CInt(Val(Mid(Grid.Name, 13, 2)))
         If ((e.KeyChar >= "0"c And e.KeyChar <= "9"c) Or e.KeyChar = " "c) AndAlso _
-           ((Grid.CurrentCell.RowIndex = 0) Or (Grid.CurrentCell.RowIndex = 1) Or (Grid.CurrentCell.RowIndex = 4) Or (Grid.CurrentCell.RowIndex = 5)) Then
+           ((Grid.CurrentCell.RowIndex = 0) Or (Grid.CurrentCell.RowIndex = 1) Or (Grid.CurrentCell.RowIndex = 5)) Then
             If Grid.CurrentCell.Value <> "──" Then
                 Cs = Grid.CurrentCell.Value
                 ' Rows 0 and 4 use list 0, and the others use list 1.
