@@ -563,6 +563,7 @@ Partial Public Class FrmR_Gnk
                     ' Items are matched by numeric value, not by text.
                     If Val(s) = Val(Cmb_Edtg(ky, 0).Items(i1)) Then Exit For
                 Next
+                If i1 > Cmb_Edtg(ky, 0).Items.Count - 1 Then i1 = 0
                 Cmb_Edtg(ky, 0).Text = CStr(Cmb_Edtg(ky, 0).Items(i1))
                 Cmb_Edtg(ky, 0).Left = CInt(tx)
                 Cmb_Edtg(ky, 0).Top = CInt(ty)
@@ -578,6 +579,7 @@ Partial Public Class FrmR_Gnk
                     For i1 = 1 To Cmb_Edtg(ky, 1).Items.Count - 1
                         If Val(s) = Val(Cmb_Edtg(ky, 1).Items(i1)) Then Exit For
                     Next
+                    If i1 > Cmb_Edtg(ky, 1).Items.Count - 1 Then i1 = 0
                 End If
                 Cmb_Edtg(ky, 1).Text = CStr(Cmb_Edtg(ky, 1).Items(i1))
                 Cmb_Edtg(ky, 1).Left = CInt(tx)
@@ -598,6 +600,7 @@ Partial Public Class FrmR_Gnk
                     For i1 = 1 To Cmb_Edtg(ky, 1).Items.Count - 1
                         If Val(s) = Val(Cmb_Edtg(ky, 1).Items(i1)) Then Exit For
                     Next
+                    If i1 > Cmb_Edtg(ky, 1).Items.Count - 1 Then i1 = 0
                 End If
                 Cmb_Edtg(ky, 1).Text = CStr(Cmb_Edtg(ky, 1).Items(i1))
                 Cmb_Edtg(ky, 1).Left = CInt(tx)
