@@ -132,6 +132,10 @@ Partial Public Class FrmR_Gnk
                     For I = KOfJBP To J - 1
                         AEC_Print.Pkd(m_Index).jbp(I).HTK.Kei = Mkeisu
                         AEC_Print.Pkd(m_Index).jbp(I).HTK.TKei = KTj
+                        If AEC_Print.Pkd(m_Index).jbp(I).HTK.Pich = 0 Or AEC_Print.Pkd(m_Index).jbp(I).HTK.Cple = 0 Then
+                            AEC_Print.Pkd(m_Index).jbp(I).HTK.Kei = 0
+                            AEC_Print.Pkd(m_Index).jbp(I).HTK.TKei = 0
+                        End If
                         For J = 0 To 1
                             Cal_Hari.SetCal_Jbp_TKK(AEC_Print.Pkd(m_Index).jbp(I), HaichiGyo, sw_TK_hs, GALDEREN_Chk.khn.Sw_Sekkei, GALDEREN_Chk.Clj.sw_KyAHkS)
                             Cal_Hari.Cal_Genk_Jbp_eg(AEC_Print.Pkd(m_Index).jbp(I), GALDEREN_Chk, J, GALDEREN_Chk.Clj.sw_Genk(0), GALDEREN_Chk.Clj.sw_Genk(1), GALDEREN_Chk.Clj.sw_Asn_kt)
@@ -242,7 +246,12 @@ Partial Public Class FrmR_Gnk
 
                 If GALDEREN_Chk.Clj.Sw_BZ_Cal = 0 Then
                     For I = 0 To AEC_Print.Pkd(m_Index).jbp.Length - 1
-                        AEC_Print.Pkd(m_Index).jbp(I).Pich(IndexJBP) = d_sg
+                        Select Case sw_TK_hs
+                            Case 0
+                                AEC_Print.Pkd(m_Index).jbp(I).Pich(IndexJBP) = d_sg
+                            Case Else
+                                AEC_Print.Pkd(m_Index).jbp(I).TKHn(IndexJBP) = d_sg
+                        End Select
                         Cal_Hari.SetCal_Jbp_TKK(AEC_Print.Pkd(m_Index).jbp(I), IndexJBP, sw_TK_hs, GALDEREN_Chk.khn.Sw_Sekkei, GALDEREN_Chk.Clj.sw_KyAHkS)
                         Cal_Hari.Cal_Genk_Jbp_eg(AEC_Print.Pkd(m_Index).jbp(I), GALDEREN_Chk, IndexJBP, GALDEREN_Chk.Clj.sw_Genk(0), GALDEREN_Chk.Clj.sw_Genk(1), GALDEREN_Chk.Clj.sw_Asn_kt)
                         Cal_Hari.Cal_Genk_Jbp_sg(AEC_Print.Pkd(m_Index).jbp(I), GALDEREN_Chk, IndexJBP, GALDEREN_Chk.Clj.sw_Genk(2), GALDEREN_Chk.Clj.sw_Genk(3), GALDEREN_Chk.Clj.sw_Genk(4), GALDEREN_Chk.Gnk.sw_KBR_mx, m_Index)
@@ -251,7 +260,12 @@ Partial Public Class FrmR_Gnk
                     Next I
                 ElseIf GALDEREN_Chk.Clj.Sw_BZ_Cal = 1 Then
                     For I = KOfJBP To J - 1
-                        AEC_Print.Pkd(m_Index).jbp(I).Pich(IndexJBP) = d_sg
+                        Select Case sw_TK_hs
+                            Case 0
+                                AEC_Print.Pkd(m_Index).jbp(I).Pich(IndexJBP) = d_sg
+                            Case Else
+                                AEC_Print.Pkd(m_Index).jbp(I).TKHn(IndexJBP) = d_sg
+                        End Select
                         Cal_Hari.SetCal_Jbp_TKK(AEC_Print.Pkd(m_Index).jbp(I), IndexJBP, sw_TK_hs, GALDEREN_Chk.khn.Sw_Sekkei, GALDEREN_Chk.Clj.sw_KyAHkS)
                         Cal_Hari.Cal_Genk_Jbp_eg(AEC_Print.Pkd(m_Index).jbp(I), GALDEREN_Chk, IndexJBP, GALDEREN_Chk.Clj.sw_Genk(0), GALDEREN_Chk.Clj.sw_Genk(1), GALDEREN_Chk.Clj.sw_Asn_kt)
                         Cal_Hari.Cal_Genk_Jbp_sg(AEC_Print.Pkd(m_Index).jbp(I), GALDEREN_Chk, IndexJBP, GALDEREN_Chk.Clj.sw_Genk(2), GALDEREN_Chk.Clj.sw_Genk(3), GALDEREN_Chk.Clj.sw_Genk(4), GALDEREN_Chk.Gnk.sw_KBR_mx, m_Index)
