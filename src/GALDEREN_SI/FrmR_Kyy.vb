@@ -430,11 +430,11 @@ Public Class FrmR_Kyy
                 pp = 0
             End If
             ' SLGd marks which side holds the selection. The other side's flag is cleared together
-            ' with the selection in GridofKyoy(pp).
+            ' with the selection in GridofKyyTK(pp).
             SLGd(p) = True
             If SLGd(pp) Then
-                If Not IsNothing(GridofKyoy(pp).CurrentCell) Then
-                    GridofKyoy(pp).CurrentCell.Selected = False
+                If Not IsNothing(GridofKyyTK(pp).CurrentCell) Then
+                    GridofKyyTK(pp).CurrentCell.Selected = False
                 End If
                 SLGd(pp) = False
             End If
