@@ -96,7 +96,7 @@ Partial Module GARDENIA_PFM_list
 
         buf = "GALDEREN_EGK01.PFM"
         PrintLine(fp, buf)
-        buf = "28"
+        buf = "38"
         PrintLine(fp, buf)
         buf = "　せん断に対する検討"
         PrintLine(fp, buf)
