@@ -23,6 +23,9 @@ Partial Module GARDENIA_PFM_list
         w_s = "1"
         PrintLine(fp, w_s)
 
+        w_s = "    $00^^^^^^^^^^^^^^^"
+        PrintLine(fp, w_s)
+
         w_s = "$E"
         PrintLine(fp, w_s)
 
@@ -123,7 +126,7 @@ Partial Module GARDENIA_PFM_list
 
         ' Each branch writes one header line, keeping the count of 5 valid.
         If sw = 2 Then
-            w_s = "                                        断面破壊   使用性   疲労限界"
+            w_s = "                                        断面破壊   使用性   疲労破壊"
             PrintLine(fp, w_s)
         Else
             w_s = "                                        終局限界  使用限界  疲労限界"
