@@ -36,9 +36,10 @@ Partial Module GARDENIA_PZK_mk
                     End If
                 End If
             Next
-            FileClose(ft)
 
         Catch ex As Exception
+        Finally
+            FileClose(ft)
         End Try
 
 
@@ -89,8 +90,9 @@ Partial Module GARDENIA_PZK_mk
             mkBZ_max_min(jbp)
             mk_BZ_scl()
             mk_BZ_jbp(ft, sw, jbp)
-            FileClose(ft)
         Catch ex As Exception
+        Finally
+            FileClose(ft)
         End Try
 
     End Sub
