@@ -476,6 +476,7 @@ mkp_mem_list_end:
             AS_MSG("HMEファイルが見つかりません", MsgBoxStyle.OkOnly, "エラー")
             FileClose(Knt)
             FileClose(ksp)
+            FileClose(MNsw)
         End Try
     End Sub
 
