@@ -22,8 +22,8 @@ Partial Module AEC_Print
             sw_M(i) = 0
         Next
         ' Row count for the $R header, worked out before anything is written. It starts at 3, adds
-        ' 1 per active case and 1 per nonzero extreme, or 2 when nKe(k, 8) is nonzero. Keep it in
-        ' step with the second loop.
+        ' 1 per active case and 1 per nonzero extreme, or 2 when nKe(k, 8) is nonzero and
+        ' Sw_Set_PVal is on. Keep it in step with the second loop.
         j = 3
         For k = 0 To 6
             If (nKe(k, 10) > 0) Then
@@ -31,13 +31,13 @@ Partial Module AEC_Print
                 If (p = 0) Then
                     For i = 0 To 1
                         If (jbp.m_dmaxMddeg(k, i) <> 0) Then
-                            If (nKe(k, 8) = 0) Then j = j + 1 Else j = j + 2
+                            If (nKe(k, 8) = 0 Or GALDEREN.Clj.Sw_Set_PVal = 0) Then j = j + 1 Else j = j + 2
                         End If
                     Next i
                 Else
                     For i = 0 To 1
                         If (jbp.m_dmaxSddeg(k, i) <> 0) Then
-                            If (nKe(k, 8) = 0) Then j = j + 1 Else j = j + 2
+                            If (nKe(k, 8) = 0 Or GALDEREN.Clj.Sw_Set_PVal = 0) Then j = j + 1 Else j = j + 2
                         End If
                     Next i
                 End If
