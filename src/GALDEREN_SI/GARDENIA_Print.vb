@@ -175,7 +175,7 @@ Partial Module AEC_Print
             ln = "07  (kN・m)"
             PrintLine(wfp, ln)
             For i = 0 To cj.Length - 1
-                If cj(i).Pkk <> 0 Or cj(i).Mkk <> 0 Then
+                If Math.Abs(cj(i).Pkk) > 0.0001 Or Math.Abs(cj(i).Mkk) > 0.0001 Then
                     ln = "$0  GALDEREN_SGN08.PFM"
                     PrintLine(wfp, ln)
                     ln = "00  " & CStr(i + 1)
