@@ -5,7 +5,7 @@ Module Include
     ''' </summary>
     Public Const PROCESS_QUERY_INFORMATION = &H400
 
-    Declare Function GetExitCodeProcess& Lib "kernel32" (ByVal hProcess As Long, ByVal lpExitCode As Long)
+    Declare Function GetExitCodeProcess& Lib "kernel32" (ByVal hProcess As Long, ByRef lpExitCode As Long)
     Declare Function OpenProcess& Lib "kernel32" (ByVal dwDesiredAccess As Long, ByVal bInheritHandle As Long, ByVal dwProcessId As Long)
     Declare Function GetDesktopWindow Lib "user32" () As Integer 'デスクトップのハンドル取得関数
     ''' <summary>
@@ -408,14 +408,18 @@ ByVal nShowCmd As Integer) As Integer
                         ' Members k and above are shifted up by one, from the top down, so no
                         ' entry is overwritten before it is copied. Afterwards Mem(k+1) holds the
                         ' old span of Mem(k), and the next two lines cut that span at the new
-                        ' joint. Only sp and ep are moved by the shift.
+                        ' joint. The shift moves sp, ep, Qi and Qj.
                         For m = MemNum - 1 To k Step -1
                             Mem(m + 1).sp = Mem(m).sp
                             Mem(m + 1).ep = Mem(m).ep
+                            Mem(m + 1).Qi = Mem(m).Qi
+                            Mem(m + 1).Qj = Mem(m).Qj
                         Next
 
                         Mem(k).ep = JNum
                         Mem(k + 1).sp = JNum
+                        Mem(k + 1).Qi = 0
+                        Mem(k + 1).Qj = 0
 
                         ' The start value goes to the right part, which now begins at the new
                         ' joint.
@@ -462,10 +466,14 @@ ByVal nShowCmd As Integer) As Integer
                         For m = MemNum - 1 To k Step -1
                             Mem(m + 1).sp = Mem(m).sp
                             Mem(m + 1).ep = Mem(m).ep
+                            Mem(m + 1).Qi = Mem(m).Qi
+                            Mem(m + 1).Qj = Mem(m).Qj
                         Next
 
                         Mem(k).ep = JNum
                         Mem(k + 1).sp = JNum
+                        Mem(k + 1).Qi = 0
+                        Mem(k + 1).Qj = 0
 
                         ' The end value goes to the left part, which now ends at the new joint.
                         Mem(k).Qj += GALDEREN.jbk(sw).GPos_V(ii(j)).Qj(i)
@@ -526,6 +534,8 @@ ByVal nShowCmd As Integer) As Integer
                         For m = MemNum - 1 To k Step -1
                             Mem(m + 1).sp = Mem(m).sp
                             Mem(m + 1).ep = Mem(m).ep
+                            Mem(m + 1).Qi = Mem(m).Qi
+                            Mem(m + 1).Qj = Mem(m).Qj
                         Next
 
                         Mem(k).ep = JNum
