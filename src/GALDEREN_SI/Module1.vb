@@ -43,7 +43,7 @@ Partial Module AEC_PFM_list
         st = "$E" : PrintLine(fp, st)
 
         st = "GALDEREN_RST03.PFM" : PrintLine(fp, st)
-        st = "1,4,1,0" : PrintLine(fp, st)
+        st = "2,4,1,0" : PrintLine(fp, st)
         st = "20,14,22,22" : PrintLine(fp, st)
         st = "3,@,3,3" : PrintLine(fp, st)
         st = "$00,@,$10,$20" : PrintLine(fp, st)
