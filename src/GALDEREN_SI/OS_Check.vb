@@ -6,6 +6,7 @@ Module OS_Check
     ''' The field order and sizes follow the native OSVERSIONINFOEX layout that RtlGetVersion fills.
     ''' Changing one field shifts every later one.
     ''' </summary>
+    <System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, CharSet:=System.Runtime.InteropServices.CharSet.Unicode)>
     Public Structure OSVERSIONINFOEX
         Public dwOSVersionInfoSize As Integer
         Public dwMajorVersion As Integer
