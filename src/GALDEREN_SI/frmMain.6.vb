@@ -257,6 +257,7 @@ Partial Public Class frmMain
             Call Disp_Rslt()
 
         Catch exCal As Exception
+            AS_MSG_BOX.AS_MSG(exCal.Message, MsgBoxStyle.OkOnly, "鋼管式・矢板式上部工", Nothing)
             FileClose(np10(0))
             FileClose(np10(1))
             FileClose(np10(2))
@@ -279,6 +280,7 @@ Partial Public Class frmMain
         ' nothing to show.
         If GALDEREN_Chk.sw_CAL Then
             AS_MSG_BOX.AS_MSG("計算が行われていません", MsgBoxStyle.OkOnly, "メッセージ", Nothing)
+            Me.Enabled = True
             Exit Sub
         End If
 
