@@ -245,6 +245,7 @@ ExitSub:
                         Exit For
                     End If
                 Next
+                If GyoU > Cmb_Edtg(j, i, 0).Items.Count - 1 Then GyoU = 0
                 Cmb_Edtg(j, i, 0).Text = Cmb_Edtg(j, i, 0).Items(GyoU)
                 Cmb_Edtg(j, i, 0).Left = KX
                 Cmb_Edtg(j, i, 0).Top = KY
@@ -262,6 +263,7 @@ ExitSub:
                         End If
                     Next
                 End If
+                If GyoU > Cmb_Edtg(j, i, 1).Items.Count - 1 Then GyoU = 0
                 Cmb_Edtg(j, i, 1).Text = Cmb_Edtg(j, i, 1).Items(GyoU)
                 Cmb_Edtg(j, i, 1).Left = KX
                 Cmb_Edtg(j, i, 1).Top = KY
@@ -287,6 +289,7 @@ ExitSub:
                         End If
                     Next
                 End If
+                If GyoU > Cmb_Edtg(j, i, 1).Items.Count - 1 Then GyoU = 0
                 Cmb_Edtg(j, i, 1).Text = Cmb_Edtg(j, i, 1).Items(GyoU)
                 Cmb_Edtg(j, i, 1).Left = KX
                 Cmb_Edtg(j, i, 1).Top = KY
@@ -341,6 +344,7 @@ ExitSub:
                         Exit For
                     End If
                 Next
+                If GyoU > Cmb_Edtk(j, i, 0).Items.Count - 1 Then GyoU = 0
                 Cmb_Edtk(j, i, 0).Text = Cmb_Edtk(j, i, 0).Items(GyoU)
                 Cmb_Edtk(j, i, 0).Left = KX
                 Cmb_Edtk(j, i, 0).Top = KY
@@ -358,6 +362,7 @@ ExitSub:
                         End If
                     Next
                 End If
+                If GyoU > Cmb_Edtk(j, i, 1).Items.Count - 1 Then GyoU = 0
                 Cmb_Edtk(j, i, 1).Text = Cmb_Edtk(j, i, 1).Items(GyoU)
                 Cmb_Edtk(j, i, 1).Left = KX
                 Cmb_Edtk(j, i, 1).Top = KY
@@ -382,6 +387,7 @@ ExitSub:
                         End If
                     Next
                 End If
+                If GyoU > Cmb_Edtk(j, i, 1).Items.Count - 1 Then GyoU = 0
                 Cmb_Edtk(j, i, 1).Text = Cmb_Edtk(j, i, 1).Items(GyoU)
                 Cmb_Edtk(j, i, 1).Left = KX
                 Cmb_Edtk(j, i, 1).Top = KY
