@@ -499,6 +499,7 @@ Public Class FrmR_Kyy
                         Exit For
                     End If
                 Next
+                If i > Cmb_Edtk(p, 0).Items.Count - 1 Then i = 0
                 Cmb_Edtk(p, 0).Text = Cmb_Edtk(p, 0).Items(i)
                 Cmb_Edtk(p, 0).Left = c_l
                 Cmb_Edtk(p, 0).Top = c_t
@@ -521,6 +522,7 @@ Public Class FrmR_Kyy
                     Next
 
                 End If
+                If i > Cmb_Edtk(p, 1).Items.Count - 1 Then i = 0
                 Cmb_Edtk(p, 1).Text = Cmb_Edtk(p, 1).Items(i)
                 Cmb_Edtk(p, 1).Left = c_l
                 Cmb_Edtk(p, 1).Top = c_t
@@ -549,6 +551,7 @@ Public Class FrmR_Kyy
                     Next
 
                 End If
+                If i > Cmb_Edtk(p, 1).Items.Count - 1 Then i = 0
                 Cmb_Edtk(p, 1).Text = Cmb_Edtk(p, 1).Items(i)
                 Cmb_Edtk(p, 1).Left = c_l
                 Cmb_Edtk(p, 1).Top = c_t
@@ -671,6 +674,10 @@ Public Class FrmR_Kyy
                     For n = 0 To Pkd(m_Index).jbp.Length - 1
                         Pkd(m_Index).jbp(n).HTK.Kei = v
                         Pkd(m_Index).jbp(n).HTK.TKei = Skey
+                        If Pkd(m_Index).jbp(n).HTK.Pich = 0 Or Pkd(m_Index).jbp(n).HTK.Cple = 0 Then
+                            Pkd(m_Index).jbp(n).HTK.Kei = 0
+                            Pkd(m_Index).jbp(n).HTK.TKei = 0
+                        End If
                         For i = 0 To 1
                             SetCal_Jbp_TKK(Pkd(m_Index).jbp(n), K3, sw_TK_hs, GALDEREN_Chk.khn.Sw_Sekkei, GALDEREN_Chk.Clj.sw_KyAHkS)
                             Cal_Kyok_Jbp_ky(Pkd(m_Index).jbp(n), GALDEREN_Chk, i, GALDEREN_Chk.Clj.sw_Asn_kt)
@@ -680,6 +687,10 @@ Public Class FrmR_Kyy
                     For n = RSt0 To REd - 1
                         Pkd(m_Index).jbp(n).HTK.Kei = v
                         Pkd(m_Index).jbp(n).HTK.TKei = Skey
+                        If Pkd(m_Index).jbp(n).HTK.Pich = 0 Or Pkd(m_Index).jbp(n).HTK.Cple = 0 Then
+                            Pkd(m_Index).jbp(n).HTK.Kei = 0
+                            Pkd(m_Index).jbp(n).HTK.TKei = 0
+                        End If
                         For i = 0 To 1
                             SetCal_Jbp_TKK(Pkd(m_Index).jbp(n), K3, sw_TK_hs, GALDEREN_Chk.khn.Sw_Sekkei, GALDEREN_Chk.Clj.sw_KyAHkS)
                             Cal_Kyok_Jbp_ky(Pkd(m_Index).jbp(n), GALDEREN_Chk, i, GALDEREN_Chk.Clj.sw_Asn_kt)
@@ -769,7 +780,8 @@ Public Class FrmR_Kyy
                 RSt = DRet(k1) + ktp_n(m_Index) : k4 = ktp_n(m_Index) : REd = ktp_n(m_Index) + skp_n(m_Index)
         End Select
 
-        ' Row 2 edits the main bar pitch Pich(0), and row 5 edits the secondary bar pitch Pich(1).
+        ' Row 2 edits the main bar pitch Pich(0), and row 5 edits the secondary bar pitch Pich(1)
+        ' (the bar counts TKHn when sw_TK_hs is not 0).
         Select Case DGyo(k1)
             Case 2 '主筋ピッチ
 
@@ -780,11 +792,11 @@ Public Class FrmR_Kyy
         End Select
         Select Case k3
             Case 0, 1
-                Pkd(m_Index).jbp(RSt).Pich(k3) = v
+                If sw_TK_hs = 0 Then Pkd(m_Index).jbp(RSt).Pich(k3) = v Else Pkd(m_Index).jbp(RSt).TKHn(k3) = v
                 If GALDEREN_Chk.Clj.Sw_BZ_Cal = 0 Then
 
                     For n = 0 To Pkd(m_Index).jbp.Length - 1
-                        Pkd(m_Index).jbp(n).Pich(k3) = v
+                        If sw_TK_hs = 0 Then Pkd(m_Index).jbp(n).Pich(k3) = v Else Pkd(m_Index).jbp(n).TKHn(k3) = v
 
                         SetCal_Jbp_TKK(Pkd(m_Index).jbp(n), k3, sw_TK_hs, GALDEREN_Chk.khn.Sw_Sekkei, GALDEREN_Chk.Clj.sw_KyAHkS)
                         Cal_Kyok_Jbp_ky(Pkd(m_Index).jbp(n), GALDEREN_Chk, k3, GALDEREN_Chk.Clj.sw_Asn_kt)
@@ -792,7 +804,7 @@ Public Class FrmR_Kyy
 
                 ElseIf GALDEREN_Chk.Clj.Sw_BZ_Cal = 1 Then
                     For n = k4 To REd - 1
-                        Pkd(m_Index).jbp(n).Pich(k3) = v
+                        If sw_TK_hs = 0 Then Pkd(m_Index).jbp(n).Pich(k3) = v Else Pkd(m_Index).jbp(n).TKHn(k3) = v
                         SetCal_Jbp_TKK(Pkd(m_Index).jbp(n), k3, sw_TK_hs, GALDEREN_Chk.khn.Sw_Sekkei, GALDEREN_Chk.Clj.sw_KyAHkS)
                         Cal_Kyok_Jbp_ky(Pkd(m_Index).jbp(n), GALDEREN_Chk, k3, GALDEREN_Chk.Clj.sw_Asn_kt)
 

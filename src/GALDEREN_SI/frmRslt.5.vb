@@ -132,6 +132,10 @@ Partial Public Class frmRslt
                     For Kaisi_Kai = j To Owari_Kai - 1
                         AEC_Print.Pkd(Kei_n).jbp(Kaisi_Kai).HTK.Kei = TXT
                         AEC_Print.Pkd(Kei_n).jbp(Kaisi_Kai).HTK.TKei = i
+                        If AEC_Print.Pkd(Kei_n).jbp(Kaisi_Kai).HTK.Pich = 0 Or AEC_Print.Pkd(Kei_n).jbp(Kaisi_Kai).HTK.Cple = 0 Then
+                            AEC_Print.Pkd(Kei_n).jbp(Kaisi_Kai).HTK.Kei = 0
+                            AEC_Print.Pkd(Kei_n).jbp(Kaisi_Kai).HTK.TKei = 0
+                        End If
                         For k = 0 To 1
                             Call SetCal_Jbp_TKK(AEC_Print.Pkd(Kei_n).jbp(Kaisi_Kai), Fugo_n, 0, GALDEREN_Chk.khn.Sw_Sekkei, GALDEREN_Chk.Clj.sw_KyAHkS)
                             Call Cal_Genk_Jbp_eg(AEC_Print.Pkd(Kei_n).jbp(Kaisi_Kai), GALDEREN_Chk, k, GALDEREN_Chk.Clj.sw_Genk(0), GALDEREN_Chk.Clj.sw_Genk(1), GALDEREN_Chk.Clj.sw_Asn_kt)
