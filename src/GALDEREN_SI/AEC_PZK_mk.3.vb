@@ -70,7 +70,7 @@ Partial Module GARDENIA_PZK_mk
             ' top to bottom.
             If wk_Ya(0) - k < CInt(dd_mz(0) * 1.6) Then
                 wk_Xa(2) = wk_Xa(1) - dd_mz(0) / 2
-                wk_Ya(2) = k + CInt(d_mz(0) * 1.6)
+                wk_Ya(2) = k + CInt(dd_mz(0) * 1.6)
             Else
                 wk_Xa(2) = wk_Xa(1) - dd_mz(0) / 2
                 wk_Ya(2) = wk_Ya(0)

@@ -33,7 +33,7 @@ Partial Module GARDENIA_PFM_list
         ' aligned only by their leading full-width and half-width spaces. Change the spacing of
         ' all three together or the bar no longer lines up. The denominator line also carries the
         ' γi legend on its right.
-        buf = "　　　γ$Si$Z・M$Sd"
+        buf = "　　　γ$Si$Z・M$Sd$Z"
         PrintLine(fp, buf)
         buf = "　　　──── ≦ 1.0"
         PrintLine(fp, buf)

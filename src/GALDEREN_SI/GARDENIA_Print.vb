@@ -210,7 +210,7 @@ Partial Module AEC_Print
             ln = "07  (kN/m$U2$Z)"
             PrintLine(wfp, ln)
             For i = 0 To Mm.Length - 1
-                If Mm(i).Qi <> 0 Or Mm(i).Qj <> 0 Then
+                If Math.Abs(Mm(i).Qi) > 0.0001 Or Math.Abs(Mm(i).Qj) > 0.0001 Then
                     ln = "$0  GALDEREN_SGN08.PFM"
                     PrintLine(wfp, ln)
                     ln = "00  " & CStr(i + 1)
