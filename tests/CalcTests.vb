@@ -269,6 +269,22 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Public Sub LoadPattern_PointLoadsCutTheMembersWhichKeepTheirLoad()
+        Dim f As frmMain = MainForm()
+        OnUI(Sub()
+                 CalcData.Fill(f, 0)
+                 ' Along the length: the own weight over the 20 m, point loads at 15 m, then 5 m.
+                 With GALDERENData.jbk(1).GPos_V(0)
+                     .npS = 2 : .ys(0) = 15 : .Pk(0) = 10 : .ys(1) = 5 : .Pk(1) = 10
+                 End With
+                 GALDERENData.jbk(1).m_dk = 1
+                 Include.Set_GJS_Data(1, GALDERENData)
+             End Sub)
+        Dim members = Enumerable.Range(0, GJS(4).npT).Select(Function(i) String.Join(",", GJS(4).Xi(i), GJS(4).Xj(i), GJS(4).Qi(i), GJS(4).Qj(i)))
+        Assert.Equal({"0,5,60,60", "5,15,60,60", "15,20,60,60"}, members)
+    End Sub
+
+    <Fact>
     Public Sub AllowableStressCheck_MatchesHandCalculation()
         Dim khn As KihonData, gnk As GenkaiJT_Data, data As GALDEREN_data
         khn.Init() : gnk.Init() : data.Init()
@@ -292,6 +308,10 @@ Public Class CalcTests
         jbp.m_dMdeg(1) = 630
         Assert.Equal(1, Cal_Hari.Cal_Kyok_Jbp_ky(jbp, data, 1, 0))
         Assert.InRange(jbp.m_dSgs(1), 337.0, 337.6)
+        ' Concrete of 40 N/mm2, the tables' last strength, takes their end values.
+        khn.Fck = 40
+        Cal_Hari.TKK.Init(khn, gnk, 0)
+        Assert.Equal({14, 0.55, 2.4}, {Cal_Hari.TKK.m_dSgca, Cal_Hari.TKK.m_dTuca(0), Cal_Hari.TKK.m_dTuca(1)})
     End Sub
 
     <Fact>

@@ -214,6 +214,8 @@ Public Class FileTests
         OnUI(Sub()
                  f.Txt_gm0001.Text = "18.5"
                  f.ChkGALDERENData()
+                 ' A point load among the permanent fatigue loads, with no distributed load.
+                 GALDERENData.GHR.GPos_V(0).npS = 1 : GALDERENData.GHR.GPos_V(0).ys(0) = 2.5 : GALDERENData.GHR.GPos_V(0).Pk(0) = 30
                  File_Save()
                  f.MenuItem_New.PerformClick()
              End Sub)
@@ -223,6 +225,7 @@ Public Class FileTests
         Assert.Equal("保存した名称", GALDERENData.khn.Name)
         Assert.Equal(18.5, GALDERENData.khn.B_Length)
         Assert.Equal("18.500", f.Txt_gm0001.Text)
+        Assert.Equal({1.0, 2.5, 30.0}, {GALDERENData.GHR.GPos_V(0).npS, GALDERENData.GHR.GPos_V(0).ys(0), GALDERENData.GHR.GPos_V(0).Pk(0)})
         ' The reopened data writes out exactly as it was saved.
         Dim again As String = TempDir() & "again.txt"
         SaveFileAs(again, 0, GALDERENData)

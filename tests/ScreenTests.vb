@@ -155,6 +155,12 @@ Public Class ScreenTests
                      Assert.Equal(second, ld.Text)
                      Assert.Equal("1.500", pk.Rows(0).Cells(0).Value)
                      Assert.Equal("20.000", pk.Rows(0).Cells(1).Value)
+                     ' With bar counts (配筋本数), a digit typed on the count row opens no bar list.
+                     t.SelectedIndex = 0
+                     Ctl(Of RadioButton)(t, "Opt_gm0203").Checked = True
+                     g.CurrentCell = g.Rows(4).Cells(0)
+                     GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New KeyPressEventArgs("5"c)})
+                     Assert.False(Ctl(Of ComboBox)(t, "Cmb_TK0202").Visible)
                  End Sub)
         Finally
             Answer = MsgBoxResult.Ok
