@@ -5,1302 +5,1132 @@ Partial Class frmRslt
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
-    <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
-        Dim DataGridViewCellStyle53 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim DataGridViewCellStyle54 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim DataGridViewCellStyle55 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim DataGridViewCellStyle56 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim DataGridViewCellStyle57 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim DataGridViewCellStyle58 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim DataGridViewCellStyle59 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim DataGridViewCellStyle60 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim DataGridViewCellStyle61 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.Panel249 = New System.Windows.Forms.Panel()
-        Me.Label553 = New System.Windows.Forms.Label()
-        Me.Label554 = New System.Windows.Forms.Label()
-        Me.Label555 = New System.Windows.Forms.Label()
-        Me.Panel250 = New System.Windows.Forms.Panel()
-        Me.Label556 = New System.Windows.Forms.Label()
-        Me.GridofGenk2003 = New GALDEREN_SI.GARDENIA_GRID()
-        Me.GridofGenk2004 = New GALDEREN_SI.GARDENIA_GRID()
-        Me.Panel88 = New System.Windows.Forms.Panel()
-        Me.Label372 = New System.Windows.Forms.Label()
-        Me.Label373 = New System.Windows.Forms.Label()
-        Me.Panel89 = New System.Windows.Forms.Panel()
-        Me.Label374 = New System.Windows.Forms.Label()
-        Me.Label375 = New System.Windows.Forms.Label()
-        Me.Panel90 = New System.Windows.Forms.Panel()
-        Me.Label376 = New System.Windows.Forms.Label()
-        Me.Label377 = New System.Windows.Forms.Label()
-        Me.Panel91 = New System.Windows.Forms.Panel()
-        Me.Label378 = New System.Windows.Forms.Label()
-        Me.Label379 = New System.Windows.Forms.Label()
-        Me.Label380 = New System.Windows.Forms.Label()
-        Me.Panel92 = New System.Windows.Forms.Panel()
-        Me.Label381 = New System.Windows.Forms.Label()
-        Me.Panel79 = New System.Windows.Forms.Panel()
-        Me.Label365 = New System.Windows.Forms.Label()
-        Me.Panel84 = New System.Windows.Forms.Panel()
-        Me.Label366 = New System.Windows.Forms.Label()
-        Me.Panel85 = New System.Windows.Forms.Panel()
-        Me.Label367 = New System.Windows.Forms.Label()
-        Me.Panel86 = New System.Windows.Forms.Panel()
-        Me.Label368 = New System.Windows.Forms.Label()
-        Me.Label369 = New System.Windows.Forms.Label()
-        Me.Label370 = New System.Windows.Forms.Label()
-        Me.Panel87 = New System.Windows.Forms.Panel()
-        Me.Label371 = New System.Windows.Forms.Label()
-        Me.Gpb_gm100 = New System.Windows.Forms.GroupBox()
-        Me.GridofGenk2000 = New GALDEREN_SI.GARDENIA_GRID()
-        Me.GridofGenk2001 = New GALDEREN_SI.GARDENIA_GRID()
-        Me.Panel38 = New System.Windows.Forms.Panel()
-        Me.Label262 = New System.Windows.Forms.Label()
-        Me.Label263 = New System.Windows.Forms.Label()
-        Me.Label266 = New System.Windows.Forms.Label()
-        Me.Label269 = New System.Windows.Forms.Label()
-        Me.Panel45 = New System.Windows.Forms.Panel()
-        Me.Label271 = New System.Windows.Forms.Label()
-        Me.Label272 = New System.Windows.Forms.Label()
-        Me.Label273 = New System.Windows.Forms.Label()
-        Me.Panel46 = New System.Windows.Forms.Panel()
-        Me.Label274 = New System.Windows.Forms.Label()
-        Me.Label275 = New System.Windows.Forms.Label()
-        Me.Label276 = New System.Windows.Forms.Label()
-        Me.Panel47 = New System.Windows.Forms.Panel()
-        Me.Label277 = New System.Windows.Forms.Label()
-        Me.Label278 = New System.Windows.Forms.Label()
-        Me.Label279 = New System.Windows.Forms.Label()
-        Me.Panel48 = New System.Windows.Forms.Panel()
-        Me.Label280 = New System.Windows.Forms.Label()
-        Me.Label281 = New System.Windows.Forms.Label()
-        Me.Label282 = New System.Windows.Forms.Label()
-        Me.Panel49 = New System.Windows.Forms.Panel()
-        Me.Label283 = New System.Windows.Forms.Label()
-        Me.Panel8 = New System.Windows.Forms.Panel()
-        Me.Label83 = New System.Windows.Forms.Label()
-        Me.Label84 = New System.Windows.Forms.Label()
-        Me.Label85 = New System.Windows.Forms.Label()
-        Me.Label86 = New System.Windows.Forms.Label()
-        Me.Panel9 = New System.Windows.Forms.Panel()
-        Me.Label87 = New System.Windows.Forms.Label()
-        Me.Label88 = New System.Windows.Forms.Label()
-        Me.Label89 = New System.Windows.Forms.Label()
-        Me.Panel10 = New System.Windows.Forms.Panel()
-        Me.Label90 = New System.Windows.Forms.Label()
-        Me.Label91 = New System.Windows.Forms.Label()
-        Me.Panel11 = New System.Windows.Forms.Panel()
-        Me.Label92 = New System.Windows.Forms.Label()
-        Me.Label93 = New System.Windows.Forms.Label()
-        Me.Panel12 = New System.Windows.Forms.Panel()
-        Me.Label94 = New System.Windows.Forms.Label()
-        Me.Label95 = New System.Windows.Forms.Label()
-        Me.Label96 = New System.Windows.Forms.Label()
-        Me.Panel13 = New System.Windows.Forms.Panel()
-        Me.Label97 = New System.Windows.Forms.Label()
-        Me.GridofGenkTK21 = New GALDEREN_SI.GARDENIA_GRID()
-        Me.GridofGenkTK20 = New GALDEREN_SI.GARDENIA_GRID()
-        Me.Tab_C001 = New System.Windows.Forms.TabControl()
-        Me.AeC_GRID8 = New GALDEREN_SI.GARDENIA_GRID()
-        Me.AeC_GRID16 = New GALDEREN_SI.GARDENIA_GRID()
-        Me.SpC_gm0000 = New System.Windows.Forms.Panel()
-        Me.Tab_C000.SuspendLayout()
-        Me.Tab_P000.SuspendLayout()
-        Me.Gpb_gm001.SuspendLayout()
-        CType(Me.GridofGenk1002, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel68.SuspendLayout()
-        Me.Panel69.SuspendLayout()
-        Me.Panel66.SuspendLayout()
-        Me.Panel67.SuspendLayout()
-        CType(Me.GridofGenk1004, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel61.SuspendLayout()
-        Me.Panel62.SuspendLayout()
-        Me.Panel63.SuspendLayout()
-        Me.Panel64.SuspendLayout()
-        Me.Panel65.SuspendLayout()
-        CType(Me.GridofGenk1003, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel56.SuspendLayout()
-        Me.Panel57.SuspendLayout()
-        Me.Panel58.SuspendLayout()
-        Me.Panel59.SuspendLayout()
-        Me.Panel60.SuspendLayout()
-        Me.Gpb_gm002.SuspendLayout()
-        CType(Me.GridofGenk1006, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel83.SuspendLayout()
-        Me.Panel82.SuspendLayout()
-        Me.Panel81.SuspendLayout()
-        Me.Panel80.SuspendLayout()
-        Me.Panel72.SuspendLayout()
-        Me.Panel77.SuspendLayout()
-        Me.Panel78.SuspendLayout()
-        Me.Panel71.SuspendLayout()
-        CType(Me.GridofGenk1005, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel75.SuspendLayout()
-        Me.Panel76.SuspendLayout()
-        Me.Panel74.SuspendLayout()
-        Me.Panel73.SuspendLayout()
-        Me.Panel70.SuspendLayout()
-        Me.Gpb_gm000.SuspendLayout()
-        CType(Me.GridofGenk1001, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel50.SuspendLayout()
-        Me.Panel51.SuspendLayout()
-        Me.Panel52.SuspendLayout()
-        Me.Panel53.SuspendLayout()
-        Me.Panel54.SuspendLayout()
-        Me.Panel55.SuspendLayout()
-        CType(Me.GridofGenk1000, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel36.SuspendLayout()
-        Me.Panel35.SuspendLayout()
-        Me.Panel34.SuspendLayout()
-        Me.Panel33.SuspendLayout()
-        Me.Panel32.SuspendLayout()
-        Me.Panel31.SuspendLayout()
-        CType(Me.GridofGenkTK11, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenkTK10, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ToolStrip1.SuspendLayout()
-        Me.StatusStrip1.SuspendLayout()
-        Me.Tab_C002.SuspendLayout()
-        Me.Tab_P200.SuspendLayout()
-        Me.Gpb_gm202.SuspendLayout()
-        CType(Me.GridofGenk3006, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk3005, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel120.SuspendLayout()
-        Me.Panel121.SuspendLayout()
-        Me.Panel122.SuspendLayout()
-        Me.Panel123.SuspendLayout()
-        Me.Panel124.SuspendLayout()
-        Me.Panel125.SuspendLayout()
-        Me.Panel126.SuspendLayout()
-        Me.Panel127.SuspendLayout()
-        Me.Panel128.SuspendLayout()
-        Me.Panel215.SuspendLayout()
-        Me.Panel216.SuspendLayout()
-        Me.Panel217.SuspendLayout()
-        Me.Panel218.SuspendLayout()
-        Me.Gpb_gm201.SuspendLayout()
-        CType(Me.GridofGenk3004, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk3002, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk3003, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel106.SuspendLayout()
-        Me.Panel107.SuspendLayout()
-        Me.Panel108.SuspendLayout()
-        Me.Panel109.SuspendLayout()
-        Me.Panel110.SuspendLayout()
-        Me.Panel111.SuspendLayout()
-        Me.Panel112.SuspendLayout()
-        Me.Panel113.SuspendLayout()
-        Me.Panel114.SuspendLayout()
-        Me.Panel115.SuspendLayout()
-        Me.Panel116.SuspendLayout()
-        Me.Panel117.SuspendLayout()
-        Me.Panel118.SuspendLayout()
-        Me.Panel119.SuspendLayout()
-        Me.Gpb_gm200.SuspendLayout()
-        CType(Me.GridofGenk3000, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk3001, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel26.SuspendLayout()
-        Me.Panel27.SuspendLayout()
-        Me.Panel28.SuspendLayout()
-        Me.Panel29.SuspendLayout()
-        Me.Panel30.SuspendLayout()
-        Me.Panel37.SuspendLayout()
-        Me.Panel14.SuspendLayout()
-        Me.Panel15.SuspendLayout()
-        Me.Panel16.SuspendLayout()
-        Me.Panel17.SuspendLayout()
-        Me.Panel18.SuspendLayout()
-        Me.Panel19.SuspendLayout()
-        CType(Me.GridofGenkTK31, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenkTK30, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Tab_C003.SuspendLayout()
-        Me.Tab_P300.SuspendLayout()
-        Me.Gpb_gm302.SuspendLayout()
-        CType(Me.GridofGenk4006, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk4005, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel233.SuspendLayout()
-        Me.Panel235.SuspendLayout()
-        Me.Panel236.SuspendLayout()
-        Me.Panel237.SuspendLayout()
-        Me.Panel238.SuspendLayout()
-        Me.Panel239.SuspendLayout()
-        Me.Panel240.SuspendLayout()
-        Me.Panel241.SuspendLayout()
-        Me.Panel242.SuspendLayout()
-        Me.Panel243.SuspendLayout()
-        Me.Panel244.SuspendLayout()
-        Me.Panel245.SuspendLayout()
-        Me.Panel246.SuspendLayout()
-        Me.Gpb_gm301.SuspendLayout()
-        CType(Me.GridofGenk4002, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk4004, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk4003, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel219.SuspendLayout()
-        Me.Panel220.SuspendLayout()
-        Me.Panel221.SuspendLayout()
-        Me.Panel222.SuspendLayout()
-        Me.Panel223.SuspendLayout()
-        Me.Panel224.SuspendLayout()
-        Me.Panel225.SuspendLayout()
-        Me.Panel226.SuspendLayout()
-        Me.Panel227.SuspendLayout()
-        Me.Panel228.SuspendLayout()
-        Me.Panel229.SuspendLayout()
-        Me.Panel230.SuspendLayout()
-        Me.Panel231.SuspendLayout()
-        Me.Panel232.SuspendLayout()
-        Me.Gpb_gm300.SuspendLayout()
-        CType(Me.GridofGenk4001, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk4000, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel44.SuspendLayout()
-        Me.Panel43.SuspendLayout()
-        Me.Panel42.SuspendLayout()
-        Me.Panel41.SuspendLayout()
-        Me.Panel40.SuspendLayout()
-        Me.Panel39.SuspendLayout()
-        Me.Panel20.SuspendLayout()
-        Me.Panel21.SuspendLayout()
-        Me.Panel22.SuspendLayout()
-        Me.Panel23.SuspendLayout()
-        Me.Panel24.SuspendLayout()
-        Me.Panel25.SuspendLayout()
-        CType(Me.GridofGenkTK40, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenkTK41, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Tab_C004.SuspendLayout()
-        Me.TabPage4.SuspendLayout()
-        Me.Panel254.SuspendLayout()
-        CType(Me.GridofKyoy1001, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel256.SuspendLayout()
-        Me.Panel255.SuspendLayout()
-        Me.Panel396.SuspendLayout()
-        Me.Panel363.SuspendLayout()
-        Me.Panel364.SuspendLayout()
-        Me.Panel370.SuspendLayout()
-        Me.Panel371.SuspendLayout()
-        Me.Panel374.SuspendLayout()
-        Me.Panel251.SuspendLayout()
-        CType(Me.GridofKyoy1000, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel253.SuspendLayout()
-        Me.Panel252.SuspendLayout()
-        Me.Panel394.SuspendLayout()
-        Me.Panel395.SuspendLayout()
-        Me.Panel388.SuspendLayout()
-        Me.Panel389.SuspendLayout()
-        Me.Panel390.SuspendLayout()
-        Me.Panel391.SuspendLayout()
-        Me.Panel392.SuspendLayout()
-        Me.Panel393.SuspendLayout()
-        CType(Me.GridofKyoyTK10, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofKyoyTK11, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Tab_C005.SuspendLayout()
-        Me.TabPage5.SuspendLayout()
-        Me.Panel257.SuspendLayout()
-        CType(Me.GridofKyoy2001, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel258.SuspendLayout()
-        Me.Panel259.SuspendLayout()
-        Me.Panel260.SuspendLayout()
-        Me.Panel261.SuspendLayout()
-        Me.Panel262.SuspendLayout()
-        Me.Panel263.SuspendLayout()
-        Me.Panel264.SuspendLayout()
-        Me.Panel265.SuspendLayout()
-        Me.Panel266.SuspendLayout()
-        CType(Me.GridofKyoy2000, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel267.SuspendLayout()
-        Me.Panel268.SuspendLayout()
-        Me.Panel269.SuspendLayout()
-        Me.Panel270.SuspendLayout()
-        Me.Panel271.SuspendLayout()
-        Me.Panel272.SuspendLayout()
-        Me.Panel273.SuspendLayout()
-        Me.Panel274.SuspendLayout()
-        Me.Panel275.SuspendLayout()
-        Me.Panel276.SuspendLayout()
-        CType(Me.GridofKyoyTK20, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofKyoyTK21, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Tab_C006.SuspendLayout()
-        Me.TabPage6.SuspendLayout()
-        Me.Panel277.SuspendLayout()
-        CType(Me.GridofKyoy3001, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel278.SuspendLayout()
-        Me.Panel279.SuspendLayout()
-        Me.Panel280.SuspendLayout()
-        Me.Panel281.SuspendLayout()
-        Me.Panel282.SuspendLayout()
-        Me.Panel283.SuspendLayout()
-        Me.Panel284.SuspendLayout()
-        Me.Panel285.SuspendLayout()
-        Me.Panel286.SuspendLayout()
-        CType(Me.GridofKyoy3000, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel287.SuspendLayout()
-        Me.Panel288.SuspendLayout()
-        Me.Panel289.SuspendLayout()
-        Me.Panel290.SuspendLayout()
-        Me.Panel291.SuspendLayout()
-        Me.Panel292.SuspendLayout()
-        Me.Panel293.SuspendLayout()
-        Me.Panel294.SuspendLayout()
-        Me.Panel295.SuspendLayout()
-        Me.Panel296.SuspendLayout()
-        CType(Me.GridofKyoyTK30, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofKyoyTK31, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Tab_C007.SuspendLayout()
-        Me.Tab_P700.SuspendLayout()
-        Me.Panel297.SuspendLayout()
-        CType(Me.GridofKyoy4001, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel298.SuspendLayout()
-        Me.Panel299.SuspendLayout()
-        Me.Panel300.SuspendLayout()
-        Me.Panel301.SuspendLayout()
-        Me.Panel302.SuspendLayout()
-        Me.Panel303.SuspendLayout()
-        Me.Panel304.SuspendLayout()
-        Me.Panel305.SuspendLayout()
-        Me.Panel306.SuspendLayout()
-        CType(Me.GridofKyoy4000, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel307.SuspendLayout()
-        Me.Panel308.SuspendLayout()
-        Me.Panel309.SuspendLayout()
-        Me.Panel310.SuspendLayout()
-        Me.Panel311.SuspendLayout()
-        Me.Panel312.SuspendLayout()
-        Me.Panel313.SuspendLayout()
-        Me.Panel314.SuspendLayout()
-        Me.Panel315.SuspendLayout()
-        Me.Panel316.SuspendLayout()
-        CType(Me.GridofKyoyTK40, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofKyoyTK41, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel129.SuspendLayout()
-        Me.Panel130.SuspendLayout()
-        Me.Panel131.SuspendLayout()
-        Me.Panel132.SuspendLayout()
-        Me.Panel133.SuspendLayout()
-        Me.Panel134.SuspendLayout()
-        Me.Panel135.SuspendLayout()
-        Me.Panel136.SuspendLayout()
-        Me.Panel137.SuspendLayout()
-        Me.Panel138.SuspendLayout()
-        Me.Panel139.SuspendLayout()
-        Me.Panel140.SuspendLayout()
-        Me.Panel141.SuspendLayout()
-        Me.Panel142.SuspendLayout()
-        Me.Panel143.SuspendLayout()
-        Me.Panel144.SuspendLayout()
-        Me.Panel145.SuspendLayout()
-        Me.Panel146.SuspendLayout()
-        Me.Panel147.SuspendLayout()
-        Me.Panel148.SuspendLayout()
-        Me.Panel149.SuspendLayout()
-        Me.Panel150.SuspendLayout()
-        Me.Panel151.SuspendLayout()
-        Me.GroupBox7.SuspendLayout()
-        CType(Me.AeC_GRID1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AeC_GRID2, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupBox8.SuspendLayout()
-        CType(Me.AeC_GRID3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AeC_GRID4, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AeC_GRID5, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupBox9.SuspendLayout()
-        CType(Me.AeC_GRID6, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AeC_GRID7, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel152.SuspendLayout()
-        Me.Panel153.SuspendLayout()
-        Me.Panel154.SuspendLayout()
-        Me.Panel155.SuspendLayout()
-        Me.Panel156.SuspendLayout()
-        Me.Panel157.SuspendLayout()
-        Me.Panel158.SuspendLayout()
-        Me.Panel159.SuspendLayout()
-        Me.Panel160.SuspendLayout()
-        Me.Panel161.SuspendLayout()
-        Me.Panel162.SuspendLayout()
-        Me.Panel163.SuspendLayout()
-        Me.Panel164.SuspendLayout()
-        Me.Panel165.SuspendLayout()
-        Me.Panel166.SuspendLayout()
-        Me.Panel167.SuspendLayout()
-        Me.Panel168.SuspendLayout()
-        Me.Panel169.SuspendLayout()
-        Me.Panel170.SuspendLayout()
-        Me.Panel171.SuspendLayout()
-        Me.Panel172.SuspendLayout()
-        Me.Panel173.SuspendLayout()
-        Me.Panel174.SuspendLayout()
-        Me.Panel175.SuspendLayout()
-        Me.Panel176.SuspendLayout()
-        Me.Panel177.SuspendLayout()
-        Me.Panel178.SuspendLayout()
-        Me.Panel179.SuspendLayout()
-        Me.Panel180.SuspendLayout()
-        Me.Panel181.SuspendLayout()
-        Me.Panel182.SuspendLayout()
-        Me.Panel183.SuspendLayout()
-        Me.Panel184.SuspendLayout()
-        Me.Panel185.SuspendLayout()
-        Me.Panel186.SuspendLayout()
-        Me.Panel187.SuspendLayout()
-        Me.Panel188.SuspendLayout()
-        Me.Panel189.SuspendLayout()
-        Me.Panel190.SuspendLayout()
-        Me.Panel191.SuspendLayout()
-        Me.Panel192.SuspendLayout()
-        Me.Panel193.SuspendLayout()
-        Me.Panel194.SuspendLayout()
-        Me.GroupBox10.SuspendLayout()
-        CType(Me.AeC_GRID9, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AeC_GRID10, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupBox11.SuspendLayout()
-        CType(Me.AeC_GRID11, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AeC_GRID12, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AeC_GRID13, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupBox12.SuspendLayout()
-        CType(Me.AeC_GRID14, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AeC_GRID15, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel195.SuspendLayout()
-        Me.Panel196.SuspendLayout()
-        Me.Panel197.SuspendLayout()
-        Me.Panel198.SuspendLayout()
-        Me.Panel199.SuspendLayout()
-        Me.Panel200.SuspendLayout()
-        Me.Panel201.SuspendLayout()
-        Me.Panel202.SuspendLayout()
-        Me.Panel203.SuspendLayout()
-        Me.Panel204.SuspendLayout()
-        Me.Panel205.SuspendLayout()
-        Me.Panel206.SuspendLayout()
-        Me.Panel207.SuspendLayout()
-        Me.Panel208.SuspendLayout()
-        Me.Panel209.SuspendLayout()
-        Me.Panel210.SuspendLayout()
-        Me.Panel211.SuspendLayout()
-        Me.Panel212.SuspendLayout()
-        Me.Panel213.SuspendLayout()
-        Me.Panel214.SuspendLayout()
-        Me.Tab_P100.SuspendLayout()
-        Me.Gpb_gm102.SuspendLayout()
-        CType(Me.GridofGenk2006, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk2005, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel93.SuspendLayout()
-        Me.Panel94.SuspendLayout()
-        Me.Panel95.SuspendLayout()
-        Me.Panel96.SuspendLayout()
-        Me.Panel97.SuspendLayout()
-        Me.Panel98.SuspendLayout()
-        Me.Panel99.SuspendLayout()
-        Me.Panel100.SuspendLayout()
-        Me.Panel101.SuspendLayout()
-        Me.Panel102.SuspendLayout()
-        Me.Panel103.SuspendLayout()
-        Me.Panel104.SuspendLayout()
-        Me.Panel105.SuspendLayout()
-        Me.Gpb_gm101.SuspendLayout()
-        CType(Me.GridofGenk2002, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel247.SuspendLayout()
-        Me.Panel248.SuspendLayout()
-        Me.Panel249.SuspendLayout()
-        Me.Panel250.SuspendLayout()
-        CType(Me.GridofGenk2003, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk2004, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel88.SuspendLayout()
-        Me.Panel89.SuspendLayout()
-        Me.Panel90.SuspendLayout()
-        Me.Panel91.SuspendLayout()
-        Me.Panel92.SuspendLayout()
-        Me.Panel79.SuspendLayout()
-        Me.Panel84.SuspendLayout()
-        Me.Panel85.SuspendLayout()
-        Me.Panel86.SuspendLayout()
-        Me.Panel87.SuspendLayout()
-        Me.Gpb_gm100.SuspendLayout()
-        CType(Me.GridofGenk2000, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenk2001, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Panel38.SuspendLayout()
-        Me.Panel45.SuspendLayout()
-        Me.Panel46.SuspendLayout()
-        Me.Panel47.SuspendLayout()
-        Me.Panel48.SuspendLayout()
-        Me.Panel49.SuspendLayout()
-        Me.Panel8.SuspendLayout()
-        Me.Panel9.SuspendLayout()
-        Me.Panel10.SuspendLayout()
-        Me.Panel11.SuspendLayout()
-        Me.Panel12.SuspendLayout()
-        Me.Panel13.SuspendLayout()
-        CType(Me.GridofGenkTK21, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridofGenkTK20, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Tab_C001.SuspendLayout()
-        CType(Me.AeC_GRID8, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AeC_GRID16, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SpC_gm0000.SuspendLayout()
-        Me.SuspendLayout()
-        '
-        'Tab_C000
-        '
-        Me.Tab_C000.Controls.Add(Me.Tab_P000)
-        Me.Tab_C000.ItemSize = New System.Drawing.Size(160, 24)
-        Me.Tab_C000.Location = New System.Drawing.Point(13, 323)
-        Me.Tab_C000.Margin = New System.Windows.Forms.Padding(4)
-        Me.Tab_C000.Name = "Tab_C000"
-        Me.Tab_C000.SelectedIndex = 0
-        Me.Tab_C000.Size = New System.Drawing.Size(944, 600)
-        Me.Tab_C000.SizeMode = System.Windows.Forms.TabSizeMode.Fixed
-        Me.Tab_C000.TabIndex = 0
-        '
-        'Tab_P000
-        '
-        Me.Tab_P000.Controls.Add(Me.Label1)
-        Me.Tab_P000.Controls.Add(Me.Label2)
-        Me.Tab_P000.Controls.Add(Me.Label3)
-        Me.Tab_P000.Controls.Add(Me.Label4)
-        Me.Tab_P000.Controls.Add(Me.Label264)
-        Me.Tab_P000.Controls.Add(Me.Label270)
-        Me.Tab_P000.Controls.Add(Me.Label265)
-        Me.Tab_P000.Controls.Add(Me.Label267)
-        Me.Tab_P000.Controls.Add(Me.Label268)
-        Me.Tab_P000.Controls.Add(Me.Txt_Edg010)
-        Me.Tab_P000.Controls.Add(Me.Cmb_Edg011)
-        Me.Tab_P000.Controls.Add(Me.Gpb_gm001)
-        Me.Tab_P000.Controls.Add(Me.Cmb_Edg010)
-        Me.Tab_P000.Controls.Add(Me.Txt_Edg000)
-        Me.Tab_P000.Controls.Add(Me.Cmb_Edg001)
-        Me.Tab_P000.Controls.Add(Me.Cmb_Edg000)
-        Me.Tab_P000.Controls.Add(Me.Gpb_gm002)
-        Me.Tab_P000.Controls.Add(Me.Gpb_gm000)
-        Me.Tab_P000.Controls.Add(Me.Panel234)
-        Me.Tab_P000.Controls.Add(Me.GridofGenkTK11)
-        Me.Tab_P000.Controls.Add(Me.GridofGenkTK10)
-        Me.Tab_P000.Location = New System.Drawing.Point(4, 28)
-        Me.Tab_P000.Margin = New System.Windows.Forms.Padding(4)
-        Me.Tab_P000.Name = "Tab_P000"
-        Me.Tab_P000.Padding = New System.Windows.Forms.Padding(4)
-        Me.Tab_P000.Size = New System.Drawing.Size(936, 568)
-        Me.Tab_P000.TabIndex = 1
-        Me.Tab_P000.Text = "限界状態設計法"
-        Me.Tab_P000.UseVisualStyleBackColor = True
-        '
-        'Label1
-        '
-        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label1.Location = New System.Drawing.Point(3, 109)
-        Me.Label1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(40, 69)
-        Me.Label1.TabIndex = 119
-        Me.Label1.Text = "陸側"
-        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'Label2
-        '
-        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label2.Location = New System.Drawing.Point(42, 155)
-        Me.Label2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(109, 23)
-        Me.Label2.TabIndex = 120
-        Me.Label2.Text = "配筋間隔(mm)"
-        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        '
-        'Label3
-        '
-        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label3.Location = New System.Drawing.Point(42, 132)
-        Me.Label3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(109, 24)
-        Me.Label3.TabIndex = 121
-        Me.Label3.Text = "副鉄筋径"
-        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        '
-        'Label4
-        '
-        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label4.Location = New System.Drawing.Point(42, 109)
-        Me.Label4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(109, 24)
-        Me.Label4.TabIndex = 122
-        Me.Label4.Text = "主鉄筋径"
-        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        '
-        'Label264
-        '
-        Me.Label264.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label264.Location = New System.Drawing.Point(3, 177)
-        Me.Label264.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label264.Name = "Label264"
-        Me.Label264.Size = New System.Drawing.Size(148, 24)
-        Me.Label264.TabIndex = 20
-        Me.Label264.Text = "せん断補強筋径"
-        Me.Label264.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        '
-        'Label270
-        '
-        Me.Label270.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label270.Location = New System.Drawing.Point(3, 41)
-        Me.Label270.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label270.Name = "Label270"
-        Me.Label270.Size = New System.Drawing.Size(40, 69)
-        Me.Label270.TabIndex = 20
-        Me.Label270.Text = "海側"
-        Me.Label270.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'Label265
-        '
-        Me.Label265.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label265.Location = New System.Drawing.Point(42, 87)
-        Me.Label265.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label265.Name = "Label265"
-        Me.Label265.Size = New System.Drawing.Size(109, 23)
-        Me.Label265.TabIndex = 20
-        Me.Label265.Text = "配筋間隔(mm)"
-        Me.Label265.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        '
-        'Label267
-        '
-        Me.Label267.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label267.Location = New System.Drawing.Point(42, 64)
-        Me.Label267.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label267.Name = "Label267"
-        Me.Label267.Size = New System.Drawing.Size(109, 24)
-        Me.Label267.TabIndex = 20
-        Me.Label267.Text = "副鉄筋径"
-        Me.Label267.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        '
-        'Label268
-        '
-        Me.Label268.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label268.Location = New System.Drawing.Point(42, 41)
-        Me.Label268.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label268.Name = "Label268"
-        Me.Label268.Size = New System.Drawing.Size(109, 24)
-        Me.Label268.TabIndex = 20
-        Me.Label268.Text = "主鉄筋径"
-        Me.Label268.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        '
-        'Txt_Edg010
-        '
-        Me.Txt_Edg010.Location = New System.Drawing.Point(359, 159)
-        Me.Txt_Edg010.Margin = New System.Windows.Forms.Padding(4)
-        Me.Txt_Edg010.Name = "Txt_Edg010"
-        Me.Txt_Edg010.Size = New System.Drawing.Size(107, 22)
-        Me.Txt_Edg010.TabIndex = 118
-        '
-        'Cmb_Edg011
-        '
-        Me.Cmb_Edg011.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Cmb_Edg011.FormattingEnabled = True
-        Me.Cmb_Edg011.Location = New System.Drawing.Point(357, 123)
-        Me.Cmb_Edg011.Margin = New System.Windows.Forms.Padding(4)
-        Me.Cmb_Edg011.Name = "Cmb_Edg011"
-        Me.Cmb_Edg011.Size = New System.Drawing.Size(116, 23)
-        Me.Cmb_Edg011.TabIndex = 117
-        '
-        'Gpb_gm001
-        '
-        Me.Gpb_gm001.Controls.Add(Me.GridofGenk1002)
-        Me.Gpb_gm001.Controls.Add(Me.Panel68)
-        Me.Gpb_gm001.Controls.Add(Me.Panel69)
-        Me.Gpb_gm001.Controls.Add(Me.Panel66)
-        Me.Gpb_gm001.Controls.Add(Me.Panel67)
-        Me.Gpb_gm001.Controls.Add(Me.GridofGenk1004)
-        Me.Gpb_gm001.Controls.Add(Me.Panel61)
-        Me.Gpb_gm001.Controls.Add(Me.Panel62)
-        Me.Gpb_gm001.Controls.Add(Me.Panel63)
-        Me.Gpb_gm001.Controls.Add(Me.Panel64)
-        Me.Gpb_gm001.Controls.Add(Me.Panel65)
-        Me.Gpb_gm001.Controls.Add(Me.GridofGenk1003)
-        Me.Gpb_gm001.Controls.Add(Me.Panel56)
-        Me.Gpb_gm001.Controls.Add(Me.Panel57)
-        Me.Gpb_gm001.Controls.Add(Me.Panel58)
-        Me.Gpb_gm001.Controls.Add(Me.Panel59)
-        Me.Gpb_gm001.Controls.Add(Me.Panel60)
-        Me.Gpb_gm001.Location = New System.Drawing.Point(2, 356)
-        Me.Gpb_gm001.Margin = New System.Windows.Forms.Padding(4)
-        Me.Gpb_gm001.Name = "Gpb_gm001"
-        Me.Gpb_gm001.Padding = New System.Windows.Forms.Padding(4)
-        Me.Gpb_gm001.Size = New System.Drawing.Size(618, 209)
-        Me.Gpb_gm001.TabIndex = 111
-        Me.Gpb_gm001.TabStop = False
-        Me.Gpb_gm001.Text = "使用限界状態"
-        '
-        'GridofGenk1002
-        '
-        Me.GridofGenk1002.GARDENIA_Cell_Col_Flg = True
-        Me.GridofGenk1002.GARDENIA_Cell_EditFlg = True
-        Me.GridofGenk1002.GARDENIA_Cell_MAX_Value = 0.0R
-        Me.GridofGenk1002.GARDENIA_Cell_MIN_Value = 0.0R
-        Me.GridofGenk1002.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofGenk1002.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofGenk1002.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofGenk1002.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofGenk1002.GARDENIA_EnterFlg = False
-        Me.GridofGenk1002.GARDENIA_GridName = ""
-        Me.GridofGenk1002.GARDENIA_Gyo_CFlg = False
-        Me.GridofGenk1002.GARDENIA_Gyo_Nmax = 0
-        Me.GridofGenk1002.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofGenk1002.GARDENIA_HelpMsgFlag = False
-        Me.GridofGenk1002.Gardenia_Img_Click_Flg = True
-        Me.GridofGenk1002.GARDENIA_Img_Enb_Change = 0
-        Me.GridofGenk1002.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofGenk1002.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofGenk1002.GARDENIA_LineMenuFlag = False
-        Me.GridofGenk1002.GARDENIA_LineNoFlag = False
-        Me.GridofGenk1002.GARDENIA_ReadOnly_Flg = False
-        Me.GridofGenk1002.GARDENIA_RowCount = 0
-        Me.GridofGenk1002.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofGenk1002.GARDENIA_Txt_Enb_Change = 0
-        Me.GridofGenk1002.AllowUserToAddRows = False
-        Me.GridofGenk1002.AllowUserToDeleteRows = False
-        Me.GridofGenk1002.AllowUserToResizeColumns = False
-        Me.GridofGenk1002.AllowUserToResizeRows = False
-        Me.GridofGenk1002.ClipboardCopyMode = System.Windows.Forms.DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-        DataGridViewCellStyle53.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle53.BackColor = System.Drawing.SystemColors.Control
-        DataGridViewCellStyle53.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        DataGridViewCellStyle53.ForeColor = System.Drawing.SystemColors.WindowText
-        DataGridViewCellStyle53.SelectionBackColor = System.Drawing.SystemColors.Highlight
-        DataGridViewCellStyle53.SelectionForeColor = System.Drawing.SystemColors.HighlightText
-        DataGridViewCellStyle53.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.GridofGenk1002.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle53
-        Me.GridofGenk1002.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        DataGridViewCellStyle54.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
-        DataGridViewCellStyle54.BackColor = System.Drawing.Color.White
-        DataGridViewCellStyle54.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        DataGridViewCellStyle54.ForeColor = System.Drawing.Color.Black
-        DataGridViewCellStyle54.SelectionBackColor = System.Drawing.Color.Navy
-        DataGridViewCellStyle54.SelectionForeColor = System.Drawing.Color.White
-        DataGridViewCellStyle54.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.GridofGenk1002.DefaultCellStyle = DataGridViewCellStyle54
-        Me.GridofGenk1002.Location = New System.Drawing.Point(147, 122)
-        Me.GridofGenk1002.Margin = New System.Windows.Forms.Padding(4)
-        Me.GridofGenk1002.Name = "GridofGenk1002"
-        DataGridViewCellStyle55.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle55.BackColor = System.Drawing.SystemColors.Control
-        DataGridViewCellStyle55.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        DataGridViewCellStyle55.ForeColor = System.Drawing.SystemColors.WindowText
-        DataGridViewCellStyle55.SelectionBackColor = System.Drawing.SystemColors.Highlight
-        DataGridViewCellStyle55.SelectionForeColor = System.Drawing.SystemColors.HighlightText
-        DataGridViewCellStyle55.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.GridofGenk1002.RowHeadersDefaultCellStyle = DataGridViewCellStyle55
-        Me.GridofGenk1002.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
-        Me.GridofGenk1002.RowTemplate.Height = 18
-        Me.GridofGenk1002.ShowCellToolTips = False
-        Me.GridofGenk1002.Size = New System.Drawing.Size(161, 83)
-        Me.GridofGenk1002.TabIndex = 10
-        '
-        'Panel68
-        '
-        Me.Panel68.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel68.Controls.Add(Me.Label322)
-        Me.Panel68.Controls.Add(Me.Label323)
-        Me.Panel68.Location = New System.Drawing.Point(3, 184)
-        Me.Panel68.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel68.Name = "Panel68"
-        Me.Panel68.Size = New System.Drawing.Size(145, 21)
-        Me.Panel68.TabIndex = 176
-        '
-        'Label322
-        '
-        Me.Label322.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label322.Location = New System.Drawing.Point(68, 8)
-        Me.Label322.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label322.Name = "Label322"
-        Me.Label322.Size = New System.Drawing.Size(23, 11)
-        Me.Label322.TabIndex = 157
-        Me.Label322.Text = "c"
-        '
-        'Label323
-        '
-        Me.Label323.AutoSize = True
-        Me.Label323.Location = New System.Drawing.Point(53, 2)
-        Me.Label323.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label323.Name = "Label323"
-        Me.Label323.Size = New System.Drawing.Size(25, 15)
-        Me.Label323.TabIndex = 3
-        Me.Label323.Text = "σ'"
-        '
-        'Panel69
-        '
-        Me.Panel69.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel69.Controls.Add(Me.Label324)
-        Me.Panel69.Controls.Add(Me.Label325)
-        Me.Panel69.Location = New System.Drawing.Point(3, 164)
-        Me.Panel69.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel69.Name = "Panel69"
-        Me.Panel69.Size = New System.Drawing.Size(145, 21)
-        Me.Panel69.TabIndex = 175
-        '
-        'Label324
-        '
-        Me.Label324.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label324.Location = New System.Drawing.Point(82, 8)
-        Me.Label324.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label324.Name = "Label324"
-        Me.Label324.Size = New System.Drawing.Size(21, 11)
-        Me.Label324.TabIndex = 157
-        Me.Label324.Text = "ck"
-        '
-        'Label325
-        '
-        Me.Label325.AutoSize = True
-        Me.Label325.Location = New System.Drawing.Point(53, 2)
-        Me.Label325.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label325.Name = "Label325"
-        Me.Label325.Size = New System.Drawing.Size(34, 15)
-        Me.Label325.TabIndex = 3
-        Me.Label325.Text = "0.4f'"
-        '
-        'Panel66
-        '
-        Me.Panel66.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel66.Controls.Add(Me.Label318)
-        Me.Panel66.Controls.Add(Me.Label319)
-        Me.Panel66.Controls.Add(Me.Label320)
-        Me.Panel66.Location = New System.Drawing.Point(3, 144)
-        Me.Panel66.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel66.Name = "Panel66"
-        Me.Panel66.Size = New System.Drawing.Size(145, 21)
-        Me.Panel66.TabIndex = 174
-        '
-        'Label318
-        '
-        Me.Label318.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label318.Location = New System.Drawing.Point(80, 8)
-        Me.Label318.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label318.Name = "Label318"
-        Me.Label318.Size = New System.Drawing.Size(11, 11)
-        Me.Label318.TabIndex = 157
-        Me.Label318.Text = "d"
-        '
-        'Label319
-        '
-        Me.Label319.AutoSize = True
-        Me.Label319.Location = New System.Drawing.Point(92, 2)
-        Me.Label319.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label319.Name = "Label319"
-        Me.Label319.Size = New System.Drawing.Size(53, 15)
-        Me.Label319.TabIndex = 129
-        Me.Label319.Text = "(kN・m)"
-        '
-        'Label320
-        '
-        Me.Label320.AutoSize = True
-        Me.Label320.Location = New System.Drawing.Point(2, 2)
-        Me.Label320.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label320.Name = "Label320"
-        Me.Label320.Size = New System.Drawing.Size(83, 15)
-        Me.Label320.TabIndex = 3
-        Me.Label320.Text = "設計用値 M"
-        '
-        'Panel67
-        '
-        Me.Panel67.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel67.Controls.Add(Me.Label321)
-        Me.Panel67.Location = New System.Drawing.Point(3, 122)
-        Me.Panel67.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel67.Name = "Panel67"
-        Me.Panel67.Size = New System.Drawing.Size(145, 23)
-        Me.Panel67.TabIndex = 173
-        '
-        'Label321
-        '
-        Me.Label321.AutoSize = True
-        Me.Label321.Location = New System.Drawing.Point(8, 3)
-        Me.Label321.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label321.Name = "Label321"
-        Me.Label321.Size = New System.Drawing.Size(128, 15)
-        Me.Label321.TabIndex = 3
-        Me.Label321.Text = "曲げひび割れの検討"
-        '
-        'GridofGenk1004
-        '
-        Me.GridofGenk1004.GARDENIA_Cell_Col_Flg = True
-        Me.GridofGenk1004.GARDENIA_Cell_EditFlg = True
-        Me.GridofGenk1004.GARDENIA_Cell_MAX_Value = 0.0R
-        Me.GridofGenk1004.GARDENIA_Cell_MIN_Value = 0.0R
-        Me.GridofGenk1004.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofGenk1004.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofGenk1004.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofGenk1004.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofGenk1004.GARDENIA_EnterFlg = False
-        Me.GridofGenk1004.GARDENIA_GridName = ""
-        Me.GridofGenk1004.GARDENIA_Gyo_CFlg = False
-        Me.GridofGenk1004.GARDENIA_Gyo_Nmax = 0
-        Me.GridofGenk1004.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofGenk1004.GARDENIA_HelpMsgFlag = False
-        Me.GridofGenk1004.Gardenia_Img_Click_Flg = True
-        Me.GridofGenk1004.GARDENIA_Img_Enb_Change = 0
-        Me.GridofGenk1004.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofGenk1004.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofGenk1004.GARDENIA_LineMenuFlag = False
-        Me.GridofGenk1004.GARDENIA_LineNoFlag = False
-        Me.GridofGenk1004.GARDENIA_ReadOnly_Flg = False
-        Me.GridofGenk1004.GARDENIA_RowCount = 0
-        Me.GridofGenk1004.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofGenk1004.GARDENIA_Txt_Enb_Change = 0
-        Me.GridofGenk1004.AllowUserToAddRows = False
-        Me.GridofGenk1004.AllowUserToDeleteRows = False
-        Me.GridofGenk1004.AllowUserToResizeColumns = False
-        Me.GridofGenk1004.AllowUserToResizeRows = False
-        Me.GridofGenk1004.ClipboardCopyMode = System.Windows.Forms.DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-        DataGridViewCellStyle56.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle56.BackColor = System.Drawing.SystemColors.Control
-        DataGridViewCellStyle56.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        DataGridViewCellStyle56.ForeColor = System.Drawing.SystemColors.WindowText
-        DataGridViewCellStyle56.SelectionBackColor = System.Drawing.SystemColors.Highlight
-        DataGridViewCellStyle56.SelectionForeColor = System.Drawing.SystemColors.HighlightText
-        DataGridViewCellStyle56.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.GridofGenk1004.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle56
-        Me.GridofGenk1004.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        DataGridViewCellStyle57.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
-        DataGridViewCellStyle57.BackColor = System.Drawing.Color.White
-        DataGridViewCellStyle57.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        DataGridViewCellStyle57.ForeColor = System.Drawing.Color.Black
-        DataGridViewCellStyle57.SelectionBackColor = System.Drawing.Color.Navy
-        DataGridViewCellStyle57.SelectionForeColor = System.Drawing.Color.White
-        DataGridViewCellStyle57.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.GridofGenk1004.DefaultCellStyle = DataGridViewCellStyle57
-        Me.GridofGenk1004.Location = New System.Drawing.Point(454, 16)
-        Me.GridofGenk1004.Margin = New System.Windows.Forms.Padding(4)
-        Me.GridofGenk1004.Name = "GridofGenk1004"
-        DataGridViewCellStyle58.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle58.BackColor = System.Drawing.SystemColors.Control
-        DataGridViewCellStyle58.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        DataGridViewCellStyle58.ForeColor = System.Drawing.SystemColors.WindowText
-        DataGridViewCellStyle58.SelectionBackColor = System.Drawing.SystemColors.Highlight
-        DataGridViewCellStyle58.SelectionForeColor = System.Drawing.SystemColors.HighlightText
-        DataGridViewCellStyle58.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.GridofGenk1004.RowHeadersDefaultCellStyle = DataGridViewCellStyle58
-        Me.GridofGenk1004.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
-        Me.GridofGenk1004.RowTemplate.Height = 18
-        Me.GridofGenk1004.ShowCellToolTips = False
-        Me.GridofGenk1004.Size = New System.Drawing.Size(161, 103)
-        Me.GridofGenk1004.TabIndex = 9
-        '
-        'Panel61
-        '
-        Me.Panel61.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel61.Controls.Add(Me.Label308)
-        Me.Panel61.Controls.Add(Me.Label309)
-        Me.Panel61.Location = New System.Drawing.Point(310, 98)
-        Me.Panel61.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel61.Name = "Panel61"
-        Me.Panel61.Size = New System.Drawing.Size(145, 21)
-        Me.Panel61.TabIndex = 172
-        '
-        'Label308
-        '
-        Me.Label308.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label308.Location = New System.Drawing.Point(42, 8)
-        Me.Label308.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label308.Name = "Label308"
-        Me.Label308.Size = New System.Drawing.Size(23, 11)
-        Me.Label308.TabIndex = 157
-        Me.Label308.Text = "wd"
-        '
-        'Label309
-        '
-        Me.Label309.AutoSize = True
-        Me.Label309.Location = New System.Drawing.Point(28, 2)
-        Me.Label309.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label309.Name = "Label309"
-        Me.Label309.Size = New System.Drawing.Size(99, 15)
-        Me.Label309.TabIndex = 3
-        Me.Label309.Text = "σ    の制限値"
-        '
-        'Panel62
-        '
-        Me.Panel62.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel62.Controls.Add(Me.Label310)
-        Me.Panel62.Controls.Add(Me.Label311)
-        Me.Panel62.Location = New System.Drawing.Point(310, 78)
-        Me.Panel62.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel62.Name = "Panel62"
-        Me.Panel62.Size = New System.Drawing.Size(145, 21)
-        Me.Panel62.TabIndex = 171
-        '
-        'Label310
-        '
-        Me.Label310.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label310.Location = New System.Drawing.Point(66, 8)
-        Me.Label310.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label310.Name = "Label310"
-        Me.Label310.Size = New System.Drawing.Size(23, 11)
-        Me.Label310.TabIndex = 157
-        Me.Label310.Text = "wd"
-        '
-        'Label311
-        '
-        Me.Label311.AutoSize = True
-        Me.Label311.Location = New System.Drawing.Point(53, 2)
-        Me.Label311.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label311.Name = "Label311"
-        Me.Label311.Size = New System.Drawing.Size(22, 15)
-        Me.Label311.TabIndex = 3
-        Me.Label311.Text = "σ"
-        '
-        'Panel63
-        '
-        Me.Panel63.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel63.Controls.Add(Me.Label312)
-        Me.Panel63.Controls.Add(Me.Label313)
-        Me.Panel63.Location = New System.Drawing.Point(310, 58)
-        Me.Panel63.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel63.Name = "Panel63"
-        Me.Panel63.Size = New System.Drawing.Size(145, 21)
-        Me.Panel63.TabIndex = 170
-        '
-        'Label312
-        '
-        Me.Label312.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label312.Location = New System.Drawing.Point(64, 8)
-        Me.Label312.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label312.Name = "Label312"
-        Me.Label312.Size = New System.Drawing.Size(21, 11)
-        Me.Label312.TabIndex = 157
-        Me.Label312.Text = "cd"
-        '
-        'Label313
-        '
-        Me.Label313.AutoSize = True
-        Me.Label313.Location = New System.Drawing.Point(53, 2)
-        Me.Label313.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label313.Name = "Label313"
-        Me.Label313.Size = New System.Drawing.Size(70, 15)
-        Me.Label313.TabIndex = 3
-        Me.Label313.Text = "V    ×0.7"
-        '
-        'Panel64
-        '
-        Me.Panel64.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel64.Controls.Add(Me.Label314)
-        Me.Panel64.Controls.Add(Me.Label315)
-        Me.Panel64.Controls.Add(Me.Label316)
-        Me.Panel64.Location = New System.Drawing.Point(310, 38)
-        Me.Panel64.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel64.Name = "Panel64"
-        Me.Panel64.Size = New System.Drawing.Size(145, 21)
-        Me.Panel64.TabIndex = 169
-        '
-        'Label314
-        '
-        Me.Label314.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label314.Location = New System.Drawing.Point(81, 8)
-        Me.Label314.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label314.Name = "Label314"
-        Me.Label314.Size = New System.Drawing.Size(11, 11)
-        Me.Label314.TabIndex = 157
-        Me.Label314.Text = "d"
-        '
-        'Label315
-        '
-        Me.Label315.AutoSize = True
-        Me.Label315.Location = New System.Drawing.Point(110, 2)
-        Me.Label315.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label315.Name = "Label315"
-        Me.Label315.Size = New System.Drawing.Size(34, 15)
-        Me.Label315.TabIndex = 129
-        Me.Label315.Text = "(kN)"
-        '
-        'Label316
-        '
-        Me.Label316.AutoSize = True
-        Me.Label316.Location = New System.Drawing.Point(4, 2)
-        Me.Label316.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label316.Name = "Label316"
-        Me.Label316.Size = New System.Drawing.Size(81, 15)
-        Me.Label316.TabIndex = 3
-        Me.Label316.Text = "設計用値 V"
-        '
-        'Panel65
-        '
-        Me.Panel65.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel65.Controls.Add(Me.Label317)
-        Me.Panel65.Location = New System.Drawing.Point(310, 16)
-        Me.Panel65.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel65.Name = "Panel65"
-        Me.Panel65.Size = New System.Drawing.Size(145, 23)
-        Me.Panel65.TabIndex = 168
-        '
-        'Label317
-        '
-        Me.Label317.AutoSize = True
-        Me.Label317.Location = New System.Drawing.Point(4, 3)
-        Me.Label317.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label317.Name = "Label317"
-        Me.Label317.Size = New System.Drawing.Size(141, 15)
-        Me.Label317.TabIndex = 3
-        Me.Label317.Text = "せん断ひび割れの検討"
-        '
-        'GridofGenk1003
-        '
-        Me.GridofGenk1003.GARDENIA_Cell_Col_Flg = True
-        Me.GridofGenk1003.GARDENIA_Cell_EditFlg = True
-        Me.GridofGenk1003.GARDENIA_Cell_MAX_Value = 0.0R
-        Me.GridofGenk1003.GARDENIA_Cell_MIN_Value = 0.0R
-        Me.GridofGenk1003.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofGenk1003.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofGenk1003.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofGenk1003.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofGenk1003.GARDENIA_EnterFlg = False
-        Me.GridofGenk1003.GARDENIA_GridName = ""
-        Me.GridofGenk1003.GARDENIA_Gyo_CFlg = False
-        Me.GridofGenk1003.GARDENIA_Gyo_Nmax = 0
-        Me.GridofGenk1003.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofGenk1003.GARDENIA_HelpMsgFlag = False
-        Me.GridofGenk1003.Gardenia_Img_Click_Flg = True
-        Me.GridofGenk1003.GARDENIA_Img_Enb_Change = 0
-        Me.GridofGenk1003.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofGenk1003.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofGenk1003.GARDENIA_LineMenuFlag = False
-        Me.GridofGenk1003.GARDENIA_LineNoFlag = False
-        Me.GridofGenk1003.GARDENIA_ReadOnly_Flg = False
-        Me.GridofGenk1003.GARDENIA_RowCount = 0
-        Me.GridofGenk1003.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofGenk1003.GARDENIA_Txt_Enb_Change = 0
-        Me.GridofGenk1003.AllowUserToAddRows = False
-        Me.GridofGenk1003.AllowUserToDeleteRows = False
-        Me.GridofGenk1003.AllowUserToResizeColumns = False
-        Me.GridofGenk1003.AllowUserToResizeRows = False
-        Me.GridofGenk1003.ClipboardCopyMode = System.Windows.Forms.DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-        DataGridViewCellStyle59.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle59.BackColor = System.Drawing.SystemColors.Control
-        DataGridViewCellStyle59.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        DataGridViewCellStyle59.ForeColor = System.Drawing.SystemColors.WindowText
-        DataGridViewCellStyle59.SelectionBackColor = System.Drawing.SystemColors.Highlight
-        DataGridViewCellStyle59.SelectionForeColor = System.Drawing.SystemColors.HighlightText
-        DataGridViewCellStyle59.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.GridofGenk1003.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle59
-        Me.GridofGenk1003.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        DataGridViewCellStyle60.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
-        DataGridViewCellStyle60.BackColor = System.Drawing.Color.White
-        DataGridViewCellStyle60.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        DataGridViewCellStyle60.ForeColor = System.Drawing.Color.Black
-        DataGridViewCellStyle60.SelectionBackColor = System.Drawing.Color.Navy
-        DataGridViewCellStyle60.SelectionForeColor = System.Drawing.Color.White
-        DataGridViewCellStyle60.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.GridofGenk1003.DefaultCellStyle = DataGridViewCellStyle60
-        Me.GridofGenk1003.Location = New System.Drawing.Point(147, 16)
-        Me.GridofGenk1003.Margin = New System.Windows.Forms.Padding(4)
-        Me.GridofGenk1003.Name = "GridofGenk1003"
-        DataGridViewCellStyle61.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle61.BackColor = System.Drawing.SystemColors.Control
-        DataGridViewCellStyle61.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        DataGridViewCellStyle61.ForeColor = System.Drawing.SystemColors.WindowText
-        DataGridViewCellStyle61.SelectionBackColor = System.Drawing.SystemColors.Highlight
-        DataGridViewCellStyle61.SelectionForeColor = System.Drawing.SystemColors.HighlightText
-        DataGridViewCellStyle61.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.GridofGenk1003.RowHeadersDefaultCellStyle = DataGridViewCellStyle61
-        Me.GridofGenk1003.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
-        Me.GridofGenk1003.RowTemplate.Height = 18
-        Me.GridofGenk1003.ShowCellToolTips = False
-        Me.GridofGenk1003.Size = New System.Drawing.Size(161, 103)
-        Me.GridofGenk1003.TabIndex = 8
-        '
-        'Panel56
-        '
-        Me.Panel56.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel56.Controls.Add(Me.Label301)
-        Me.Panel56.Location = New System.Drawing.Point(3, 98)
-        Me.Panel56.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel56.Name = "Panel56"
-        Me.Panel56.Size = New System.Drawing.Size(145, 21)
-        Me.Panel56.TabIndex = 167
-        '
-        'Label301
-        '
-        Me.Label301.AutoSize = True
-        Me.Label301.Location = New System.Drawing.Point(33, 2)
-        Me.Label301.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label301.Name = "Label301"
-        Me.Label301.Size = New System.Drawing.Size(90, 15)
-        Me.Label301.TabIndex = 3
-        Me.Label301.Text = "ひび割れ幅 W"
-        '
-        'Panel57
-        '
-        Me.Panel57.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel57.Controls.Add(Me.Label302)
-        Me.Panel57.Location = New System.Drawing.Point(3, 78)
-        Me.Panel57.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel57.Name = "Panel57"
-        Me.Panel57.Size = New System.Drawing.Size(145, 21)
-        Me.Panel57.TabIndex = 166
-        '
-        'Label302
-        '
-        Me.Label302.AutoSize = True
-        Me.Label302.Location = New System.Drawing.Point(33, 2)
-        Me.Label302.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label302.Name = "Label302"
-        Me.Label302.Size = New System.Drawing.Size(104, 15)
-        Me.Label302.TabIndex = 3
-        Me.Label302.Text = "許容ひび割れ幅"
-        '
-        'Panel58
-        '
-        Me.Panel58.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel58.Controls.Add(Me.Label303)
-        Me.Panel58.Location = New System.Drawing.Point(3, 58)
-        Me.Panel58.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel58.Name = "Panel58"
-        Me.Panel58.Size = New System.Drawing.Size(145, 21)
-        Me.Panel58.TabIndex = 165
-        '
-        'Label303
-        '
-        Me.Label303.AutoSize = True
-        Me.Label303.Location = New System.Drawing.Point(33, 2)
-        Me.Label303.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label303.Name = "Label303"
-        Me.Label303.Size = New System.Drawing.Size(82, 15)
-        Me.Label303.TabIndex = 3
-        Me.Label303.Text = "増加応力度"
-        '
-        'Panel59
-        '
-        Me.Panel59.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel59.Controls.Add(Me.Label304)
-        Me.Panel59.Controls.Add(Me.Label305)
-        Me.Panel59.Controls.Add(Me.Label306)
-        Me.Panel59.Location = New System.Drawing.Point(3, 38)
-        Me.Panel59.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel59.Name = "Panel59"
-        Me.Panel59.Size = New System.Drawing.Size(145, 21)
-        Me.Panel59.TabIndex = 164
-        '
-        'Label304
-        '
-        Me.Label304.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label304.Location = New System.Drawing.Point(80, 8)
-        Me.Label304.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label304.Name = "Label304"
-        Me.Label304.Size = New System.Drawing.Size(11, 11)
-        Me.Label304.TabIndex = 157
-        Me.Label304.Text = "d"
-        '
-        'Label305
-        '
-        Me.Label305.AutoSize = True
-        Me.Label305.Location = New System.Drawing.Point(92, 2)
-        Me.Label305.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label305.Name = "Label305"
-        Me.Label305.Size = New System.Drawing.Size(53, 15)
-        Me.Label305.TabIndex = 129
-        Me.Label305.Text = "(kN・m)"
-        '
-        'Label306
-        '
-        Me.Label306.AutoSize = True
-        Me.Label306.Location = New System.Drawing.Point(2, 2)
-        Me.Label306.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label306.Name = "Label306"
-        Me.Label306.Size = New System.Drawing.Size(83, 15)
-        Me.Label306.TabIndex = 3
-        Me.Label306.Text = "設計用値 M"
-        '
-        'Panel60
-        '
-        Me.Panel60.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.Tab_C000 = New System.Windows.Forms.TabControl()
+        Me.Tab_P000 = New System.Windows.Forms.TabPage()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label264 = New System.Windows.Forms.Label()
+        Me.Label270 = New System.Windows.Forms.Label()
+        Me.Label265 = New System.Windows.Forms.Label()
+        Me.Label267 = New System.Windows.Forms.Label()
+        Me.Label268 = New System.Windows.Forms.Label()
+        Me.Txt_Edg010 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edg011 = New System.Windows.Forms.ComboBox()
+        Me.Gpb_gm001 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk1002 = New GARDENIA_GRID()
+        Me.Panel68 = New System.Windows.Forms.Panel()
+        Me.Label322 = New System.Windows.Forms.Label()
+        Me.Label323 = New System.Windows.Forms.Label()
+        Me.Panel69 = New System.Windows.Forms.Panel()
+        Me.Label324 = New System.Windows.Forms.Label()
+        Me.Label325 = New System.Windows.Forms.Label()
+        Me.Panel66 = New System.Windows.Forms.Panel()
+        Me.Label318 = New System.Windows.Forms.Label()
+        Me.Label319 = New System.Windows.Forms.Label()
+        Me.Label320 = New System.Windows.Forms.Label()
+        Me.Panel67 = New System.Windows.Forms.Panel()
+        Me.Label321 = New System.Windows.Forms.Label()
+        Me.GridofGenk1004 = New GARDENIA_GRID()
+        Me.Panel61 = New System.Windows.Forms.Panel()
+        Me.Label308 = New System.Windows.Forms.Label()
+        Me.Label309 = New System.Windows.Forms.Label()
+        Me.Panel62 = New System.Windows.Forms.Panel()
+        Me.Label310 = New System.Windows.Forms.Label()
+        Me.Label311 = New System.Windows.Forms.Label()
+        Me.Panel63 = New System.Windows.Forms.Panel()
+        Me.Label312 = New System.Windows.Forms.Label()
+        Me.Label313 = New System.Windows.Forms.Label()
+        Me.Panel64 = New System.Windows.Forms.Panel()
+        Me.Label314 = New System.Windows.Forms.Label()
+        Me.Label315 = New System.Windows.Forms.Label()
+        Me.Label316 = New System.Windows.Forms.Label()
+        Me.Panel65 = New System.Windows.Forms.Panel()
+        Me.Label317 = New System.Windows.Forms.Label()
+        Me.GridofGenk1003 = New GARDENIA_GRID()
+        Me.Panel56 = New System.Windows.Forms.Panel()
+        Me.Label301 = New System.Windows.Forms.Label()
+        Me.Panel57 = New System.Windows.Forms.Panel()
+        Me.Label302 = New System.Windows.Forms.Label()
+        Me.Panel58 = New System.Windows.Forms.Panel()
+        Me.Label303 = New System.Windows.Forms.Label()
+        Me.Panel59 = New System.Windows.Forms.Panel()
+        Me.Label304 = New System.Windows.Forms.Label()
+        Me.Label305 = New System.Windows.Forms.Label()
+        Me.Label306 = New System.Windows.Forms.Label()
+        Me.Panel60 = New System.Windows.Forms.Panel()
+        Me.Label307 = New System.Windows.Forms.Label()
+        Me.Cmb_Edg010 = New System.Windows.Forms.ComboBox()
+        Me.Txt_Edg000 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edg001 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edg000 = New System.Windows.Forms.ComboBox()
+        Me.Gpb_gm002 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk1006 = New GARDENIA_GRID()
+        Me.Panel83 = New System.Windows.Forms.Panel()
+        Me.Label351 = New System.Windows.Forms.Label()
+        Me.Label352 = New System.Windows.Forms.Label()
+        Me.Label353 = New System.Windows.Forms.Label()
+        Me.Label354 = New System.Windows.Forms.Label()
+        Me.Label355 = New System.Windows.Forms.Label()
+        Me.Panel82 = New System.Windows.Forms.Panel()
+        Me.Label356 = New System.Windows.Forms.Label()
+        Me.Label357 = New System.Windows.Forms.Label()
+        Me.Panel81 = New System.Windows.Forms.Panel()
+        Me.Label358 = New System.Windows.Forms.Label()
+        Me.Label359 = New System.Windows.Forms.Label()
+        Me.Label360 = New System.Windows.Forms.Label()
+        Me.Label361 = New System.Windows.Forms.Label()
+        Me.Label362 = New System.Windows.Forms.Label()
+        Me.Panel80 = New System.Windows.Forms.Panel()
+        Me.Label363 = New System.Windows.Forms.Label()
+        Me.Label364 = New System.Windows.Forms.Label()
+        Me.Panel72 = New System.Windows.Forms.Panel()
+        Me.Label342 = New System.Windows.Forms.Label()
+        Me.Label343 = New System.Windows.Forms.Label()
+        Me.Label344 = New System.Windows.Forms.Label()
+        Me.Panel77 = New System.Windows.Forms.Panel()
+        Me.Label345 = New System.Windows.Forms.Label()
+        Me.Label346 = New System.Windows.Forms.Label()
+        Me.Label347 = New System.Windows.Forms.Label()
+        Me.Panel78 = New System.Windows.Forms.Panel()
+        Me.Label348 = New System.Windows.Forms.Label()
+        Me.Label349 = New System.Windows.Forms.Label()
+        Me.Label350 = New System.Windows.Forms.Label()
+        Me.Panel71 = New System.Windows.Forms.Panel()
+        Me.Label341 = New System.Windows.Forms.Label()
+        Me.GridofGenk1005 = New GARDENIA_GRID()
+        Me.Panel75 = New System.Windows.Forms.Panel()
+        Me.Label326 = New System.Windows.Forms.Label()
+        Me.Label327 = New System.Windows.Forms.Label()
+        Me.Label328 = New System.Windows.Forms.Label()
+        Me.Label329 = New System.Windows.Forms.Label()
+        Me.Label330 = New System.Windows.Forms.Label()
+        Me.Panel76 = New System.Windows.Forms.Panel()
+        Me.Label331 = New System.Windows.Forms.Label()
+        Me.Label332 = New System.Windows.Forms.Label()
+        Me.Panel74 = New System.Windows.Forms.Panel()
+        Me.Label333 = New System.Windows.Forms.Label()
+        Me.Label334 = New System.Windows.Forms.Label()
+        Me.Label335 = New System.Windows.Forms.Label()
+        Me.Label336 = New System.Windows.Forms.Label()
+        Me.Label337 = New System.Windows.Forms.Label()
+        Me.Panel73 = New System.Windows.Forms.Panel()
+        Me.Label338 = New System.Windows.Forms.Label()
+        Me.Label339 = New System.Windows.Forms.Label()
+        Me.Panel70 = New System.Windows.Forms.Panel()
+        Me.Label340 = New System.Windows.Forms.Label()
+        Me.Gpb_gm000 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk1001 = New GARDENIA_GRID()
+        Me.Panel50 = New System.Windows.Forms.Panel()
+        Me.Label284 = New System.Windows.Forms.Label()
+        Me.Label285 = New System.Windows.Forms.Label()
+        Me.Label286 = New System.Windows.Forms.Label()
+        Me.Label287 = New System.Windows.Forms.Label()
+        Me.Panel51 = New System.Windows.Forms.Panel()
+        Me.Label288 = New System.Windows.Forms.Label()
+        Me.Label289 = New System.Windows.Forms.Label()
+        Me.Label290 = New System.Windows.Forms.Label()
+        Me.Panel52 = New System.Windows.Forms.Panel()
+        Me.Label291 = New System.Windows.Forms.Label()
+        Me.Label292 = New System.Windows.Forms.Label()
+        Me.Label293 = New System.Windows.Forms.Label()
+        Me.Panel53 = New System.Windows.Forms.Panel()
+        Me.Label294 = New System.Windows.Forms.Label()
+        Me.Label295 = New System.Windows.Forms.Label()
+        Me.Label296 = New System.Windows.Forms.Label()
+        Me.Panel54 = New System.Windows.Forms.Panel()
+        Me.Label297 = New System.Windows.Forms.Label()
+        Me.Label298 = New System.Windows.Forms.Label()
+        Me.Label299 = New System.Windows.Forms.Label()
+        Me.Panel55 = New System.Windows.Forms.Panel()
+        Me.Label300 = New System.Windows.Forms.Label()
+        Me.GridofGenk1000 = New GARDENIA_GRID()
+        Me.Panel36 = New System.Windows.Forms.Panel()
+        Me.Label68 = New System.Windows.Forms.Label()
+        Me.Label69 = New System.Windows.Forms.Label()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.Panel35 = New System.Windows.Forms.Panel()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.Label74 = New System.Windows.Forms.Label()
+        Me.Panel34 = New System.Windows.Forms.Panel()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.Label76 = New System.Windows.Forms.Label()
+        Me.Panel33 = New System.Windows.Forms.Panel()
+        Me.Label77 = New System.Windows.Forms.Label()
+        Me.Label78 = New System.Windows.Forms.Label()
+        Me.Panel32 = New System.Windows.Forms.Panel()
+        Me.Label79 = New System.Windows.Forms.Label()
+        Me.Label80 = New System.Windows.Forms.Label()
+        Me.Label81 = New System.Windows.Forms.Label()
+        Me.Panel31 = New System.Windows.Forms.Panel()
+        Me.Label82 = New System.Windows.Forms.Label()
+        Me.Panel234 = New System.Windows.Forms.Panel()
+        Me.GridofGenkTK11 = New GARDENIA_GRID()
+        Me.GridofGenkTK10 = New GARDENIA_GRID()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.Tool_Bt1 = New System.Windows.Forms.ToolStripButton()
+        Me.Tool_Bt2 = New System.Windows.Forms.ToolStripButton()
+        Me.Tool_Bt3 = New System.Windows.Forms.ToolStripButton()
+        Me.Tool_Bt4 = New System.Windows.Forms.ToolStripButton()
+        Me.Tool_Bt6 = New System.Windows.Forms.ToolStripButton()
+        Me.Tool_Bt5 = New System.Windows.Forms.ToolStripButton()
+        Me.Tool_Bt7 = New System.Windows.Forms.ToolStripButton()
+        Me.Tool_Bt8 = New System.Windows.Forms.ToolStripButton()
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Tab_C002 = New System.Windows.Forms.TabControl()
+        Me.Tab_P200 = New System.Windows.Forms.TabPage()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Txt_Edg210 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edg211 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edg210 = New System.Windows.Forms.ComboBox()
+        Me.Txt_Edg200 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edg201 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edg200 = New System.Windows.Forms.ComboBox()
+        Me.Gpb_gm202 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk3006 = New GARDENIA_GRID()
+        Me.GridofGenk3005 = New GARDENIA_GRID()
+        Me.Panel120 = New System.Windows.Forms.Panel()
+        Me.Label446 = New System.Windows.Forms.Label()
+        Me.Label447 = New System.Windows.Forms.Label()
+        Me.Label448 = New System.Windows.Forms.Label()
+        Me.Label449 = New System.Windows.Forms.Label()
+        Me.Label450 = New System.Windows.Forms.Label()
+        Me.Panel121 = New System.Windows.Forms.Panel()
+        Me.Label451 = New System.Windows.Forms.Label()
+        Me.Label452 = New System.Windows.Forms.Label()
+        Me.Panel122 = New System.Windows.Forms.Panel()
+        Me.Label453 = New System.Windows.Forms.Label()
+        Me.Label454 = New System.Windows.Forms.Label()
+        Me.Label455 = New System.Windows.Forms.Label()
+        Me.Label456 = New System.Windows.Forms.Label()
+        Me.Label457 = New System.Windows.Forms.Label()
+        Me.Panel123 = New System.Windows.Forms.Panel()
+        Me.Label458 = New System.Windows.Forms.Label()
+        Me.Label459 = New System.Windows.Forms.Label()
+        Me.Panel124 = New System.Windows.Forms.Panel()
+        Me.Label460 = New System.Windows.Forms.Label()
+        Me.Label461 = New System.Windows.Forms.Label()
+        Me.Label462 = New System.Windows.Forms.Label()
+        Me.Panel125 = New System.Windows.Forms.Panel()
+        Me.Label463 = New System.Windows.Forms.Label()
+        Me.Label464 = New System.Windows.Forms.Label()
+        Me.Label465 = New System.Windows.Forms.Label()
+        Me.Panel126 = New System.Windows.Forms.Panel()
+        Me.Label466 = New System.Windows.Forms.Label()
+        Me.Label467 = New System.Windows.Forms.Label()
+        Me.Label468 = New System.Windows.Forms.Label()
+        Me.Panel127 = New System.Windows.Forms.Panel()
+        Me.Label469 = New System.Windows.Forms.Label()
+        Me.Panel128 = New System.Windows.Forms.Panel()
+        Me.Label470 = New System.Windows.Forms.Label()
+        Me.Label471 = New System.Windows.Forms.Label()
+        Me.Label472 = New System.Windows.Forms.Label()
+        Me.Label473 = New System.Windows.Forms.Label()
+        Me.Label474 = New System.Windows.Forms.Label()
+        Me.Panel215 = New System.Windows.Forms.Panel()
+        Me.Label475 = New System.Windows.Forms.Label()
+        Me.Label476 = New System.Windows.Forms.Label()
+        Me.Panel216 = New System.Windows.Forms.Panel()
+        Me.Label477 = New System.Windows.Forms.Label()
+        Me.Label478 = New System.Windows.Forms.Label()
+        Me.Label479 = New System.Windows.Forms.Label()
+        Me.Label480 = New System.Windows.Forms.Label()
+        Me.Label481 = New System.Windows.Forms.Label()
+        Me.Panel217 = New System.Windows.Forms.Panel()
+        Me.Label482 = New System.Windows.Forms.Label()
+        Me.Label483 = New System.Windows.Forms.Label()
+        Me.Panel218 = New System.Windows.Forms.Panel()
+        Me.Label484 = New System.Windows.Forms.Label()
+        Me.Gpb_gm201 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk3004 = New GARDENIA_GRID()
+        Me.GridofGenk3002 = New GARDENIA_GRID()
+        Me.GridofGenk3003 = New GARDENIA_GRID()
+        Me.Panel106 = New System.Windows.Forms.Panel()
+        Me.Label421 = New System.Windows.Forms.Label()
+        Me.Label422 = New System.Windows.Forms.Label()
+        Me.Panel107 = New System.Windows.Forms.Panel()
+        Me.Label423 = New System.Windows.Forms.Label()
+        Me.Label424 = New System.Windows.Forms.Label()
+        Me.Panel108 = New System.Windows.Forms.Panel()
+        Me.Label425 = New System.Windows.Forms.Label()
+        Me.Label426 = New System.Windows.Forms.Label()
+        Me.Label427 = New System.Windows.Forms.Label()
+        Me.Panel109 = New System.Windows.Forms.Panel()
+        Me.Label428 = New System.Windows.Forms.Label()
+        Me.Panel110 = New System.Windows.Forms.Panel()
+        Me.Label429 = New System.Windows.Forms.Label()
+        Me.Label430 = New System.Windows.Forms.Label()
+        Me.Panel111 = New System.Windows.Forms.Panel()
+        Me.Label431 = New System.Windows.Forms.Label()
+        Me.Label432 = New System.Windows.Forms.Label()
+        Me.Panel112 = New System.Windows.Forms.Panel()
+        Me.Label433 = New System.Windows.Forms.Label()
+        Me.Label434 = New System.Windows.Forms.Label()
+        Me.Panel113 = New System.Windows.Forms.Panel()
+        Me.Label435 = New System.Windows.Forms.Label()
+        Me.Label436 = New System.Windows.Forms.Label()
+        Me.Label437 = New System.Windows.Forms.Label()
+        Me.Panel114 = New System.Windows.Forms.Panel()
+        Me.Label438 = New System.Windows.Forms.Label()
+        Me.Panel115 = New System.Windows.Forms.Panel()
+        Me.Label439 = New System.Windows.Forms.Label()
+        Me.Panel116 = New System.Windows.Forms.Panel()
+        Me.Label440 = New System.Windows.Forms.Label()
+        Me.Panel117 = New System.Windows.Forms.Panel()
+        Me.Label441 = New System.Windows.Forms.Label()
+        Me.Panel118 = New System.Windows.Forms.Panel()
+        Me.Label442 = New System.Windows.Forms.Label()
+        Me.Label443 = New System.Windows.Forms.Label()
+        Me.Label444 = New System.Windows.Forms.Label()
+        Me.Panel119 = New System.Windows.Forms.Panel()
+        Me.Label445 = New System.Windows.Forms.Label()
+        Me.Gpb_gm200 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk3000 = New GARDENIA_GRID()
+        Me.GridofGenk3001 = New GARDENIA_GRID()
+        Me.Panel26 = New System.Windows.Forms.Panel()
+        Me.Label245 = New System.Windows.Forms.Label()
+        Me.Label246 = New System.Windows.Forms.Label()
+        Me.Label247 = New System.Windows.Forms.Label()
+        Me.Label248 = New System.Windows.Forms.Label()
+        Me.Panel27 = New System.Windows.Forms.Panel()
+        Me.Label249 = New System.Windows.Forms.Label()
+        Me.Label250 = New System.Windows.Forms.Label()
+        Me.Label251 = New System.Windows.Forms.Label()
+        Me.Panel28 = New System.Windows.Forms.Panel()
+        Me.Label252 = New System.Windows.Forms.Label()
+        Me.Label253 = New System.Windows.Forms.Label()
+        Me.Label254 = New System.Windows.Forms.Label()
+        Me.Panel29 = New System.Windows.Forms.Panel()
+        Me.Label255 = New System.Windows.Forms.Label()
+        Me.Label256 = New System.Windows.Forms.Label()
+        Me.Label257 = New System.Windows.Forms.Label()
+        Me.Panel30 = New System.Windows.Forms.Panel()
+        Me.Label258 = New System.Windows.Forms.Label()
+        Me.Label259 = New System.Windows.Forms.Label()
+        Me.Label260 = New System.Windows.Forms.Label()
+        Me.Panel37 = New System.Windows.Forms.Panel()
+        Me.Label261 = New System.Windows.Forms.Label()
+        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.Label99 = New System.Windows.Forms.Label()
+        Me.Label100 = New System.Windows.Forms.Label()
+        Me.Label101 = New System.Windows.Forms.Label()
+        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.Label102 = New System.Windows.Forms.Label()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.Label104 = New System.Windows.Forms.Label()
+        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Label105 = New System.Windows.Forms.Label()
+        Me.Label106 = New System.Windows.Forms.Label()
+        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.Label107 = New System.Windows.Forms.Label()
+        Me.Label108 = New System.Windows.Forms.Label()
+        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.Label109 = New System.Windows.Forms.Label()
+        Me.Label110 = New System.Windows.Forms.Label()
+        Me.Label111 = New System.Windows.Forms.Label()
+        Me.Panel19 = New System.Windows.Forms.Panel()
+        Me.Label112 = New System.Windows.Forms.Label()
+        Me.GridofGenkTK31 = New GARDENIA_GRID()
+        Me.GridofGenkTK30 = New GARDENIA_GRID()
+        Me.Tab_C003 = New System.Windows.Forms.TabControl()
+        Me.Tab_P300 = New System.Windows.Forms.TabPage()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Txt_Edg310 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edg311 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edg310 = New System.Windows.Forms.ComboBox()
+        Me.Txt_Edg300 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edg301 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edg300 = New System.Windows.Forms.ComboBox()
+        Me.Gpb_gm302 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk4006 = New GARDENIA_GRID()
+        Me.GridofGenk4005 = New GARDENIA_GRID()
+        Me.Panel233 = New System.Windows.Forms.Panel()
+        Me.Label510 = New System.Windows.Forms.Label()
+        Me.Label511 = New System.Windows.Forms.Label()
+        Me.Label512 = New System.Windows.Forms.Label()
+        Me.Label513 = New System.Windows.Forms.Label()
+        Me.Label514 = New System.Windows.Forms.Label()
+        Me.Panel235 = New System.Windows.Forms.Panel()
+        Me.Label515 = New System.Windows.Forms.Label()
+        Me.Label516 = New System.Windows.Forms.Label()
+        Me.Panel236 = New System.Windows.Forms.Panel()
+        Me.Label517 = New System.Windows.Forms.Label()
+        Me.Label518 = New System.Windows.Forms.Label()
+        Me.Label519 = New System.Windows.Forms.Label()
+        Me.Label520 = New System.Windows.Forms.Label()
+        Me.Label521 = New System.Windows.Forms.Label()
+        Me.Panel237 = New System.Windows.Forms.Panel()
+        Me.Label522 = New System.Windows.Forms.Label()
+        Me.Label523 = New System.Windows.Forms.Label()
+        Me.Panel238 = New System.Windows.Forms.Panel()
+        Me.Label524 = New System.Windows.Forms.Label()
+        Me.Label525 = New System.Windows.Forms.Label()
+        Me.Label526 = New System.Windows.Forms.Label()
+        Me.Panel239 = New System.Windows.Forms.Panel()
+        Me.Label527 = New System.Windows.Forms.Label()
+        Me.Label528 = New System.Windows.Forms.Label()
+        Me.Label529 = New System.Windows.Forms.Label()
+        Me.Panel240 = New System.Windows.Forms.Panel()
+        Me.Label530 = New System.Windows.Forms.Label()
+        Me.Label531 = New System.Windows.Forms.Label()
+        Me.Label532 = New System.Windows.Forms.Label()
+        Me.Panel241 = New System.Windows.Forms.Panel()
+        Me.Label533 = New System.Windows.Forms.Label()
+        Me.Panel242 = New System.Windows.Forms.Panel()
+        Me.Label534 = New System.Windows.Forms.Label()
+        Me.Label535 = New System.Windows.Forms.Label()
+        Me.Label536 = New System.Windows.Forms.Label()
+        Me.Label537 = New System.Windows.Forms.Label()
+        Me.Label538 = New System.Windows.Forms.Label()
+        Me.Panel243 = New System.Windows.Forms.Panel()
+        Me.Label539 = New System.Windows.Forms.Label()
+        Me.Label540 = New System.Windows.Forms.Label()
+        Me.Panel244 = New System.Windows.Forms.Panel()
+        Me.Label541 = New System.Windows.Forms.Label()
+        Me.Label542 = New System.Windows.Forms.Label()
+        Me.Label543 = New System.Windows.Forms.Label()
+        Me.Label544 = New System.Windows.Forms.Label()
+        Me.Label545 = New System.Windows.Forms.Label()
+        Me.Panel245 = New System.Windows.Forms.Panel()
+        Me.Label546 = New System.Windows.Forms.Label()
+        Me.Label547 = New System.Windows.Forms.Label()
+        Me.Panel246 = New System.Windows.Forms.Panel()
+        Me.Label548 = New System.Windows.Forms.Label()
+        Me.Gpb_gm301 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk4002 = New GARDENIA_GRID()
+        Me.GridofGenk4004 = New GARDENIA_GRID()
+        Me.GridofGenk4003 = New GARDENIA_GRID()
+        Me.Panel219 = New System.Windows.Forms.Panel()
+        Me.Label485 = New System.Windows.Forms.Label()
+        Me.Label486 = New System.Windows.Forms.Label()
+        Me.Panel220 = New System.Windows.Forms.Panel()
+        Me.Label487 = New System.Windows.Forms.Label()
+        Me.Label488 = New System.Windows.Forms.Label()
+        Me.Panel221 = New System.Windows.Forms.Panel()
+        Me.Label489 = New System.Windows.Forms.Label()
+        Me.Label490 = New System.Windows.Forms.Label()
+        Me.Label491 = New System.Windows.Forms.Label()
+        Me.Panel222 = New System.Windows.Forms.Panel()
+        Me.Label492 = New System.Windows.Forms.Label()
+        Me.Panel223 = New System.Windows.Forms.Panel()
+        Me.Label493 = New System.Windows.Forms.Label()
+        Me.Label494 = New System.Windows.Forms.Label()
+        Me.Panel224 = New System.Windows.Forms.Panel()
+        Me.Label495 = New System.Windows.Forms.Label()
+        Me.Label496 = New System.Windows.Forms.Label()
+        Me.Panel225 = New System.Windows.Forms.Panel()
+        Me.Label497 = New System.Windows.Forms.Label()
+        Me.Label498 = New System.Windows.Forms.Label()
+        Me.Panel226 = New System.Windows.Forms.Panel()
+        Me.Label499 = New System.Windows.Forms.Label()
+        Me.Label500 = New System.Windows.Forms.Label()
+        Me.Label501 = New System.Windows.Forms.Label()
+        Me.Panel227 = New System.Windows.Forms.Panel()
+        Me.Label502 = New System.Windows.Forms.Label()
+        Me.Panel228 = New System.Windows.Forms.Panel()
+        Me.Label503 = New System.Windows.Forms.Label()
+        Me.Panel229 = New System.Windows.Forms.Panel()
+        Me.Label504 = New System.Windows.Forms.Label()
+        Me.Panel230 = New System.Windows.Forms.Panel()
+        Me.Label505 = New System.Windows.Forms.Label()
+        Me.Panel231 = New System.Windows.Forms.Panel()
+        Me.Label506 = New System.Windows.Forms.Label()
+        Me.Label507 = New System.Windows.Forms.Label()
+        Me.Label508 = New System.Windows.Forms.Label()
+        Me.Panel232 = New System.Windows.Forms.Panel()
+        Me.Label509 = New System.Windows.Forms.Label()
+        Me.Gpb_gm300 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk4001 = New GARDENIA_GRID()
+        Me.GridofGenk4000 = New GARDENIA_GRID()
+        Me.Panel44 = New System.Windows.Forms.Panel()
+        Me.Label128 = New System.Windows.Forms.Label()
+        Me.Label129 = New System.Windows.Forms.Label()
+        Me.Label130 = New System.Windows.Forms.Label()
+        Me.Label131 = New System.Windows.Forms.Label()
+        Me.Panel43 = New System.Windows.Forms.Panel()
+        Me.Label132 = New System.Windows.Forms.Label()
+        Me.Label133 = New System.Windows.Forms.Label()
+        Me.Label134 = New System.Windows.Forms.Label()
+        Me.Panel42 = New System.Windows.Forms.Panel()
+        Me.Label135 = New System.Windows.Forms.Label()
+        Me.Label136 = New System.Windows.Forms.Label()
+        Me.Label137 = New System.Windows.Forms.Label()
+        Me.Panel41 = New System.Windows.Forms.Panel()
+        Me.Label138 = New System.Windows.Forms.Label()
+        Me.Label139 = New System.Windows.Forms.Label()
+        Me.Label140 = New System.Windows.Forms.Label()
+        Me.Panel40 = New System.Windows.Forms.Panel()
+        Me.Label141 = New System.Windows.Forms.Label()
+        Me.Label242 = New System.Windows.Forms.Label()
+        Me.Label243 = New System.Windows.Forms.Label()
+        Me.Panel39 = New System.Windows.Forms.Panel()
+        Me.Label244 = New System.Windows.Forms.Label()
+        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.Label113 = New System.Windows.Forms.Label()
+        Me.Label114 = New System.Windows.Forms.Label()
+        Me.Label115 = New System.Windows.Forms.Label()
+        Me.Label116 = New System.Windows.Forms.Label()
+        Me.Panel21 = New System.Windows.Forms.Panel()
+        Me.Label117 = New System.Windows.Forms.Label()
+        Me.Label118 = New System.Windows.Forms.Label()
+        Me.Label119 = New System.Windows.Forms.Label()
+        Me.Panel22 = New System.Windows.Forms.Panel()
+        Me.Label120 = New System.Windows.Forms.Label()
+        Me.Label121 = New System.Windows.Forms.Label()
+        Me.Panel23 = New System.Windows.Forms.Panel()
+        Me.Label122 = New System.Windows.Forms.Label()
+        Me.Label123 = New System.Windows.Forms.Label()
+        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Label124 = New System.Windows.Forms.Label()
+        Me.Label125 = New System.Windows.Forms.Label()
+        Me.Label126 = New System.Windows.Forms.Label()
+        Me.Panel25 = New System.Windows.Forms.Panel()
+        Me.Label127 = New System.Windows.Forms.Label()
+        Me.GridofGenkTK40 = New GARDENIA_GRID()
+        Me.GridofGenkTK41 = New GARDENIA_GRID()
+        Me.Tab_C004 = New System.Windows.Forms.TabControl()
+        Me.TabPage4 = New System.Windows.Forms.TabPage()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Panel254 = New System.Windows.Forms.Panel()
+        Me.GridofKyoy1001 = New GARDENIA_GRID()
+        Me.Panel256 = New System.Windows.Forms.Panel()
+        Me.Label572 = New System.Windows.Forms.Label()
+        Me.Label574 = New System.Windows.Forms.Label()
+        Me.Panel255 = New System.Windows.Forms.Panel()
+        Me.Label569 = New System.Windows.Forms.Label()
+        Me.Label570 = New System.Windows.Forms.Label()
+        Me.Label571 = New System.Windows.Forms.Label()
+        Me.Panel396 = New System.Windows.Forms.Panel()
+        Me.Label567 = New System.Windows.Forms.Label()
+        Me.Label568 = New System.Windows.Forms.Label()
+        Me.Panel363 = New System.Windows.Forms.Panel()
+        Me.Label798 = New System.Windows.Forms.Label()
+        Me.Label799 = New System.Windows.Forms.Label()
+        Me.Panel364 = New System.Windows.Forms.Panel()
+        Me.Label800 = New System.Windows.Forms.Label()
+        Me.Label801 = New System.Windows.Forms.Label()
+        Me.Panel370 = New System.Windows.Forms.Panel()
+        Me.Label802 = New System.Windows.Forms.Label()
+        Me.Label803 = New System.Windows.Forms.Label()
+        Me.Panel371 = New System.Windows.Forms.Panel()
+        Me.Label804 = New System.Windows.Forms.Label()
+        Me.Panel374 = New System.Windows.Forms.Panel()
+        Me.Label805 = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Panel251 = New System.Windows.Forms.Panel()
+        Me.GridofKyoy1000 = New GARDENIA_GRID()
+        Me.Panel253 = New System.Windows.Forms.Panel()
+        Me.Label564 = New System.Windows.Forms.Label()
+        Me.Label565 = New System.Windows.Forms.Label()
+        Me.Label566 = New System.Windows.Forms.Label()
+        Me.Panel252 = New System.Windows.Forms.Panel()
+        Me.Label563 = New System.Windows.Forms.Label()
+        Me.Label561 = New System.Windows.Forms.Label()
+        Me.Label562 = New System.Windows.Forms.Label()
+        Me.Panel394 = New System.Windows.Forms.Panel()
+        Me.Label557 = New System.Windows.Forms.Label()
+        Me.Label558 = New System.Windows.Forms.Label()
+        Me.Panel395 = New System.Windows.Forms.Panel()
+        Me.Label559 = New System.Windows.Forms.Label()
+        Me.Label560 = New System.Windows.Forms.Label()
+        Me.Panel388 = New System.Windows.Forms.Panel()
+        Me.Label812 = New System.Windows.Forms.Label()
+        Me.Label813 = New System.Windows.Forms.Label()
+        Me.Panel389 = New System.Windows.Forms.Panel()
+        Me.Label814 = New System.Windows.Forms.Label()
+        Me.Label815 = New System.Windows.Forms.Label()
+        Me.Panel390 = New System.Windows.Forms.Panel()
+        Me.Label816 = New System.Windows.Forms.Label()
+        Me.Label817 = New System.Windows.Forms.Label()
+        Me.Panel391 = New System.Windows.Forms.Panel()
+        Me.Label818 = New System.Windows.Forms.Label()
+        Me.Label819 = New System.Windows.Forms.Label()
+        Me.Panel392 = New System.Windows.Forms.Panel()
+        Me.Label820 = New System.Windows.Forms.Label()
+        Me.Label821 = New System.Windows.Forms.Label()
+        Me.Panel393 = New System.Windows.Forms.Panel()
+        Me.Label822 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Txt_Edk010 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edk011 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edk010 = New System.Windows.Forms.ComboBox()
+        Me.Txt_Edk000 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edk001 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edk000 = New System.Windows.Forms.ComboBox()
+        Me.GridofKyoyTK10 = New GARDENIA_GRID()
+        Me.GridofKyoyTK11 = New GARDENIA_GRID()
+        Me.Tab_C005 = New System.Windows.Forms.TabControl()
+        Me.TabPage5 = New System.Windows.Forms.TabPage()
+        Me.Panel257 = New System.Windows.Forms.Panel()
+        Me.GridofKyoy2001 = New GARDENIA_GRID()
+        Me.Panel258 = New System.Windows.Forms.Panel()
+        Me.Label573 = New System.Windows.Forms.Label()
+        Me.Label575 = New System.Windows.Forms.Label()
+        Me.Panel259 = New System.Windows.Forms.Panel()
+        Me.Label576 = New System.Windows.Forms.Label()
+        Me.Label577 = New System.Windows.Forms.Label()
+        Me.Label578 = New System.Windows.Forms.Label()
+        Me.Panel260 = New System.Windows.Forms.Panel()
+        Me.Label579 = New System.Windows.Forms.Label()
+        Me.Label580 = New System.Windows.Forms.Label()
+        Me.Panel261 = New System.Windows.Forms.Panel()
+        Me.Label581 = New System.Windows.Forms.Label()
+        Me.Label582 = New System.Windows.Forms.Label()
+        Me.Panel262 = New System.Windows.Forms.Panel()
+        Me.Label583 = New System.Windows.Forms.Label()
+        Me.Label584 = New System.Windows.Forms.Label()
+        Me.Panel263 = New System.Windows.Forms.Panel()
+        Me.Label585 = New System.Windows.Forms.Label()
+        Me.Label586 = New System.Windows.Forms.Label()
+        Me.Panel264 = New System.Windows.Forms.Panel()
+        Me.Label587 = New System.Windows.Forms.Label()
+        Me.Panel265 = New System.Windows.Forms.Panel()
+        Me.Label588 = New System.Windows.Forms.Label()
+        Me.Panel266 = New System.Windows.Forms.Panel()
+        Me.GridofKyoy2000 = New GARDENIA_GRID()
+        Me.Panel267 = New System.Windows.Forms.Panel()
+        Me.Label589 = New System.Windows.Forms.Label()
+        Me.Label590 = New System.Windows.Forms.Label()
+        Me.Label591 = New System.Windows.Forms.Label()
+        Me.Panel268 = New System.Windows.Forms.Panel()
+        Me.Label592 = New System.Windows.Forms.Label()
+        Me.Label593 = New System.Windows.Forms.Label()
+        Me.Label594 = New System.Windows.Forms.Label()
+        Me.Panel269 = New System.Windows.Forms.Panel()
+        Me.Label595 = New System.Windows.Forms.Label()
+        Me.Label596 = New System.Windows.Forms.Label()
+        Me.Panel270 = New System.Windows.Forms.Panel()
+        Me.Label597 = New System.Windows.Forms.Label()
+        Me.Label598 = New System.Windows.Forms.Label()
+        Me.Panel271 = New System.Windows.Forms.Panel()
+        Me.Label599 = New System.Windows.Forms.Label()
+        Me.Label600 = New System.Windows.Forms.Label()
+        Me.Panel272 = New System.Windows.Forms.Panel()
+        Me.Label601 = New System.Windows.Forms.Label()
+        Me.Label602 = New System.Windows.Forms.Label()
+        Me.Panel273 = New System.Windows.Forms.Panel()
+        Me.Label603 = New System.Windows.Forms.Label()
+        Me.Label604 = New System.Windows.Forms.Label()
+        Me.Panel274 = New System.Windows.Forms.Panel()
+        Me.Label605 = New System.Windows.Forms.Label()
+        Me.Label606 = New System.Windows.Forms.Label()
+        Me.Panel275 = New System.Windows.Forms.Panel()
+        Me.Label607 = New System.Windows.Forms.Label()
+        Me.Label608 = New System.Windows.Forms.Label()
+        Me.Panel276 = New System.Windows.Forms.Panel()
+        Me.Label609 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Txt_Edk110 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edk111 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edk110 = New System.Windows.Forms.ComboBox()
+        Me.Txt_Edk100 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edk101 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edk100 = New System.Windows.Forms.ComboBox()
+        Me.GridofKyoyTK20 = New GARDENIA_GRID()
+        Me.GridofKyoyTK21 = New GARDENIA_GRID()
+        Me.Tab_C006 = New System.Windows.Forms.TabControl()
+        Me.TabPage6 = New System.Windows.Forms.TabPage()
+        Me.Panel277 = New System.Windows.Forms.Panel()
+        Me.GridofKyoy3001 = New GARDENIA_GRID()
+        Me.Panel278 = New System.Windows.Forms.Panel()
+        Me.Label610 = New System.Windows.Forms.Label()
+        Me.Label611 = New System.Windows.Forms.Label()
+        Me.Panel279 = New System.Windows.Forms.Panel()
+        Me.Label612 = New System.Windows.Forms.Label()
+        Me.Label613 = New System.Windows.Forms.Label()
+        Me.Label614 = New System.Windows.Forms.Label()
+        Me.Panel280 = New System.Windows.Forms.Panel()
+        Me.Label615 = New System.Windows.Forms.Label()
+        Me.Label616 = New System.Windows.Forms.Label()
+        Me.Panel281 = New System.Windows.Forms.Panel()
+        Me.Label617 = New System.Windows.Forms.Label()
+        Me.Label618 = New System.Windows.Forms.Label()
+        Me.Panel282 = New System.Windows.Forms.Panel()
+        Me.Label619 = New System.Windows.Forms.Label()
+        Me.Label620 = New System.Windows.Forms.Label()
+        Me.Panel283 = New System.Windows.Forms.Panel()
+        Me.Label621 = New System.Windows.Forms.Label()
+        Me.Label622 = New System.Windows.Forms.Label()
+        Me.Panel284 = New System.Windows.Forms.Panel()
+        Me.Label623 = New System.Windows.Forms.Label()
+        Me.Panel285 = New System.Windows.Forms.Panel()
+        Me.Label624 = New System.Windows.Forms.Label()
+        Me.Panel286 = New System.Windows.Forms.Panel()
+        Me.GridofKyoy3000 = New GARDENIA_GRID()
+        Me.Panel287 = New System.Windows.Forms.Panel()
+        Me.Label625 = New System.Windows.Forms.Label()
+        Me.Label626 = New System.Windows.Forms.Label()
+        Me.Label627 = New System.Windows.Forms.Label()
+        Me.Panel288 = New System.Windows.Forms.Panel()
+        Me.Label628 = New System.Windows.Forms.Label()
+        Me.Label629 = New System.Windows.Forms.Label()
+        Me.Label630 = New System.Windows.Forms.Label()
+        Me.Panel289 = New System.Windows.Forms.Panel()
+        Me.Label631 = New System.Windows.Forms.Label()
+        Me.Label632 = New System.Windows.Forms.Label()
+        Me.Panel290 = New System.Windows.Forms.Panel()
+        Me.Label633 = New System.Windows.Forms.Label()
+        Me.Label634 = New System.Windows.Forms.Label()
+        Me.Panel291 = New System.Windows.Forms.Panel()
+        Me.Label635 = New System.Windows.Forms.Label()
+        Me.Label636 = New System.Windows.Forms.Label()
+        Me.Panel292 = New System.Windows.Forms.Panel()
+        Me.Label637 = New System.Windows.Forms.Label()
+        Me.Label638 = New System.Windows.Forms.Label()
+        Me.Panel293 = New System.Windows.Forms.Panel()
+        Me.Label639 = New System.Windows.Forms.Label()
+        Me.Label640 = New System.Windows.Forms.Label()
+        Me.Panel294 = New System.Windows.Forms.Panel()
+        Me.Label641 = New System.Windows.Forms.Label()
+        Me.Label642 = New System.Windows.Forms.Label()
+        Me.Panel295 = New System.Windows.Forms.Panel()
+        Me.Label643 = New System.Windows.Forms.Label()
+        Me.Label644 = New System.Windows.Forms.Label()
+        Me.Panel296 = New System.Windows.Forms.Panel()
+        Me.Label645 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Txt_Edk210 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edk211 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edk210 = New System.Windows.Forms.ComboBox()
+        Me.Txt_Edk200 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edk201 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edk200 = New System.Windows.Forms.ComboBox()
+        Me.GridofKyoyTK30 = New GARDENIA_GRID()
+        Me.GridofKyoyTK31 = New GARDENIA_GRID()
+        Me.Tab_C007 = New System.Windows.Forms.TabControl()
+        Me.Tab_P700 = New System.Windows.Forms.TabPage()
+        Me.Panel297 = New System.Windows.Forms.Panel()
+        Me.GridofKyoy4001 = New GARDENIA_GRID()
+        Me.Panel298 = New System.Windows.Forms.Panel()
+        Me.Label646 = New System.Windows.Forms.Label()
+        Me.Label647 = New System.Windows.Forms.Label()
+        Me.Panel299 = New System.Windows.Forms.Panel()
+        Me.Label648 = New System.Windows.Forms.Label()
+        Me.Label649 = New System.Windows.Forms.Label()
+        Me.Label650 = New System.Windows.Forms.Label()
+        Me.Panel300 = New System.Windows.Forms.Panel()
+        Me.Label651 = New System.Windows.Forms.Label()
+        Me.Label652 = New System.Windows.Forms.Label()
+        Me.Panel301 = New System.Windows.Forms.Panel()
+        Me.Label653 = New System.Windows.Forms.Label()
+        Me.Label654 = New System.Windows.Forms.Label()
+        Me.Panel302 = New System.Windows.Forms.Panel()
+        Me.Label655 = New System.Windows.Forms.Label()
+        Me.Label656 = New System.Windows.Forms.Label()
+        Me.Panel303 = New System.Windows.Forms.Panel()
+        Me.Label657 = New System.Windows.Forms.Label()
+        Me.Label658 = New System.Windows.Forms.Label()
+        Me.Panel304 = New System.Windows.Forms.Panel()
+        Me.Label659 = New System.Windows.Forms.Label()
+        Me.Panel305 = New System.Windows.Forms.Panel()
+        Me.Label660 = New System.Windows.Forms.Label()
+        Me.Panel306 = New System.Windows.Forms.Panel()
+        Me.GridofKyoy4000 = New GARDENIA_GRID()
+        Me.Panel307 = New System.Windows.Forms.Panel()
+        Me.Label661 = New System.Windows.Forms.Label()
+        Me.Label662 = New System.Windows.Forms.Label()
+        Me.Label663 = New System.Windows.Forms.Label()
+        Me.Panel308 = New System.Windows.Forms.Panel()
+        Me.Label664 = New System.Windows.Forms.Label()
+        Me.Label665 = New System.Windows.Forms.Label()
+        Me.Label666 = New System.Windows.Forms.Label()
+        Me.Panel309 = New System.Windows.Forms.Panel()
+        Me.Label667 = New System.Windows.Forms.Label()
+        Me.Label668 = New System.Windows.Forms.Label()
+        Me.Panel310 = New System.Windows.Forms.Panel()
+        Me.Label669 = New System.Windows.Forms.Label()
+        Me.Label670 = New System.Windows.Forms.Label()
+        Me.Panel311 = New System.Windows.Forms.Panel()
+        Me.Label671 = New System.Windows.Forms.Label()
+        Me.Label672 = New System.Windows.Forms.Label()
+        Me.Panel312 = New System.Windows.Forms.Panel()
+        Me.Label673 = New System.Windows.Forms.Label()
+        Me.Label674 = New System.Windows.Forms.Label()
+        Me.Panel313 = New System.Windows.Forms.Panel()
+        Me.Label675 = New System.Windows.Forms.Label()
+        Me.Label676 = New System.Windows.Forms.Label()
+        Me.Panel314 = New System.Windows.Forms.Panel()
+        Me.Label677 = New System.Windows.Forms.Label()
+        Me.Label678 = New System.Windows.Forms.Label()
+        Me.Panel315 = New System.Windows.Forms.Panel()
+        Me.Label679 = New System.Windows.Forms.Label()
+        Me.Label680 = New System.Windows.Forms.Label()
+        Me.Panel316 = New System.Windows.Forms.Panel()
+        Me.Label681 = New System.Windows.Forms.Label()
+        Me.Label59 = New System.Windows.Forms.Label()
+        Me.Label60 = New System.Windows.Forms.Label()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.Label62 = New System.Windows.Forms.Label()
+        Me.Label63 = New System.Windows.Forms.Label()
+        Me.Label64 = New System.Windows.Forms.Label()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.Label66 = New System.Windows.Forms.Label()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Txt_Edk310 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edk311 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edk310 = New System.Windows.Forms.ComboBox()
+        Me.Txt_Edk300 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edk301 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edk300 = New System.Windows.Forms.ComboBox()
+        Me.GridofKyoyTK40 = New GARDENIA_GRID()
+        Me.GridofKyoyTK41 = New GARDENIA_GRID()
+        Me.Btn_List = New System.Windows.Forms.Button()
+        Me.Btn_BmEdit = New System.Windows.Forms.Button()
+        Me.Btn_Cancel = New System.Windows.Forms.Button()
+        Me.Btn_OK = New System.Windows.Forms.Button()
+        Me.Btn_TKK_Save = New System.Windows.Forms.Button()
+        Me.Btn_TKK_Read = New System.Windows.Forms.Button()
+        Me.Panel129 = New System.Windows.Forms.Panel()
+        Me.Label142 = New System.Windows.Forms.Label()
+        Me.Panel130 = New System.Windows.Forms.Panel()
+        Me.Label143 = New System.Windows.Forms.Label()
+        Me.Panel131 = New System.Windows.Forms.Panel()
+        Me.Label144 = New System.Windows.Forms.Label()
+        Me.Panel132 = New System.Windows.Forms.Panel()
+        Me.Label145 = New System.Windows.Forms.Label()
+        Me.Panel133 = New System.Windows.Forms.Panel()
+        Me.Label146 = New System.Windows.Forms.Label()
+        Me.Panel134 = New System.Windows.Forms.Panel()
+        Me.Label147 = New System.Windows.Forms.Label()
+        Me.Panel135 = New System.Windows.Forms.Panel()
+        Me.Label148 = New System.Windows.Forms.Label()
+        Me.Panel136 = New System.Windows.Forms.Panel()
+        Me.Label149 = New System.Windows.Forms.Label()
+        Me.Panel137 = New System.Windows.Forms.Panel()
+        Me.Label150 = New System.Windows.Forms.Label()
+        Me.Panel138 = New System.Windows.Forms.Panel()
+        Me.Label151 = New System.Windows.Forms.Label()
+        Me.Panel139 = New System.Windows.Forms.Panel()
+        Me.Label152 = New System.Windows.Forms.Label()
+        Me.Panel140 = New System.Windows.Forms.Panel()
+        Me.Label153 = New System.Windows.Forms.Label()
+        Me.Panel141 = New System.Windows.Forms.Panel()
+        Me.Label154 = New System.Windows.Forms.Label()
+        Me.Panel142 = New System.Windows.Forms.Panel()
+        Me.Label155 = New System.Windows.Forms.Label()
+        Me.Panel143 = New System.Windows.Forms.Panel()
+        Me.Label156 = New System.Windows.Forms.Label()
+        Me.Panel144 = New System.Windows.Forms.Panel()
+        Me.Label157 = New System.Windows.Forms.Label()
+        Me.Panel145 = New System.Windows.Forms.Panel()
+        Me.Label158 = New System.Windows.Forms.Label()
+        Me.Panel146 = New System.Windows.Forms.Panel()
+        Me.Label159 = New System.Windows.Forms.Label()
+        Me.Panel147 = New System.Windows.Forms.Panel()
+        Me.Label160 = New System.Windows.Forms.Label()
+        Me.Panel148 = New System.Windows.Forms.Panel()
+        Me.Label161 = New System.Windows.Forms.Label()
+        Me.Panel149 = New System.Windows.Forms.Panel()
+        Me.Label162 = New System.Windows.Forms.Label()
+        Me.Panel150 = New System.Windows.Forms.Panel()
+        Me.Label163 = New System.Windows.Forms.Label()
+        Me.Panel151 = New System.Windows.Forms.Panel()
+        Me.Label164 = New System.Windows.Forms.Label()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.Label165 = New System.Windows.Forms.Label()
+        Me.Label166 = New System.Windows.Forms.Label()
+        Me.AeC_GRID1 = New GARDENIA_GRID()
+        Me.AeC_GRID2 = New GARDENIA_GRID()
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.Label167 = New System.Windows.Forms.Label()
+        Me.Label168 = New System.Windows.Forms.Label()
+        Me.Label169 = New System.Windows.Forms.Label()
+        Me.AeC_GRID3 = New GARDENIA_GRID()
+        Me.AeC_GRID4 = New GARDENIA_GRID()
+        Me.AeC_GRID5 = New GARDENIA_GRID()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.Label170 = New System.Windows.Forms.Label()
+        Me.Label171 = New System.Windows.Forms.Label()
+        Me.AeC_GRID6 = New GARDENIA_GRID()
+        Me.AeC_GRID7 = New GARDENIA_GRID()
+        Me.Panel152 = New System.Windows.Forms.Panel()
+        Me.Label172 = New System.Windows.Forms.Label()
+        Me.Panel153 = New System.Windows.Forms.Panel()
+        Me.Label173 = New System.Windows.Forms.Label()
+        Me.Panel154 = New System.Windows.Forms.Panel()
+        Me.Label174 = New System.Windows.Forms.Label()
+        Me.Panel155 = New System.Windows.Forms.Panel()
+        Me.Label175 = New System.Windows.Forms.Label()
+        Me.Panel156 = New System.Windows.Forms.Panel()
+        Me.Label176 = New System.Windows.Forms.Label()
+        Me.Panel157 = New System.Windows.Forms.Panel()
+        Me.Label177 = New System.Windows.Forms.Label()
+        Me.Panel158 = New System.Windows.Forms.Panel()
+        Me.Label178 = New System.Windows.Forms.Label()
+        Me.Panel159 = New System.Windows.Forms.Panel()
+        Me.Label179 = New System.Windows.Forms.Label()
+        Me.Panel160 = New System.Windows.Forms.Panel()
+        Me.Label180 = New System.Windows.Forms.Label()
+        Me.Panel161 = New System.Windows.Forms.Panel()
+        Me.Label181 = New System.Windows.Forms.Label()
+        Me.Panel162 = New System.Windows.Forms.Panel()
+        Me.Label182 = New System.Windows.Forms.Label()
+        Me.Panel163 = New System.Windows.Forms.Panel()
+        Me.Label183 = New System.Windows.Forms.Label()
+        Me.Panel164 = New System.Windows.Forms.Panel()
+        Me.Label184 = New System.Windows.Forms.Label()
+        Me.Panel165 = New System.Windows.Forms.Panel()
+        Me.Label185 = New System.Windows.Forms.Label()
+        Me.Panel166 = New System.Windows.Forms.Panel()
+        Me.Label186 = New System.Windows.Forms.Label()
+        Me.Panel167 = New System.Windows.Forms.Panel()
+        Me.Label187 = New System.Windows.Forms.Label()
+        Me.Panel168 = New System.Windows.Forms.Panel()
+        Me.Label188 = New System.Windows.Forms.Label()
+        Me.Panel169 = New System.Windows.Forms.Panel()
+        Me.Label189 = New System.Windows.Forms.Label()
+        Me.Panel170 = New System.Windows.Forms.Panel()
+        Me.Label190 = New System.Windows.Forms.Label()
+        Me.Panel171 = New System.Windows.Forms.Panel()
+        Me.Label191 = New System.Windows.Forms.Label()
+        Me.Panel172 = New System.Windows.Forms.Panel()
+        Me.Label192 = New System.Windows.Forms.Label()
+        Me.Panel173 = New System.Windows.Forms.Panel()
+        Me.Label193 = New System.Windows.Forms.Label()
+        Me.Panel174 = New System.Windows.Forms.Panel()
+        Me.Label194 = New System.Windows.Forms.Label()
+        Me.Panel175 = New System.Windows.Forms.Panel()
+        Me.Label195 = New System.Windows.Forms.Label()
+        Me.Panel176 = New System.Windows.Forms.Panel()
+        Me.Label196 = New System.Windows.Forms.Label()
+        Me.Panel177 = New System.Windows.Forms.Panel()
+        Me.Label197 = New System.Windows.Forms.Label()
+        Me.Panel178 = New System.Windows.Forms.Panel()
+        Me.Label198 = New System.Windows.Forms.Label()
+        Me.Panel179 = New System.Windows.Forms.Panel()
+        Me.Label199 = New System.Windows.Forms.Label()
+        Me.Panel180 = New System.Windows.Forms.Panel()
+        Me.Label200 = New System.Windows.Forms.Label()
+        Me.Panel181 = New System.Windows.Forms.Panel()
+        Me.Label201 = New System.Windows.Forms.Label()
+        Me.Panel182 = New System.Windows.Forms.Panel()
+        Me.Label202 = New System.Windows.Forms.Label()
+        Me.Panel183 = New System.Windows.Forms.Panel()
+        Me.Label203 = New System.Windows.Forms.Label()
+        Me.Panel184 = New System.Windows.Forms.Panel()
+        Me.Label204 = New System.Windows.Forms.Label()
+        Me.Panel185 = New System.Windows.Forms.Panel()
+        Me.Label205 = New System.Windows.Forms.Label()
+        Me.Panel186 = New System.Windows.Forms.Panel()
+        Me.Label206 = New System.Windows.Forms.Label()
+        Me.Panel187 = New System.Windows.Forms.Panel()
+        Me.Label207 = New System.Windows.Forms.Label()
+        Me.Panel188 = New System.Windows.Forms.Panel()
+        Me.Label208 = New System.Windows.Forms.Label()
+        Me.Panel189 = New System.Windows.Forms.Panel()
+        Me.Label209 = New System.Windows.Forms.Label()
+        Me.Panel190 = New System.Windows.Forms.Panel()
+        Me.Label210 = New System.Windows.Forms.Label()
+        Me.Panel191 = New System.Windows.Forms.Panel()
+        Me.Label211 = New System.Windows.Forms.Label()
+        Me.Panel192 = New System.Windows.Forms.Panel()
+        Me.Label212 = New System.Windows.Forms.Label()
+        Me.Panel193 = New System.Windows.Forms.Panel()
+        Me.Label213 = New System.Windows.Forms.Label()
+        Me.Panel194 = New System.Windows.Forms.Panel()
+        Me.Label214 = New System.Windows.Forms.Label()
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox()
+        Me.Label215 = New System.Windows.Forms.Label()
+        Me.Label216 = New System.Windows.Forms.Label()
+        Me.AeC_GRID9 = New GARDENIA_GRID()
+        Me.AeC_GRID10 = New GARDENIA_GRID()
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox()
+        Me.Label217 = New System.Windows.Forms.Label()
+        Me.Label218 = New System.Windows.Forms.Label()
+        Me.Label219 = New System.Windows.Forms.Label()
+        Me.AeC_GRID11 = New GARDENIA_GRID()
+        Me.AeC_GRID12 = New GARDENIA_GRID()
+        Me.AeC_GRID13 = New GARDENIA_GRID()
+        Me.GroupBox12 = New System.Windows.Forms.GroupBox()
+        Me.Label220 = New System.Windows.Forms.Label()
+        Me.Label221 = New System.Windows.Forms.Label()
+        Me.AeC_GRID14 = New GARDENIA_GRID()
+        Me.AeC_GRID15 = New GARDENIA_GRID()
+        Me.Panel195 = New System.Windows.Forms.Panel()
+        Me.Label222 = New System.Windows.Forms.Label()
+        Me.Panel196 = New System.Windows.Forms.Panel()
+        Me.Label223 = New System.Windows.Forms.Label()
+        Me.Panel197 = New System.Windows.Forms.Panel()
+        Me.Label224 = New System.Windows.Forms.Label()
+        Me.Panel198 = New System.Windows.Forms.Panel()
+        Me.Label225 = New System.Windows.Forms.Label()
+        Me.Panel199 = New System.Windows.Forms.Panel()
+        Me.Label226 = New System.Windows.Forms.Label()
+        Me.Panel200 = New System.Windows.Forms.Panel()
+        Me.Label227 = New System.Windows.Forms.Label()
+        Me.Panel201 = New System.Windows.Forms.Panel()
+        Me.Label228 = New System.Windows.Forms.Label()
+        Me.Panel202 = New System.Windows.Forms.Panel()
+        Me.Label229 = New System.Windows.Forms.Label()
+        Me.Panel203 = New System.Windows.Forms.Panel()
+        Me.Label230 = New System.Windows.Forms.Label()
+        Me.Panel204 = New System.Windows.Forms.Panel()
+        Me.Label231 = New System.Windows.Forms.Label()
+        Me.Panel205 = New System.Windows.Forms.Panel()
+        Me.Label232 = New System.Windows.Forms.Label()
+        Me.Panel206 = New System.Windows.Forms.Panel()
+        Me.Label233 = New System.Windows.Forms.Label()
+        Me.Panel207 = New System.Windows.Forms.Panel()
+        Me.Label234 = New System.Windows.Forms.Label()
+        Me.Panel208 = New System.Windows.Forms.Panel()
+        Me.Label235 = New System.Windows.Forms.Label()
+        Me.Panel209 = New System.Windows.Forms.Panel()
+        Me.Label236 = New System.Windows.Forms.Label()
+        Me.Panel210 = New System.Windows.Forms.Panel()
+        Me.Label237 = New System.Windows.Forms.Label()
+        Me.Panel211 = New System.Windows.Forms.Panel()
+        Me.Label238 = New System.Windows.Forms.Label()
+        Me.Panel212 = New System.Windows.Forms.Panel()
+        Me.Label239 = New System.Windows.Forms.Label()
+        Me.Panel213 = New System.Windows.Forms.Panel()
+        Me.Label240 = New System.Windows.Forms.Label()
+        Me.Panel214 = New System.Windows.Forms.Panel()
+        Me.Label241 = New System.Windows.Forms.Label()
+        Me.Tab_P100 = New System.Windows.Forms.TabPage()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Txt_Edg110 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edg111 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edg110 = New System.Windows.Forms.ComboBox()
+        Me.Txt_Edg100 = New System.Windows.Forms.TextBox()
+        Me.Cmb_Edg101 = New System.Windows.Forms.ComboBox()
+        Me.Cmb_Edg100 = New System.Windows.Forms.ComboBox()
+        Me.Gpb_gm102 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk2006 = New GARDENIA_GRID()
+        Me.GridofGenk2005 = New GARDENIA_GRID()
+        Me.Panel93 = New System.Windows.Forms.Panel()
+        Me.Label382 = New System.Windows.Forms.Label()
+        Me.Label383 = New System.Windows.Forms.Label()
+        Me.Label384 = New System.Windows.Forms.Label()
+        Me.Label385 = New System.Windows.Forms.Label()
+        Me.Label386 = New System.Windows.Forms.Label()
+        Me.Panel94 = New System.Windows.Forms.Panel()
+        Me.Label387 = New System.Windows.Forms.Label()
+        Me.Label388 = New System.Windows.Forms.Label()
+        Me.Panel95 = New System.Windows.Forms.Panel()
+        Me.Label389 = New System.Windows.Forms.Label()
+        Me.Label390 = New System.Windows.Forms.Label()
+        Me.Label391 = New System.Windows.Forms.Label()
+        Me.Label392 = New System.Windows.Forms.Label()
+        Me.Label393 = New System.Windows.Forms.Label()
+        Me.Panel96 = New System.Windows.Forms.Panel()
+        Me.Label394 = New System.Windows.Forms.Label()
+        Me.Label395 = New System.Windows.Forms.Label()
+        Me.Panel97 = New System.Windows.Forms.Panel()
+        Me.Label396 = New System.Windows.Forms.Label()
+        Me.Label397 = New System.Windows.Forms.Label()
+        Me.Label398 = New System.Windows.Forms.Label()
+        Me.Panel98 = New System.Windows.Forms.Panel()
+        Me.Label399 = New System.Windows.Forms.Label()
+        Me.Label400 = New System.Windows.Forms.Label()
+        Me.Label401 = New System.Windows.Forms.Label()
+        Me.Panel99 = New System.Windows.Forms.Panel()
+        Me.Label402 = New System.Windows.Forms.Label()
+        Me.Label403 = New System.Windows.Forms.Label()
+        Me.Label404 = New System.Windows.Forms.Label()
+        Me.Panel100 = New System.Windows.Forms.Panel()
+        Me.Label405 = New System.Windows.Forms.Label()
+        Me.Panel101 = New System.Windows.Forms.Panel()
+        Me.Label406 = New System.Windows.Forms.Label()
+        Me.Label407 = New System.Windows.Forms.Label()
+        Me.Label408 = New System.Windows.Forms.Label()
+        Me.Label409 = New System.Windows.Forms.Label()
+        Me.Label410 = New System.Windows.Forms.Label()
+        Me.Panel102 = New System.Windows.Forms.Panel()
+        Me.Label411 = New System.Windows.Forms.Label()
+        Me.Label412 = New System.Windows.Forms.Label()
+        Me.Panel103 = New System.Windows.Forms.Panel()
+        Me.Label413 = New System.Windows.Forms.Label()
+        Me.Label414 = New System.Windows.Forms.Label()
+        Me.Label415 = New System.Windows.Forms.Label()
+        Me.Label416 = New System.Windows.Forms.Label()
+        Me.Label417 = New System.Windows.Forms.Label()
+        Me.Panel104 = New System.Windows.Forms.Panel()
+        Me.Label418 = New System.Windows.Forms.Label()
+        Me.Label419 = New System.Windows.Forms.Label()
+        Me.Panel105 = New System.Windows.Forms.Panel()
+        Me.Label420 = New System.Windows.Forms.Label()
+        Me.Gpb_gm101 = New System.Windows.Forms.GroupBox()
+        Me.GridofGenk2002 = New GARDENIA_GRID()
+        Me.Panel247 = New System.Windows.Forms.Panel()
+        Me.Label549 = New System.Windows.Forms.Label()
+        Me.Label550 = New System.Windows.Forms.Label()
+        Me.Panel248 = New System.Windows.Forms.Panel()
+        Me.Label551 = New System.Windows.Forms.Label()
+        Me.Label552 = New System.Windows.Forms.Label()
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
+        Me.InitializeComponentPart6()
+        Me.InitializeComponentPart7()
+        Me.InitializeComponentPart8()
+        Me.InitializeComponentPart9()
+        Me.InitializeComponentPart10()
+        Me.InitializeComponentPart11()
+        Me.InitializeComponentPart12()
+        Me.InitializeComponentPart13()
+        Me.InitializeComponentPart14()
+        Me.InitializeComponentPart15()
     End Sub
 End Class
 End Namespace
