@@ -95,7 +95,7 @@ Partial Public Class frmRslt
 		If CType(sender, ToolStripButton).Checked = True Then
 			' The index comes from the digits after the 7-character "Tool_Bt" prefix, so Tool_Bt1
 			' gives 0 and Tool_Bt8 gives 7. Renaming a button breaks this.
-			Dim ii As Integer = Val(Mid(CType(sender, Object).name, 8)) - 1
+			Dim ii As Integer = Val(Mid(sender.name, 8)) - 1
 
 			Call Set_Tool_Bt_Click(ii)
 		End If
