@@ -269,6 +269,30 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Public Sub Fatigue_WhereTwoMemberEndsMeet_TheLargerNegativeMomentIsKept()
+        Dim f As frmMain = MainForm()
+        ' Limit states with the fatigue check: one wave, 1000 times, crest 10 kN/m. Along the
+        ' length the piles are fixed, so at the first pile (2.5 m) the overhang gives
+        ' -10·2.5²/2 = -31.25 and the fixed-ended span beyond it -10·5²/12 = -20.833.
+        Assert.Equal(0, OnUI(Function()
+                                 CalcData.Fill(f, 1)
+                                 GALDERENData.khn.JKN(2).sw_KuiJKN = 1
+                                 GALDERENData.Clj.sw_Genk(5) = 1
+                                 With GALDERENData.GHR
+                                     .np = 1 : .hd(0) = 1 : .ni(0) = 1000
+                                     .GPos_Y(0).npT = 1 : .GPos_Y(0).Xj(0) = 1.8 : .GPos_Y(0).Qi(0) = 10 : .GPos_Y(0).Qj(0) = 10
+                                 End With
+                                 f.Set_FileOpen_Form()
+                                 Return CalcData.Calculate(f)
+                             End Function))
+        Dim lines() As String = File.ReadAllLines(GALDEREN_CPATH & "Hsd_Data.txt")
+        Dim i As Integer = Array.FindIndex(lines, Function(s) s.EndsWith(",法線平行方向－疲労")) + 3
+        ' The negative moment and shear rows of the first and the last pile (2.5 and 17.5 m).
+        Assert.Equal("    -31.250,    -25.000", lines(i))
+        Assert.Equal("    -31.250,    -25.000", lines(i + 6))
+    End Sub
+
+    <Fact>
     Public Sub LoadPattern_PointLoadsCutTheMembersWhichKeepTheirLoad()
         Dim f As frmMain = MainForm()
         OnUI(Sub()

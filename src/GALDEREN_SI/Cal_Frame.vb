@@ -897,6 +897,14 @@ Partial Module Cal_Frame
                 Next
             Next
         Next
+        'バネ定数の追加
+        For i = 0 To cj.Length - 1
+            For j = 0 To 1
+                If cj(i).Fp(j) > 0 Then
+                    Ks(cj(i).Fp(j) - 1, cj(i).Fp(j) - 1) = Ks(cj(i).Fp(j) - 1, cj(i).Fp(j) - 1) + cj(i).kh(j)
+                End If
+            Next
+        Next
         '中立の生成
         For i = 0 To cj.Length - 1
 
@@ -2472,13 +2480,13 @@ Partial Module Cal_Frame
                     If X(0) < Math.Abs(Mm(j).Fx(3)) And Mm(j).Fx(3) > 0.0# Then
                         X(0) = Mm(j).Fx(3)
                     End If
-                    If X(1) < Math.Abs(Mm(j).Fx(3)) And Mm(j).Fx(3) < 0.0# Then
+                    If Math.Abs(X(1)) < Math.Abs(Mm(j).Fx(3)) And Mm(j).Fx(3) < 0.0# Then
                         X(1) = Mm(j).Fx(3)
                     End If
                     If mX(0) < Math.Abs(Mm(j).Fx(2)) And Mm(j).Fx(2) > 0.0# Then
                         mX(0) = Mm(j).Fx(2)
                     End If
-                    If mX(1) < Math.Abs(Mm(j).Fx(2)) And Mm(j).Fx(2) < 0.0# Then
+                    If Math.Abs(mX(1)) < Math.Abs(Mm(j).Fx(2)) And Mm(j).Fx(2) < 0.0# Then
                         mX(1) = Mm(j).Fx(2)
                     End If
                 End If
@@ -2486,14 +2494,14 @@ Partial Module Cal_Frame
                     If X(0) < Math.Abs(Mm(j).Fx(1)) And Mm(j).Fx(1) > 0.0# Then
                         X(0) = Mm(j).Fx(1)
                     End If
-                    If X(1) < Math.Abs(Mm(j).Fx(1)) And Mm(j).Fx(1) < 0.0# Then
+                    If Math.Abs(X(1)) < Math.Abs(Mm(j).Fx(1)) And Mm(j).Fx(1) < 0.0# Then
                         X(1) = Mm(j).Fx(1)
                     End If
 
                     If mX(0) < Math.Abs(Mm(j).Fx(0)) And Mm(j).Fx(0) > 0.0# Then
                         mX(0) = Mm(j).Fx(0)
                     End If
-                    If mX(1) < Math.Abs(Mm(j).Fx(0)) And Mm(j).Fx(0) < 0.0# Then
+                    If Math.Abs(mX(1)) < Math.Abs(Mm(j).Fx(0)) And Mm(j).Fx(0) < 0.0# Then
                         mX(1) = Mm(j).Fx(0)
                     End If
                     Exit For

@@ -483,7 +483,7 @@ Partial Public Class frmMain
         myUser = g_UserID
         myPass = g_UserPass
 
-        myVarPath = "?imp_Login_ID=" & myUser & "&" & "imp_PassWord=" & myPass & "&" & "auto"
+        myVarPath = "?imp_Login_ID=" & Uri.EscapeDataString(myUser) & "&" & "imp_PassWord=" & Uri.EscapeDataString(myPass) & "&" & "auto"
         ' If either the ID or the password is empty, the page opens with no query string.
         If myUser = "" Or myPass = "" Then
             'IDとパスワードが保存されていない場合
